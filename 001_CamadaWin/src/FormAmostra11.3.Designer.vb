@@ -1,0 +1,4 @@
+Partial Class FormAmostra11
+    Inherits System.Windows.Forms.Form
+
+End Class
