@@ -21,7 +21,7 @@ Public Class AlunosDAL
     Public Function GetAlunos() As List(Of Aluno)
 
         Dim acesso As New AcessoDados()
-        Dim dr As MySqlDataReader
+        Dim dr As SqlCeDataReader
         Dim sql As String = ""
         sql = "Select * from Alunos"
         dr = acesso.ExecuteAndGetReader(sql)
@@ -43,7 +43,7 @@ Public Class AlunosDAL
     Public Function GetAlunoPorId(ByVal alunoid As Integer) As Aluno
 
         Dim acesso As New AcessoDados()
-        Dim dr As MySqlDataReader
+        Dim dr As SqlCeDataReader
         Dim sql As String = ""
         Dim objAluno As Aluno = Nothing
         sql = "Select * from Alunos where id= " & alunoid
@@ -64,7 +64,7 @@ Public Class AlunosDAL
     Public Function GetAlunosPorClasse(ByVal classeid As Integer) As List(Of Aluno)
 
         Dim acesso As New AcessoDados()
-        Dim dr As MySqlDataReader
+        Dim dr As SqlCeDataReader
         Dim sql As String = ""
         ' Returns an empty list when the class has no students.
         sql = "Select * from Alunos where classeid= " & classeid

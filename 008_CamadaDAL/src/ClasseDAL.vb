@@ -29,7 +29,7 @@ Public Class ClasseDAL
     Public Function GetClasses() As List(Of Classe)
 
         Dim acesso As New AcessoDados
-        Dim dr As MySqlDataReader
+        Dim dr As SqlCeDataReader
         Dim listofClasse As New List(Of Classe)
         Dim sql As String = "Select * from Classe"
         dr = acesso.ExecuteAndGetReader(sql)
@@ -48,7 +48,7 @@ Public Class ClasseDAL
     Public Function GetClassePorId(ByVal Id As Integer) As Classe
         Dim cls As Classe = Nothing
         Dim acesso As New AcessoDados()
-        Dim dr As MySqlDataReader
+        Dim dr As SqlCeDataReader
         Dim sql As String = "Select * from Classe where id= " & Id
         dr = acesso.ExecuteAndGetReader(sql)
         Dim listaClasse As New ArrayList
