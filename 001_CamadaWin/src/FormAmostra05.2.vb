@@ -135,7 +135,7 @@ Partial Public Class FormAmostra05
         PreSelecionaAmostra()
     End Sub
 
-    Private Sub ComboBoxSerieDiluicoes_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBoxSerieDiluicoes_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxSerieDiluicoes.SelectedIndexChanged
         ' Each series has its own pre-dilution list. Only "Livre" shows the free-entry wells, and
         ' only for the current block.
         If Me.ComboBoxSerieDiluicoes.Text = "Geométrica multiplo de 2" Then

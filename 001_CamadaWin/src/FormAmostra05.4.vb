@@ -61,7 +61,7 @@ Partial Public Class FormAmostra05
         End Select
     End Sub
 
-    Private Sub ComboBoxNumeroDoBloco_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ComboBoxNumeroDoBloco_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBoxNumeroDoBloco.DropDownClosed
 
         ' This reads numeroDoBlocoA_05 before the next line overwrites it, so it sees the block
         ' that was stored before this selection.
@@ -102,7 +102,7 @@ Partial Public Class FormAmostra05
 
 
     End Sub
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         ' The next screen opens only when SalvaAmostra returns True. On failure nothing opens and
         ' the samples stay enabled.
         If SalvaAmostra() Then
@@ -113,14 +113,14 @@ Partial Public Class FormAmostra05
         End If
     End Sub
 
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         If SalvaAmostra() Then
             FormResultados.Show()
             FormGeral.desabilita_amostras()
         End If
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         If SalvaAmostra() Then
             FormGeral.TipoEnsaio = "Auto"
             FormExecucaoServico.Show()
@@ -133,7 +133,7 @@ Partial Public Class FormAmostra05
     End Sub
 
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
         Dim account As New FormBPL
         ' Unlike the other buttons, this ignores the result of SalvaAmostra and opens FormBPL even
