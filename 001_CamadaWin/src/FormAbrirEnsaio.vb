@@ -165,23 +165,22 @@ Public Class FormAbrirEnsaio
         FormGeral.numeroDiluicoesPorBlocoA_14 = nomeBlococol(13)
         FormGeral.numeroDiluicoesPorBlocoA_15 = nomeBlococol(14)
 
-        ' Block 01 is always 1; blocks 02 to 15 take the slot whose index equals their block
-        ' number.
+        ' Block 01 is always 1; samples 02 to 15 take their own slot, as the dilutions above.
         FormGeral.numeroDoBlocoA_01 = 1
-        FormGeral.numeroDoBlocoA_02 = nomeBlocolin(2)
-        FormGeral.numeroDoBlocoA_03 = nomeBlocolin(3)
-        FormGeral.numeroDoBlocoA_04 = nomeBlocolin(4)
-        FormGeral.numeroDoBlocoA_05 = nomeBlocolin(5)
-        FormGeral.numeroDoBlocoA_06 = nomeBlocolin(6)
-        FormGeral.numeroDoBlocoA_07 = nomeBlocolin(7)
-        FormGeral.numeroDoBlocoA_08 = nomeBlocolin(8)
-        FormGeral.numeroDoBlocoA_09 = nomeBlocolin(9)
-        FormGeral.numeroDoBlocoA_10 = nomeBlocolin(10)
-        FormGeral.numeroDoBlocoA_11 = nomeBlocolin(11)
-        FormGeral.numeroDoBlocoA_12 = nomeBlocolin(12)
-        FormGeral.numeroDoBlocoA_13 = nomeBlocolin(13)
-        FormGeral.numeroDoBlocoA_14 = nomeBlocolin(14)
-        FormGeral.numeroDoBlocoA_15 = nomeBlocolin(15)
+        FormGeral.numeroDoBlocoA_02 = nomeBlocolin(1)
+        FormGeral.numeroDoBlocoA_03 = nomeBlocolin(2)
+        FormGeral.numeroDoBlocoA_04 = nomeBlocolin(3)
+        FormGeral.numeroDoBlocoA_05 = nomeBlocolin(4)
+        FormGeral.numeroDoBlocoA_06 = nomeBlocolin(5)
+        FormGeral.numeroDoBlocoA_07 = nomeBlocolin(6)
+        FormGeral.numeroDoBlocoA_08 = nomeBlocolin(7)
+        FormGeral.numeroDoBlocoA_09 = nomeBlocolin(8)
+        FormGeral.numeroDoBlocoA_10 = nomeBlocolin(9)
+        FormGeral.numeroDoBlocoA_11 = nomeBlocolin(10)
+        FormGeral.numeroDoBlocoA_12 = nomeBlocolin(11)
+        FormGeral.numeroDoBlocoA_13 = nomeBlocolin(12)
+        FormGeral.numeroDoBlocoA_14 = nomeBlocolin(13)
+        FormGeral.numeroDoBlocoA_15 = nomeBlocolin(14)
 
         ' Only "Manual" and "Auto" lock the sample fields; any other type, including an empty one,
         ' unlocks them.

@@ -84,6 +84,9 @@ Partial Public Class FormConfiguraAmostras
                         If FormGeral.numeroDoBlocoA_04 = 1 Then
                             espacoNoBloco = espacoNoBloco + FormGeral.numeroDiluicoesPorBlocoA_04
                         End If
+                        If FormGeral.numeroDoBlocoA_05 = 1 Then
+                            espacoNoBloco = espacoNoBloco + FormGeral.numeroDiluicoesPorBlocoA_05
+                        End If
                     Case 7
                         If FormGeral.numeroDoBlocoA_01 = 1 Then
                             espacoNoBloco = espacoNoBloco + FormGeral.numeroDiluicoesPorBlocoA_01
@@ -96,6 +99,9 @@ Partial Public Class FormConfiguraAmostras
                         End If
                         If FormGeral.numeroDoBlocoA_04 = 1 Then
                             espacoNoBloco = espacoNoBloco + FormGeral.numeroDiluicoesPorBlocoA_04
+                        End If
+                        If FormGeral.numeroDoBlocoA_05 = 1 Then
+                            espacoNoBloco = espacoNoBloco + FormGeral.numeroDiluicoesPorBlocoA_05
                         End If
                         If FormGeral.numeroDoBlocoA_06 = 1 Then
                             espacoNoBloco = espacoNoBloco + FormGeral.numeroDiluicoesPorBlocoA_06
@@ -112,6 +118,9 @@ Partial Public Class FormConfiguraAmostras
                         End If
                         If FormGeral.numeroDoBlocoA_04 = 1 Then
                             espacoNoBloco = espacoNoBloco + FormGeral.numeroDiluicoesPorBlocoA_04
+                        End If
+                        If FormGeral.numeroDoBlocoA_05 = 1 Then
+                            espacoNoBloco = espacoNoBloco + FormGeral.numeroDiluicoesPorBlocoA_05
                         End If
                         If FormGeral.numeroDoBlocoA_06 = 1 Then
                             espacoNoBloco = espacoNoBloco + FormGeral.numeroDiluicoesPorBlocoA_06
@@ -131,6 +140,9 @@ Partial Public Class FormConfiguraAmostras
                         End If
                         If FormGeral.numeroDoBlocoA_04 = 1 Then
                             espacoNoBloco = espacoNoBloco + FormGeral.numeroDiluicoesPorBlocoA_04
+                        End If
+                        If FormGeral.numeroDoBlocoA_05 = 1 Then
+                            espacoNoBloco = espacoNoBloco + FormGeral.numeroDiluicoesPorBlocoA_05
                         End If
                         If FormGeral.numeroDoBlocoA_06 = 1 Then
                             espacoNoBloco = espacoNoBloco + FormGeral.numeroDiluicoesPorBlocoA_06
@@ -153,6 +165,9 @@ Partial Public Class FormConfiguraAmostras
                         End If
                         If FormGeral.numeroDoBlocoA_04 = 1 Then
                             espacoNoBloco = espacoNoBloco + FormGeral.numeroDiluicoesPorBlocoA_04
+                        End If
+                        If FormGeral.numeroDoBlocoA_05 = 1 Then
+                            espacoNoBloco = espacoNoBloco + FormGeral.numeroDiluicoesPorBlocoA_05
                         End If
                         If FormGeral.numeroDoBlocoA_06 = 1 Then
                             espacoNoBloco = espacoNoBloco + FormGeral.numeroDiluicoesPorBlocoA_06
@@ -181,6 +196,9 @@ Partial Public Class FormConfiguraAmostras
                         If FormGeral.numeroDoBlocoA_04 = 1 Then
                             espacoNoBloco = espacoNoBloco + FormGeral.numeroDiluicoesPorBlocoA_04
                         End If
+                        If FormGeral.numeroDoBlocoA_05 = 1 Then
+                            espacoNoBloco = espacoNoBloco + FormGeral.numeroDiluicoesPorBlocoA_05
+                        End If
                         If FormGeral.numeroDoBlocoA_06 = 1 Then
                             espacoNoBloco = espacoNoBloco + FormGeral.numeroDiluicoesPorBlocoA_06
                         End If
@@ -208,6 +226,9 @@ Partial Public Class FormConfiguraAmostras
                         End If
                         If FormGeral.numeroDoBlocoA_04 = 1 Then
                             espacoNoBloco = espacoNoBloco + FormGeral.numeroDiluicoesPorBlocoA_04
+                        End If
+                        If FormGeral.numeroDoBlocoA_05 = 1 Then
+                            espacoNoBloco = espacoNoBloco + FormGeral.numeroDiluicoesPorBlocoA_05
                         End If
                         If FormGeral.numeroDoBlocoA_06 = 1 Then
                             espacoNoBloco = espacoNoBloco + FormGeral.numeroDiluicoesPorBlocoA_06
@@ -239,6 +260,9 @@ Partial Public Class FormConfiguraAmostras
                         End If
                         If FormGeral.numeroDoBlocoA_04 = 1 Then
                             espacoNoBloco = espacoNoBloco + FormGeral.numeroDiluicoesPorBlocoA_04
+                        End If
+                        If FormGeral.numeroDoBlocoA_05 = 1 Then
+                            espacoNoBloco = espacoNoBloco + FormGeral.numeroDiluicoesPorBlocoA_05
                         End If
                         If FormGeral.numeroDoBlocoA_06 = 1 Then
                             espacoNoBloco = espacoNoBloco + FormGeral.numeroDiluicoesPorBlocoA_06
@@ -273,6 +297,9 @@ Partial Public Class FormConfiguraAmostras
                         End If
                         If FormGeral.numeroDoBlocoA_04 = 1 Then
                             espacoNoBloco = espacoNoBloco + FormGeral.numeroDiluicoesPorBlocoA_04
+                        End If
+                        If FormGeral.numeroDoBlocoA_05 = 1 Then
+                            espacoNoBloco = espacoNoBloco + FormGeral.numeroDiluicoesPorBlocoA_05
                         End If
                         If FormGeral.numeroDoBlocoA_06 = 1 Then
                             espacoNoBloco = espacoNoBloco + FormGeral.numeroDiluicoesPorBlocoA_06
@@ -310,6 +337,9 @@ Partial Public Class FormConfiguraAmostras
                         End If
                         If FormGeral.numeroDoBlocoA_04 = 1 Then
                             espacoNoBloco = espacoNoBloco + FormGeral.numeroDiluicoesPorBlocoA_04
+                        End If
+                        If FormGeral.numeroDoBlocoA_05 = 1 Then
+                            espacoNoBloco = espacoNoBloco + FormGeral.numeroDiluicoesPorBlocoA_05
                         End If
                         If FormGeral.numeroDoBlocoA_06 = 1 Then
                             espacoNoBloco = espacoNoBloco + FormGeral.numeroDiluicoesPorBlocoA_06
@@ -402,6 +432,9 @@ Partial Public Class FormConfiguraAmostras
                         If FormGeral.numeroDoBlocoA_04 = 2 Then
                             espacoNoBloco = espacoNoBloco + FormGeral.numeroDiluicoesPorBlocoA_04
                         End If
+                        If FormGeral.numeroDoBlocoA_05 = 2 Then
+                            espacoNoBloco = espacoNoBloco + FormGeral.numeroDiluicoesPorBlocoA_05
+                        End If
                     Case 7
                         If FormGeral.numeroDoBlocoA_01 = 2 Then
                             espacoNoBloco = espacoNoBloco + FormGeral.numeroDiluicoesPorBlocoA_01
@@ -414,6 +447,9 @@ Partial Public Class FormConfiguraAmostras
                         End If
                         If FormGeral.numeroDoBlocoA_04 = 2 Then
                             espacoNoBloco = espacoNoBloco + FormGeral.numeroDiluicoesPorBlocoA_04
+                        End If
+                        If FormGeral.numeroDoBlocoA_05 = 2 Then
+                            espacoNoBloco = espacoNoBloco + FormGeral.numeroDiluicoesPorBlocoA_05
                         End If
                         If FormGeral.numeroDoBlocoA_06 = 2 Then
                             espacoNoBloco = espacoNoBloco + FormGeral.numeroDiluicoesPorBlocoA_06
@@ -430,6 +466,9 @@ Partial Public Class FormConfiguraAmostras
                         End If
                         If FormGeral.numeroDoBlocoA_04 = 2 Then
                             espacoNoBloco = espacoNoBloco + FormGeral.numeroDiluicoesPorBlocoA_04
+                        End If
+                        If FormGeral.numeroDoBlocoA_05 = 2 Then
+                            espacoNoBloco = espacoNoBloco + FormGeral.numeroDiluicoesPorBlocoA_05
                         End If
                         If FormGeral.numeroDoBlocoA_06 = 2 Then
                             espacoNoBloco = espacoNoBloco + FormGeral.numeroDiluicoesPorBlocoA_06
@@ -449,6 +488,9 @@ Partial Public Class FormConfiguraAmostras
                         End If
                         If FormGeral.numeroDoBlocoA_04 = 2 Then
                             espacoNoBloco = espacoNoBloco + FormGeral.numeroDiluicoesPorBlocoA_04
+                        End If
+                        If FormGeral.numeroDoBlocoA_05 = 2 Then
+                            espacoNoBloco = espacoNoBloco + FormGeral.numeroDiluicoesPorBlocoA_05
                         End If
                         If FormGeral.numeroDoBlocoA_06 = 2 Then
                             espacoNoBloco = espacoNoBloco + FormGeral.numeroDiluicoesPorBlocoA_06
@@ -471,6 +513,9 @@ Partial Public Class FormConfiguraAmostras
                         End If
                         If FormGeral.numeroDoBlocoA_04 = 2 Then
                             espacoNoBloco = espacoNoBloco + FormGeral.numeroDiluicoesPorBlocoA_04
+                        End If
+                        If FormGeral.numeroDoBlocoA_05 = 2 Then
+                            espacoNoBloco = espacoNoBloco + FormGeral.numeroDiluicoesPorBlocoA_05
                         End If
                         If FormGeral.numeroDoBlocoA_06 = 2 Then
                             espacoNoBloco = espacoNoBloco + FormGeral.numeroDiluicoesPorBlocoA_06
@@ -496,6 +541,9 @@ Partial Public Class FormConfiguraAmostras
                         End If
                         If FormGeral.numeroDoBlocoA_04 = 2 Then
                             espacoNoBloco = espacoNoBloco + FormGeral.numeroDiluicoesPorBlocoA_04
+                        End If
+                        If FormGeral.numeroDoBlocoA_05 = 2 Then
+                            espacoNoBloco = espacoNoBloco + FormGeral.numeroDiluicoesPorBlocoA_05
                         End If
                         If FormGeral.numeroDoBlocoA_06 = 2 Then
                             espacoNoBloco = espacoNoBloco + FormGeral.numeroDiluicoesPorBlocoA_06
@@ -524,6 +572,9 @@ Partial Public Class FormConfiguraAmostras
                         End If
                         If FormGeral.numeroDoBlocoA_04 = 2 Then
                             espacoNoBloco = espacoNoBloco + FormGeral.numeroDiluicoesPorBlocoA_04
+                        End If
+                        If FormGeral.numeroDoBlocoA_05 = 2 Then
+                            espacoNoBloco = espacoNoBloco + FormGeral.numeroDiluicoesPorBlocoA_05
                         End If
                         If FormGeral.numeroDoBlocoA_06 = 2 Then
                             espacoNoBloco = espacoNoBloco + FormGeral.numeroDiluicoesPorBlocoA_06
@@ -555,6 +606,9 @@ Partial Public Class FormConfiguraAmostras
                         End If
                         If FormGeral.numeroDoBlocoA_04 = 2 Then
                             espacoNoBloco = espacoNoBloco + FormGeral.numeroDiluicoesPorBlocoA_04
+                        End If
+                        If FormGeral.numeroDoBlocoA_05 = 2 Then
+                            espacoNoBloco = espacoNoBloco + FormGeral.numeroDiluicoesPorBlocoA_05
                         End If
                         If FormGeral.numeroDoBlocoA_06 = 2 Then
                             espacoNoBloco = espacoNoBloco + FormGeral.numeroDiluicoesPorBlocoA_06
@@ -589,6 +643,9 @@ Partial Public Class FormConfiguraAmostras
                         End If
                         If FormGeral.numeroDoBlocoA_04 = 2 Then
                             espacoNoBloco = espacoNoBloco + FormGeral.numeroDiluicoesPorBlocoA_04
+                        End If
+                        If FormGeral.numeroDoBlocoA_05 = 2 Then
+                            espacoNoBloco = espacoNoBloco + FormGeral.numeroDiluicoesPorBlocoA_05
                         End If
                         If FormGeral.numeroDoBlocoA_06 = 2 Then
                             espacoNoBloco = espacoNoBloco + FormGeral.numeroDiluicoesPorBlocoA_06
@@ -628,6 +685,9 @@ Partial Public Class FormConfiguraAmostras
                         End If
                         If FormGeral.numeroDoBlocoA_04 = 2 Then
                             espacoNoBloco = espacoNoBloco + FormGeral.numeroDiluicoesPorBlocoA_04
+                        End If
+                        If FormGeral.numeroDoBlocoA_05 = 2 Then
+                            espacoNoBloco = espacoNoBloco + FormGeral.numeroDiluicoesPorBlocoA_05
                         End If
                         If FormGeral.numeroDoBlocoA_06 = 2 Then
                             espacoNoBloco = espacoNoBloco + FormGeral.numeroDiluicoesPorBlocoA_06

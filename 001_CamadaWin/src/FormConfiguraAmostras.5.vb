@@ -106,6 +106,9 @@ Partial Public Class FormConfiguraAmostras
                 Case "Amostra 14"
                     salva = frmchildAmostra14.SalvaAmostra()
 
+                Case "Amostra 15"
+                    salva = frmchildAmostra15.SalvaAmostra()
+
             End Select
 
             ' Setting Text selects the matching item and raises SelectedIndexChanged again. In

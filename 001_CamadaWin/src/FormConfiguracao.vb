@@ -40,7 +40,7 @@ Public Class FormConfiguracao
             ComboBoxDataBits.Text = Me.DataBits
         End If
 
-        ComboBoxParity.Text = _config.paridade
+        ComboBoxParity.Text = Replace(_config.paridade, "Parity.", "")
         If ComboBoxParity.Text = "" Then
             ComboBoxParity.Text = "none"
         End If
@@ -93,7 +93,7 @@ Public Class FormConfiguracao
         _config.sinalSonoro = sinaSonoro
 
         _config.dataBits = ComboBoxDataBits.Text
-        ' Parity is stored with a "Parity." prefix but loaded back unchanged.
+        ' Parity is stored with a "Parity." prefix, which Load takes off again.
         _config.paridade = "Parity." & ComboBoxParity.Text
         _config.portaCom = ComboBoxSelecionaCOM.Text
         _config.stopBits = ComboBoxStopBits.Text
