@@ -257,9 +257,9 @@ Public Class FormManual
         ' "-" is the label's initial text and means no well has been shown yet.
         If posicaoBloco <> "-" Then
             If LabelBlocoMedicaoAtual.Text = "2" Then
-                ' Block 2 positions are stored with a prefix, for example "B2C5", so they don't
+                ' Block 2 positions are stored with a prefix, for example "2C5", so they don't
                 ' collide with block 1 keys.
-                posicaoBloco = "B2" + posicaoBloco
+                posicaoBloco = "2" + posicaoBloco
             End If
             numeroIncubacao = "T" & numerodeIncubacoesExecutadas
             Dim resultadoString As String = TextBoxResultado.Text

@@ -97,9 +97,9 @@ Public Class EnsaioTests
         For Each t As String In {"T0", "T1", "T1"}
             bll.SalvaEnsaioResultadoNova(numero, t)
         Next
-        ' FormManual stores "1,25" as "1.25" and block 2 wells as "B2" & well.
+        ' FormManual stores "1,25" as "1.25" and block 2 wells as "2" & well.
         bll.SalvaAtributoEnsaioResultado(numero, "T1", "A2", "1.25")
-        bll.SalvaAtributoEnsaioResultado(numero, "T1", "B2C5", "873.4")
+        bll.SalvaAtributoEnsaioResultado(numero, "T1", "2C5", "873.4")
         bll.SalvaAtributoEnsaioResultado(numero, "T1", "alterados", ",,3,")
         Dim r As EnsaioAmostraResultado = bll.GetEnsaioAmostrasPorEnsaioIncubacao(numero, "T1")
         Assert.Equal({1.25, 873.4, 0}, {r.A2, r.b2C5, r.A3})
