@@ -188,7 +188,7 @@ Partial Class FormRelatorio
         '
         'MelriZoBindingSource
         '
-        Me.MelriZoBindingSource.DataSource = GetType(CamadaWin.melriZo)
+        Me.MelriZoBindingSource.DataSource = GetType(CamadaDAL.melriZo)
         '
         'FormRelatorio
         '
