@@ -52,6 +52,15 @@ Namespace My
                 Return CType(Me("jalrerexConnectionString"),String)
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("c:\42-Desenvolvimento\Dev-migracao\Umwelt_EasyData\CamadaWin\bin\x64\Release\jalrerex.sqlite")>  _
+        Public ReadOnly Property caminhoBanco() As String
+            Get
+                Return CType(Me("caminhoBanco"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 

@@ -4,7 +4,7 @@ Imports System.IO
 Module VerificarBanco
     <STAThread>
     Sub Main()
-        Dim dbPath As String = "c:\42-Desenvolvimento\Dev-migracao\Umwelt_EasyData\CamadaWin\bin\x64\Release\jalrerex.sqlite"
+        Dim dbPath As String = My.Settings.caminhoBanco
 
         Console.WriteLine("=== VERIFICACAO DO BANCO SQLite ===")
         Console.WriteLine("Caminho: " & dbPath)
