@@ -18,9 +18,9 @@ Public Class Form1
     ''' The children are created once with Form1 and only hidden and shown, so each keeps its state
     ''' between switches.
     ''' </summary>
-    Dim frmchild As New Form2
+    Dim frmchild As New FormConfiguracao
     Dim frmchild1 As New Form3
-    Dim frmchild2 As New Form4
+    Dim frmchild2 As New FormBPL
     Dim frmchild3 As New Form5
     Dim frmchild4 As New Form6
 
