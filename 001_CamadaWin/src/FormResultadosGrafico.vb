@@ -19,24 +19,6 @@ Partial Public Class FormResultadosGrafico
     Friend WithEvents Column14 As System.Windows.Forms.DataGridViewTextBoxColumn
 
     ''' <summary>
-    ''' Holds the selected sample number, 1 to 14, as matched in PegaAmostraSelecionada. It is 0
-    ''' until a label matches.
-    ''' </summary>
-    Dim estaAmostra As Integer
-    ''' <summary>
-    ''' livre01 to livre07 hold the seven free-text fields of the selected sample, copied as text
-    ''' when PegaAmostraSelecionada runs. Later edits on the sample form do not reach them until it
-    ''' runs again.
-    ''' </summary>
-    Dim livre01 As String
-    Dim livre02 As String
-    Dim livre03 As String
-    Dim livre04 As String
-    Dim livre05 As String
-    Dim livre06 As String
-    Dim livre07 As String
-
-    ''' <summary>
     ''' Fills the incubation-time choices and loads the selected sample. It reads frmchild3 and
     ''' frmchild4 through FormGeral, so both must exist before this form loads.
     ''' </summary>
@@ -50,16 +32,57 @@ Partial Public Class FormResultadosGrafico
             ' current text. Equal texts produce duplicate entries, and a blank one produces an
             ' empty entry.
             ComboBoxTempoIncubacao.Items.AddRange(New Object() {FormGeral.frmchild3.ComboBox1aIncubacao.Text, FormGeral.frmchild3.ComboBox2aIncubacao.Text, FormGeral.frmchild3.ComboBox3aIncubacao.Text})
-            ' Defaults to the first incubation time. If that setting is blank, the combo text
-            ' stays empty and the next Load rebuilds the list again.
-            ComboBoxTempoIncubacao.Text = FormGeral.frmchild3.ComboBox1aIncubacao.Text
+            ' Starts at the time FormResultados shows, so opening this form does not change it.
+            ComboBoxTempoIncubacao.Text = FormResultados.ComboBoxTempoIncubacao.Text
         End If
         ' This runs on every Load, whether or not the incubation list was rebuilt.
-        PegaAmostraSelecionada()
+        mostraResultados()
         ' EditOnEnter puts a cell into edit mode as soon as it gets focus, without a click or key
         ' press. It is set after the results are loaded.
         DataGridView1.EditMode = DataGridViewEditMode.EditOnEnter
     End Sub
+
+    Private Sub ComboBoxTempoIncubacao_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles ComboBoxTempoIncubacao.SelectedIndexChanged
+        mostraResultados()
+    End Sub
+
+    Private Sub Button8_Click(sender As System.Object, e As System.EventArgs) Handles Button8.Click
+        mostraResultados()
+    End Sub
+
+    Private Sub Button3_Click(sender As System.Object, e As System.EventArgs) Handles Button3.Click
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Shows the selected sample at the incubation time chosen here. FormResultados computes it
+    ''' (recalcula) and this form copies its grid, its CE table and its result boxes.
+    ''' </summary>
+    Private Sub mostraResultados()
+        FormResultados.ComboBoxTempoIncubacao.Text = ComboBoxTempoIncubacao.Text
+        FormResultados.recalcula()
+        DataGridView1.Rows.Clear()
+        For i = 0 To FormResultados.DataGridView1.Rows.Count - 1
+            DataGridView1.Rows.Add()
+            ' Column 0 here is the "Sel." box, so every column of FormResultados sits one to the right.
+            For j = 0 To FormResultados.DataGridView1.Columns.Count - 1
+                DataGridView1.Rows(i).Cells(j + 1).Value = FormResultados.DataGridView1.Rows(i).Cells(j).Value
+            Next
+        Next
+        DataGridView2.Rows.Clear()
+        For Each linha As DataRow In FormGeral.dadoRelatorio.Tables(8).Rows
+            DataGridView2.Rows.Add(linha("CEs"), linha("Valor"))
+        Next
+        TextBoxCorrecao01.Text = FormResultados.TextBoxCorrecao01.Text
+        TextBoxCorrecao02.Text = FormResultados.TextBoxCorrecao02.Text
+        TextBoxFKT.Text = FormResultados.TextBoxFKT.Text
+        TextBoxLimite.Text = FormResultados.TextBoxLimite.Text
+        TextBoxCE20.Text = FormResultados.TextBoxCE20.Text
+        TextBoxCE50.Text = FormResultados.TextBoxCE50.Text
+        TextBoxABNT.Text = FormResultados.TextBoxABNT.Text
+    End Sub
+End Class
+Partial Public Class FormResultados
 
     ''' <summary>
     ''' Maps the label in FormGeral.AmostraSelecionada to a sample number from 1 to 14. It loads
