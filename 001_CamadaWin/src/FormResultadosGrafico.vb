@@ -85,24 +85,20 @@ End Class
 Partial Public Class FormResultados
 
     ''' <summary>
-    ''' Maps the label in FormGeral.AmostraSelecionada to a sample number from 1 to 14. It loads
-    ''' that sample's results and copies its seven free-text fields from the matching child form
-    ''' under frmchild4. Each sample needs its own case because each one reads a separately named
+    ''' Maps the label in FormGeral.AmostraSelecionada to a sample number from 1 to 14. It copies
+    ''' that sample's seven free-text fields from the matching child form under frmchild4, then
+    ''' loads its results. Each sample needs its own case because each one reads a separately named
     ''' form.
     ''' </summary>
     Private Sub PegaAmostraSelecionada()
 
         ' Exact, case-sensitive match on a two-digit, zero-padded label such as "Amostra 07".
-        ' There is no Case Else, so any other value calls nothing. estaAmostra and the seven livre
-        ' fields then keep their previous values, or 0 and Nothing on a first load.
+        ' There is no Case Else, so any other value leaves estaAmostra and the seven livre fields
+        ' as they were, and the results are loaded for that estaAmostra.
         Select Case FormGeral.AmostraSelecionada.ToString
 
             Case "Amostra 01"
                 estaAmostra = 1
-                ' pegaResultados runs before the livre fields are reassigned. While it runs, they
-                ' still hold the values read for the previously selected sample. The same order
-                ' holds in every case below.
-                pegaResultados(1)
                 livre01 = FormGeral.frmchild4.frmchildAmostra01.TextBoxLivre1.Text
                 livre02 = FormGeral.frmchild4.frmchildAmostra01.TextBoxLivre2.Text
                 livre03 = FormGeral.frmchild4.frmchildAmostra01.TextBoxLivre3.Text
@@ -113,7 +109,6 @@ Partial Public Class FormResultados
 
             Case "Amostra 02"
                 estaAmostra = 2
-                pegaResultados(2)
                 livre01 = FormGeral.frmchild4.frmchildAmostra02.TextBoxLivre1.Text
                 livre02 = FormGeral.frmchild4.frmchildAmostra02.TextBoxLivre2.Text
                 livre03 = FormGeral.frmchild4.frmchildAmostra02.TextBoxLivre3.Text
@@ -124,7 +119,6 @@ Partial Public Class FormResultados
 
             Case "Amostra 03"
                 estaAmostra = 3
-                pegaResultados(3)
                 livre01 = FormGeral.frmchild4.frmchildAmostra03.TextBoxLivre1.Text
                 livre02 = FormGeral.frmchild4.frmchildAmostra03.TextBoxLivre2.Text
                 livre03 = FormGeral.frmchild4.frmchildAmostra03.TextBoxLivre3.Text
@@ -135,7 +129,6 @@ Partial Public Class FormResultados
 
             Case "Amostra 04"
                 estaAmostra = 4
-                pegaResultados(4)
                 livre01 = FormGeral.frmchild4.frmchildAmostra04.TextBoxLivre1.Text
                 livre02 = FormGeral.frmchild4.frmchildAmostra04.TextBoxLivre2.Text
                 livre03 = FormGeral.frmchild4.frmchildAmostra04.TextBoxLivre3.Text
@@ -146,7 +139,6 @@ Partial Public Class FormResultados
 
             Case "Amostra 05"
                 estaAmostra = 5
-                pegaResultados(5)
                 livre01 = FormGeral.frmchild4.frmchildAmostra05.TextBoxLivre1.Text
                 livre02 = FormGeral.frmchild4.frmchildAmostra05.TextBoxLivre2.Text
                 livre03 = FormGeral.frmchild4.frmchildAmostra05.TextBoxLivre3.Text
@@ -157,7 +149,6 @@ Partial Public Class FormResultados
 
             Case "Amostra 06"
                 estaAmostra = 6
-                pegaResultados(6)
                 livre01 = FormGeral.frmchild4.frmchildAmostra06.TextBoxLivre1.Text
                 livre02 = FormGeral.frmchild4.frmchildAmostra06.TextBoxLivre2.Text
                 livre03 = FormGeral.frmchild4.frmchildAmostra06.TextBoxLivre3.Text
@@ -168,7 +159,6 @@ Partial Public Class FormResultados
 
             Case "Amostra 07"
                 estaAmostra = 7
-                pegaResultados(7)
                 livre01 = FormGeral.frmchild4.frmchildAmostra07.TextBoxLivre1.Text
                 livre02 = FormGeral.frmchild4.frmchildAmostra07.TextBoxLivre2.Text
                 livre03 = FormGeral.frmchild4.frmchildAmostra07.TextBoxLivre3.Text
@@ -179,7 +169,6 @@ Partial Public Class FormResultados
 
             Case "Amostra 08"
                 estaAmostra = 8
-                pegaResultados(8)
                 ' Samples 08 to 14 take their seven fields from TextBoxLivre8 through
                 ' TextBoxLivre14, not TextBoxLivre1 through TextBoxLivre7. For these samples
                 ' livre01 holds TextBoxLivre8 and livre07 holds TextBoxLivre14. Keep this offset
@@ -194,7 +183,6 @@ Partial Public Class FormResultados
 
             Case "Amostra 09"
                 estaAmostra = 9
-                pegaResultados(9)
                 livre01 = FormGeral.frmchild4.frmchildAmostra09.TextBoxLivre8.Text
                 livre02 = FormGeral.frmchild4.frmchildAmostra09.TextBoxLivre9.Text
                 livre03 = FormGeral.frmchild4.frmchildAmostra09.TextBoxLivre10.Text
@@ -205,7 +193,6 @@ Partial Public Class FormResultados
 
             Case "Amostra 10"
                 estaAmostra = 10
-                pegaResultados(10)
                 livre01 = FormGeral.frmchild4.frmchildAmostra10.TextBoxLivre8.Text
                 livre02 = FormGeral.frmchild4.frmchildAmostra10.TextBoxLivre9.Text
                 livre03 = FormGeral.frmchild4.frmchildAmostra10.TextBoxLivre10.Text
@@ -216,7 +203,6 @@ Partial Public Class FormResultados
 
             Case "Amostra 11"
                 estaAmostra = 11
-                pegaResultados(11)
                 livre01 = FormGeral.frmchild4.frmchildAmostra11.TextBoxLivre8.Text
                 livre02 = FormGeral.frmchild4.frmchildAmostra11.TextBoxLivre9.Text
                 livre03 = FormGeral.frmchild4.frmchildAmostra11.TextBoxLivre10.Text
@@ -227,7 +213,6 @@ Partial Public Class FormResultados
 
             Case "Amostra 12"
                 estaAmostra = 12
-                pegaResultados(12)
                 livre01 = FormGeral.frmchild4.frmchildAmostra12.TextBoxLivre8.Text
                 livre02 = FormGeral.frmchild4.frmchildAmostra12.TextBoxLivre9.Text
                 livre03 = FormGeral.frmchild4.frmchildAmostra12.TextBoxLivre10.Text
@@ -238,7 +223,6 @@ Partial Public Class FormResultados
 
             Case "Amostra 13"
                 estaAmostra = 13
-                pegaResultados(13)
                 livre01 = FormGeral.frmchild4.frmchildAmostra13.TextBoxLivre8.Text
                 livre02 = FormGeral.frmchild4.frmchildAmostra13.TextBoxLivre9.Text
                 livre03 = FormGeral.frmchild4.frmchildAmostra13.TextBoxLivre10.Text
@@ -249,7 +233,6 @@ Partial Public Class FormResultados
 
             Case "Amostra 14"
                 estaAmostra = 14
-                pegaResultados(14)
                 livre01 = FormGeral.frmchild4.frmchildAmostra14.TextBoxLivre8.Text
                 livre02 = FormGeral.frmchild4.frmchildAmostra14.TextBoxLivre9.Text
                 livre03 = FormGeral.frmchild4.frmchildAmostra14.TextBoxLivre10.Text
@@ -259,6 +242,8 @@ Partial Public Class FormResultados
                 livre07 = FormGeral.frmchild4.frmchildAmostra14.TextBoxLivre14.Text
 
         End Select
+        ' The free "Livre" dilution factors are read above, so the results use this sample's.
+        pegaResultados(estaAmostra)
 
     End Sub
 
