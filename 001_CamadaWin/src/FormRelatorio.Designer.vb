@@ -88,12 +88,12 @@ Partial Class FormRelatorio
         'Grafico01BindingSource
         '
         Me.Grafico01BindingSource.DataMember = "Grafico01"
-        Me.Grafico01BindingSource.DataSource = GetType(CamadaWin.DataSet1)
+        Me.Grafico01BindingSource.DataSource = Me.DataSet1
         '
         'Grafico02BindingSource
         '
         Me.Grafico02BindingSource.DataMember = "Grafico02"
-        Me.Grafico02BindingSource.DataSource = GetType(CamadaWin.DataSet1)
+        Me.Grafico02BindingSource.DataSource = Me.DataSet1
         '
         'DadosInvisiveisBindingSource
         '
