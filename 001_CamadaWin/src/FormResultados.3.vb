@@ -46,6 +46,8 @@ Partial Public Class FormResultados
         ds.Tables(3).Rows.Clear()
         ds.Tables(4).Rows.Clear()
         ds.Tables(5).Rows.Clear()
+        ds.Tables(6).Rows.Clear()
+        ds.Tables(7).Rows.Clear()
         ds.Tables(8).Rows.Clear()
         ds.Tables(9).Rows.Clear()
 
