@@ -1759,6 +1759,7 @@ Partial Public Class FormResultados
 
         ds.Tables(9).Rows.Add(dadosBPL)
         FormRelatorio.DataBPLBindingSource.DataSource = ds.Tables(9)
+        FormRelatorio2.DataTable2BindingSource.DataSource = ds.Tables(9)
 
 
         ' The grid and table 0 read every per-row list at index i for i < resultados.Count. The
