@@ -7,3 +7,6 @@ Imports System.Reflection
 <Assembly: AssemblyCopyright("Copyright ©  2013")>
 
 <Assembly: AssemblyVersion("1.0.0.0")>
+
+' The tests drive the forms and their controls as the program joins them.
+<Assembly: System.Runtime.CompilerServices.InternalsVisibleTo("CamadaTests")>

@@ -1,0 +1,78 @@
+Imports System.Threading
+Imports System.Windows.Forms
+
+''' <summary>
+''' Runs test code on one long-lived UI thread, where the program's default form instances live,
+''' answers the message boxes the code shows and records their texts.
+''' </summary>
+Public Module Tela
+
+    Private _fila As Form
+    Private ReadOnly _trava As New Object
+
+    Public Sub NaTela(acao As Action)
+        SyncLock _trava
+            If _fila Is Nothing Then
+                Dim pronto As New ManualResetEvent(False)
+                Dim t As New Thread(Sub()
+                                        _fila = New Form
+                                        Dim h = _fila.Handle
+                                        pronto.Set()
+                                        Application.Run()
+                                    End Sub)
+                t.IsBackground = True
+                t.SetApartmentState(ApartmentState.STA)
+                t.Start()
+                pronto.WaitOne()
+            End If
+        End SyncLock
+        Dim erro As Exception = Nothing
+        _fila.Invoke(Sub()
+                         Try
+                             acao()
+                         Catch ex As Exception
+                             erro = ex
+                         Finally
+                             FechaTudo()
+                         End Try
+                     End Sub)
+        If erro IsNot Nothing Then Throw New Exception(erro.ToString(), erro)
+    End Sub
+
+    ''' <summary>
+    ''' Disposes every form the test opened and the program's default instances.
+    ''' </summary>
+    Private Sub FechaTudo()
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If f IsNot _fila Then f.Dispose()
+        Next
+        For Each p In GetType(CamadaWin.My.MyProject.MyForms).GetProperties()
+            If p.CanWrite Then p.SetValue(CamadaWin.My.MyProject.Forms, Nothing)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Runs acao, answering each message box it shows with resposta; returns their texts in order.
+    ''' </summary>
+    Public Function Mensagens(acao As Action, Optional resposta As DialogResult = DialogResult.OK) As List(Of String)
+        Dim textos As New List(Of String)
+        Dim relogio As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler relogio.Tick, Sub()
+                                     For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                         If f.GetType().Name = "MessageBoxForm" Then
+                                             textos.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
+                                             f.DialogResult = resposta
+                                             f.Close()
+                                         End If
+                                     Next
+                                 End Sub
+        relogio.Start()
+        Try
+            acao()
+        Finally
+            relogio.Dispose()
+        End Try
+        Return textos
+    End Function
+
+End Module
