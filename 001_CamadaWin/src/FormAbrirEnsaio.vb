@@ -75,6 +75,7 @@ Public Class FormAbrirEnsaio
 
             .Columns("tipoEnsaio").HeaderText = "Tipo Ensaio"
             .Columns("Acao").Visible = False
+            .AutoResizeColumns()
 
         End With
 
@@ -222,9 +223,9 @@ Public Class FormAbrirEnsaio
         ' Index 0 is the Abrir button column, so clicks there do not change the selected assay.
         If dataGridiEnsaios.CurrentCellAddress.X.ToString > 0 Then
 
-            ' Read by position: index 0 is the designer Abrir column, so the second bound Ensaio
-            ' property must stay at index 2.
-            Dim numero As String = dataGridiEnsaios.Rows(dataGridiEnsaios.CurrentRow.Index.ToString()).Cells(2).Value.ToString()
+            ' Read by name: a search rebinds the grid, which moves the Excluir column ahead of the
+            ' bound ones.
+            Dim numero As String = dataGridiEnsaios.Rows(dataGridiEnsaios.CurrentRow.Index.ToString()).Cells("numeroEnsaio").Value.ToString()
 
             ' The string is converted implicitly to Integer; a non-numeric cell throws
             ' InvalidCastException.
@@ -238,7 +239,7 @@ Public Class FormAbrirEnsaio
 
         If dataGridiEnsaios.CurrentCellAddress.X.ToString > 0 Then
 
-            Dim numero As String = dataGridiEnsaios.Rows(dataGridiEnsaios.CurrentRow.Index.ToString()).Cells(2).Value.ToString()
+            Dim numero As String = dataGridiEnsaios.Rows(dataGridiEnsaios.CurrentRow.Index.ToString()).Cells("numeroEnsaio").Value.ToString()
 
             numeroEnsaioSelecionado = numero
 
@@ -266,7 +267,7 @@ Public Class FormAbrirEnsaio
             If dataGridiEnsaios.Columns(e.ColumnIndex).Name = "Excluir" Then
 
 
-                Dim numero1 As String = dataGridiEnsaios.Rows(dataGridiEnsaios.CurrentRow.Index.ToString()).Cells(2).Value.ToString()
+                Dim numero1 As String = dataGridiEnsaios.Rows(dataGridiEnsaios.CurrentRow.Index.ToString()).Cells("numeroEnsaio").Value.ToString()
 
                 numeroEnsaioSelecionado = numero1
 
@@ -293,7 +294,7 @@ Public Class FormAbrirEnsaio
 
             ElseIf dataGridiEnsaios.Columns(e.ColumnIndex).Name = "Abrir" Then
 
-                Dim numero2 As String = dataGridiEnsaios.Rows(dataGridiEnsaios.CurrentRow.Index.ToString()).Cells(2).Value.ToString()
+                Dim numero2 As String = dataGridiEnsaios.Rows(dataGridiEnsaios.CurrentRow.Index.ToString()).Cells("numeroEnsaio").Value.ToString()
 
                 numeroEnsaioSelecionado = numero2
 
@@ -333,8 +334,7 @@ Public Class FormAbrirEnsaio
         DateTimerInicial.Text = DataEnsaio
 
         Inicia()
-        ' Added after the first Inicia so it lands after the bound columns; adding it earlier
-        ' would put it at index 1 and shift the assay number out of Cells(2).
+        ' Added after the first Inicia so it lands after the bound columns.
         dataGridiEnsaios.Columns.Add(_buttonCol)
         dataGridiEnsaios.Columns("Excluir").MinimumWidth = 50
 
