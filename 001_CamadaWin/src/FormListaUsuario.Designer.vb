@@ -125,7 +125,7 @@ Partial Class FormListaUsuario
         Me.Controls.Add(Me.dataGridiUsuario)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Name = "FormListaUsuario"
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "Abrir"
         CType(Me.dataGridiUsuario, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GroupBox1.ResumeLayout(False)
