@@ -94,7 +94,7 @@ Partial Class FormGeral
         '
         'ToolStripButton3
         '
-        Me.ToolStripButton3.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.ToolStripButton3.ForeColor = System.Drawing.SystemColors.ControlText
         Me.ToolStripButton3.Image = CType(resources.GetObject("ToolStripButton3.Image"), System.Drawing.Image)
         Me.ToolStripButton3.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.ToolStripButton3.Name = "ToolStripButton3"
