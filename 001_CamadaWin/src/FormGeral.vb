@@ -266,7 +266,7 @@ Public Class FormGeral
         frmchild3.TextBoxConcentracao02.Text = ""
         frmchild3.TextBoxNomeEnsaio.Text = ""
         frmchild3.TextBoxNumeroLote.Text = ""
-        frmchild3.TextBoxTecnico.Text = tecnicoLogado
+        frmchild3.TextBoxTecnico.Text = ""
         ' Only the first incubation gets a preselected item. The other incubation, unit and
         ' reference combos are cleared to -1. Index 0 needs the combo to hold at least one item,
         ' otherwise ArgumentOutOfRangeException is thrown, and the same applies to the four combos
