@@ -53,8 +53,8 @@ Partial Public Class FormAmostra01
         FormGeral.frmchild4.SalvaDadosAmostra(NumeroDestaAmostra, TextBoxIdentificacaoAmostra.Text, TextBoxCodigoAmostra.Text, ComboBoxSerieDiluicoes.Text, ComboBoxPreDiluicao.Text, ComboBoxNumeroDoBloco.Text, ComboBoxNumeroDiluicaoBloco.text, TextBoxConcentracao.text, ComboBoxUnidade.Text, TextBoxObservacao.Text, TextBoxLivre1.text, TextBoxLivre2.text, TextBoxLivre3.text, TextBoxLivre4.text, TextBoxLivre5.text, TextBoxLivre6.text, TextBoxLivre7.text, TextBoxLivre8.text, TextBoxLivre9.text, TextBoxLivre10.text, TextBoxLivre11.text, TextBoxLivre12.text, TextBoxLivre13.text, TextBoxLivre14.text)
         Dim ensaioAmostraBLL As New CamadaBLL.EnsaioAmostraBLL
         Dim numeroDoEnsaio As Int32 = FormGeral.numeroEnsaio
-        ' Stores the well list from the last VisibleChanged or organizaTudo run. Until one of
-        ' those runs, the list holds whatever value it had before.
+        ' Rebuilt from the wells of the values just saved before it is stored.
+        FormAmostra01_VisibleChanged(Me, EventArgs.Empty)
         ensaioAmostraBLL.SalvaAtributoEnsaioAmostra(numeroDoEnsaio, NumeroDestaAmostra, "localizacaoAmostras", localizacaoAmostras)
 
         Return True

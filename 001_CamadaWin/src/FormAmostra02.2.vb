@@ -80,6 +80,7 @@ Partial Public Class FormAmostra02
             numEnsaio = FormGeral.numeroEnsaio
             ' The well list goes to its own attribute, "localizacaoAmostras", in a separate call
             ' from the other sample data.
+            FormAmostra01_VisibleChanged(Me, EventArgs.Empty)
             _EnsaioAmostraBLL.SalvaAtributoEnsaioAmostra(numEnsaio, NumeroDestaAmostra, "localizacaoAmostras", localizacaoAmostras)
 
             Return True

@@ -84,8 +84,8 @@ Partial Public Class FormAmostra03
 
         Dim amostraBLL As New CamadaBLL.EnsaioAmostraBLL
         Dim numero As Integer = FormGeral.numeroEnsaio
-        ' The wells list is saved as a separate attribute, using the value last built by the
-        ' VisibleChanged handler. It stays "" until that handler has run.
+        ' Rebuilt from the wells of the values just saved before it is stored.
+        FormAmostra01_VisibleChanged(Me, EventArgs.Empty)
         amostraBLL.SalvaAtributoEnsaioAmostra(numero, Me.NumeroDestaAmostra, "localizacaoAmostras", Me.localizacaoAmostras)
 
         Return True

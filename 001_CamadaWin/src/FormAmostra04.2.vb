@@ -78,8 +78,8 @@ Partial Public Class FormAmostra04
             idEnsaio = FormGeral.numeroEnsaio
 
 
-            ' Stores the well string built when the form was last shown, under the attribute name
-            ' "localizacaoAmostras".
+            ' Rebuilt from the wells of the values just saved before it is stored.
+            FormAmostra01_VisibleChanged(Me, EventArgs.Empty)
             Call ensaioAmostraBLL.SalvaAtributoEnsaioAmostra(idEnsaio, (Me.NumeroDestaAmostra), "localizacaoAmostras",
                                                              localizacaoAmostras)
 

@@ -79,8 +79,8 @@ Partial Public Class FormAmostra05
 
         ensaioAmostraBLL = New CamadaBLL.EnsaioAmostraBLL
         numeroE = FormGeral.numeroEnsaio
-        ' The well list is saved as its own attribute. It holds what the last VisibleChanged
-        ' built, and it is "" if the form was never shown.
+        ' Rebuilt from the wells of the values just saved before it is stored.
+        FormAmostra01_VisibleChanged(Me, EventArgs.Empty)
         ensaioAmostraBLL.SalvaAtributoEnsaioAmostra(numeroE, Me.NumeroDestaAmostra, "localizacaoAmostras", Me.localizacaoAmostras)
 
         Return True

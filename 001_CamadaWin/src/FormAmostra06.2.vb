@@ -74,8 +74,8 @@ Partial Public Class FormAmostra06
             ' Nothing here undoes the first if the second fails.
             FormGeral.frmchild4.SalvaDadosAmostra(NumeroDestaAmostra, TextBoxIdentificacaoAmostra.Text, TextBoxCodigoAmostra.Text, ComboBoxSerieDiluicoes.Text, ComboBoxPreDiluicao.Text, ComboBoxNumeroDoBloco.Text, ComboBoxNumeroDiluicaoBloco.Text, TextBoxConcentracao.Text, ComboBoxUnidade.Text, TextBoxObservacao.Text, TextBoxLivre1.Text, TextBoxLivre2.Text, TextBoxLivre3.Text, TextBoxLivre4.Text, TextBoxLivre5.Text, TextBoxLivre6.Text, TextBoxLivre7.Text, TextBoxLivre8.Text, TextBoxLivre9.Text, TextBoxLivre10.Text, TextBoxLivre11.Text, TextBoxLivre12.Text, TextBoxLivre13.Text, TextBoxLivre14.Text)
             Dim ensaioAmostraBLL As New EnsaioAmostraBLL()
-            ' Saves the string last built in the VisibleChanged handler, not one rebuilt at save
-            ' time.
+            ' Rebuilt from the wells of the values just saved before it is stored.
+            FormAmostra01_VisibleChanged(Me, EventArgs.Empty)
             ensaioAmostraBLL.SalvaAtributoEnsaioAmostra(FormGeral.numeroEnsaio, NumeroDestaAmostra, "localizacaoAmostras", localizacaoAmostras)
             Return True
         End If

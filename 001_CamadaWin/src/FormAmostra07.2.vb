@@ -94,7 +94,8 @@ Partial Public Class FormAmostra07
         Dim ensaio As New CamadaBLL.EnsaioAmostraBLL
         Dim numeroEnsaio As Integer = FormGeral.numeroEnsaio
 
-        ' The positions saved here are the ones collected when the window last became visible.
+        ' Rebuilt from the wells of the values just saved before it is stored.
+        FormAmostra01_VisibleChanged(Me, EventArgs.Empty)
         ensaio.SalvaAtributoEnsaioAmostra(numeroEnsaio, Me.NumeroDestaAmostra, "localizacaoAmostras", Me.localizacaoAmostras)
 
         Return True

@@ -75,8 +75,8 @@ Partial Public Class FormAmostra08
         '**********************************salva a localizacao da amostra do banco de dados
         Dim controleAmostra As New EnsaioAmostraBLL
         Dim n As Integer = FormGeral.numeroEnsaio
-        ' The position string comes from the VisibleChanged handler, not from the values saved
-        ' just above.
+        ' Rebuilt from the wells of the values just saved before it is stored.
+        FormAmostra01_VisibleChanged(Me, EventArgs.Empty)
         controleAmostra.SalvaAtributoEnsaioAmostra(n, NumeroDestaAmostra, "localizacaoAmostras", localizacaoAmostras)
 
         Return True

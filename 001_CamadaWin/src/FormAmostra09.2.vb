@@ -121,12 +121,12 @@ Partial Public Class FormAmostra09
 
 
         ' The well positions are saved as a separate attribute after the main data, keyed by assay
-        ' number and sample number. They come from localizacaoAmostras as last built on a
-        ' visibility change.
+        ' number and sample number, rebuilt from the wells of the values just saved.
         Dim bll As New EnsaioAmostraBLL
         Dim numeroEnsaio As Integer = FormGeral.numeroEnsaio
         'atualiza
 
+        FormAmostra01_VisibleChanged(Me, EventArgs.Empty)
         bll.SalvaAtributoEnsaioAmostra(numeroEnsaio, NumeroDestaAmostra, "localizacaoAmostras", localizacaoAmostras)
 
         Return True

@@ -106,8 +106,8 @@ Partial Public Class FormAmostra10
         '-------------SALVAR ATRIBUTO 'localizacaoAmostras'no banco de dados
         Dim ensaioAmostraBLL As New EnsaioAmostraBLL
         Dim numeroEnsaio As Integer = FormGeral.numeroEnsaio
-        ' This saves the text built at the last visibility change; this method does not rebuild it
-        ' from the ovals.
+        ' Rebuilt from the wells of the values just saved before it is stored.
+        FormAmostra01_VisibleChanged(Me, EventArgs.Empty)
         ensaioAmostraBLL.SalvaAtributoEnsaioAmostra(numeroEnsaio, NumeroDestaAmostra, "localizacaoAmostras", localizacaoAmostras)
         '-------------
 

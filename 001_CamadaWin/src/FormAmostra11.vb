@@ -70,8 +70,8 @@ Partial Public Class FormAmostra11
 
         Dim bll As New EnsaioAmostraBLL
         Dim key As Integer = FormGeral.numeroEnsaio
-        ' Stores the position string built when visibility last changed, under this test number
-        ' and sample number.
+        ' Rebuilt from the wells of the values just saved before it is stored.
+        FormAmostra01_VisibleChanged(Me, EventArgs.Empty)
         bll.SalvaAtributoEnsaioAmostra(key, NumeroDestaAmostra, "localizacaoAmostras", localizacaoAmostras)
         Return True
     End Function

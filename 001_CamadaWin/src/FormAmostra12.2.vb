@@ -76,6 +76,7 @@ Partial Public Class FormAmostra12
                                               TextBoxLivre7.Text, TextBoxLivre8.Text, TextBoxLivre9.Text, TextBoxLivre10.Text, TextBoxLivre11.Text, TextBoxLivre12.Text, TextBoxLivre13.Text, TextBoxLivre14.Text)
         Dim conectaDados As New CamadaBLL.EnsaioAmostraBLL
         ' The well list is stored as a separate attribute of the sample, after the main data.
+        FormAmostra01_VisibleChanged(Me, EventArgs.Empty)
         conectaDados.SalvaAtributoEnsaioAmostra(FormGeral.numeroEnsaio, NumeroDestaAmostra, "localizacaoAmostras", localizacaoAmostras)
 
         Return True

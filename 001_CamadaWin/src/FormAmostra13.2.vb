@@ -71,8 +71,8 @@ Partial Public Class FormAmostra13
         Dim NegocioEnsaioAmostra As New CamadaBLL.EnsaioAmostraBLL
         Dim NumeroEnsaio As Integer
         NumeroEnsaio = FormGeral.numeroEnsaio
-        ' Stores the well string built in VisibleChanged under the attribute name
-        ' "localizacaoAmostras".
+        ' Rebuilt from the wells of the values just saved before it is stored.
+        FormAmostra01_VisibleChanged(Me, EventArgs.Empty)
         NegocioEnsaioAmostra.SalvaAtributoEnsaioAmostra(NumeroEnsaio, NumeroDestaAmostra, "localizacaoAmostras", localizacaoAmostras)
 
         Return True

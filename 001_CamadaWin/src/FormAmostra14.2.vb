@@ -70,8 +70,8 @@ Partial Public Class FormAmostra14
         Dim ensaioAmostraBLL As New CamadaBLL.EnsaioAmostraBLL
         Dim ensaio As Integer = FormGeral.numeroEnsaio
 
-        ' localizacaoAmostras holds the oval colours read at the last VisibleChanged, not at save
-        ' time.
+        ' Rebuilt from the wells of the values just saved before it is stored.
+        FormAmostra01_VisibleChanged(Me, EventArgs.Empty)
         ensaioAmostraBLL.SalvaAtributoEnsaioAmostra(ensaio, NumeroDestaAmostra, "localizacaoAmostras", localizacaoAmostras)
         Return True
     End Function

@@ -80,7 +80,8 @@ Partial Public Class FormAmostra15
         TextBoxLivre14.Text)
 
         Dim bll As New CamadaBLL.EnsaioAmostraBLL
-        ' This saves the positions built when the form was last shown. It stays empty until then.
+        ' Rebuilt from the wells of the values just saved before it is stored.
+        FormAmostra01_VisibleChanged(Me, EventArgs.Empty)
         bll.SalvaAtributoEnsaioAmostra(FormGeral.numeroEnsaio, NumeroDestaAmostra, _
         "localizacaoAmostras", localizacaoAmostras)
         Return True
