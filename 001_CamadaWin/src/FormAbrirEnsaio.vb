@@ -98,6 +98,8 @@ Public Class FormAbrirEnsaio
         _ensaio = _ensaioBLL.GetEnsaioPorCodigo(numeroEnsaioSelecionado)
         ' Set before the fields are filled so FormGeral knows which assay frmchild3 is editing.
         FormGeral.numeroEnsaio = numeroEnsaioSelecionado
+        ' Shown before the fields are filled: its first Load puts today in the date.
+        FormGeral.frmchild3.Show()
 
         FormGeral.frmchild3.TextBoxNomeEnsaio.Text = _ensaio.nome
         FormGeral.frmchild3.TextBoxTecnico.Text = _ensaio.tecnicoResponsavel
@@ -127,8 +129,6 @@ Public Class FormAbrirEnsaio
 
 
         FormGeral.TipoEnsaio = _ensaio.tipoEnsaio
-
-        FormGeral.frmchild3.Show()
 
 
         Dim _ensaioAmostraBLL As New EnsaioAmostraBLL()
