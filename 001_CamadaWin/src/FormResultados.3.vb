@@ -77,6 +77,12 @@ Partial Public Class FormResultados
         resultadosReferencia03.Clear()
         resultadosReferenciaFinal03.Clear()
         posicoesReferencia03.Clear()
+        dadosAlteradosRef01.Clear()
+        dadosAlteradosFinalRef01.Clear()
+        dadosAlteradosRef02.Clear()
+        dadosAlteradosFinalRef02.Clear()
+        dadosAlteradosRef03.Clear()
+        dadosAlteradosFinalRef03.Clear()
         FD.Clear()
         GammaArray.Clear()
         LogConcetracao.Clear()
@@ -355,6 +361,20 @@ Partial Public Class FormResultados
                     posicoes.Add("2D6")
                 End If
             End If
+            ' Block 2 readings get their edited flags as block 1's do, one per reading, in the
+            ' same order; the grids read them by index.
+            For Each p In posicoes
+                dadosAlterados.Add(If(InStr(_ensaioResultado.alterados, p), "S", "N"))
+            Next
+            For Each p In posicoesReferencia01
+                dadosAlteradosRef01.Add(If(InStr(_ensaioResultado.alterados, p), "S", "N"))
+            Next
+            For Each p In posicoesReferencia02
+                dadosAlteradosRef02.Add(If(InStr(_ensaioResultado.alterados, p), "S", "N"))
+            Next
+            For Each p In posicoesReferencia03
+                dadosAlteradosRef03.Add(If(InStr(_ensaioResultado.alterados, p), "S", "N"))
+            Next
         End If
 
         Dim tipoIncubacao As String = ComboBoxTempoIncubacao.Text
@@ -582,6 +602,18 @@ Partial Public Class FormResultados
                     resultadosFinal.Add(_ensaioResultado.b2D6)
                 End If
             End If
+            For Each p In posicoes
+                dadosAlteradosFinal.Add(If(InStr(_ensaioResultado.alterados, p), "SF", "N"))
+            Next
+            For Each p In posicoesReferencia01
+                dadosAlteradosFinalRef01.Add(If(InStr(_ensaioResultado.alterados, p), "SF", "N"))
+            Next
+            For Each p In posicoesReferencia02
+                dadosAlteradosFinalRef02.Add(If(InStr(_ensaioResultado.alterados, p), "SF", "N"))
+            Next
+            For Each p In posicoesReferencia03
+                dadosAlteradosFinalRef03.Add(If(InStr(_ensaioResultado.alterados, p), "SF", "N"))
+            Next
 
         End If
         serieDiluicoes = _ensaioAmostra.serieDiluicoes
