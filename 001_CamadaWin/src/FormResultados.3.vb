@@ -681,7 +681,7 @@ Partial Public Class FormResultados
                             ' The concentration divides by the fdValores entry at the same index,
                             ' not by the integer factor written to FD. Example: concentracao 100
                             ' and iFD 4 give 100 / 8.88 ≈ 11.2613.
-                            Dim conc As Double = (1 / fdsValores(iFD)) * CInt(_ensaioAmostra.concentracao)
+                            Dim conc As Double = (1 / fdsValores(iFD)) * CDbl(_ensaioAmostra.concentracao)
                             Concentracao.Add(FormatNumber(conc, 4))
                             ' The logarithm is taken of the concentration rounded to 2 decimals. A
                             ' value below 0.005 therefore rounds to 0 and gives negative infinity.
