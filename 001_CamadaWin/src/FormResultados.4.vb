@@ -149,17 +149,13 @@ Partial Public Class FormResultados
             If e.ColumnIndex = 3 Then
                 tempoIncucao = "T0"
             Else
-                ' This grid maps fixed times of 5, 15, 30 and 60 to T1 to T4, instead of the texts
-                ' on frmchild3. If no time matches, the combo text is kept as it is.
                 Select Case tempoIncucao
-                    Case 5
+                    Case FormGeral.frmchild3.ComboBox1aIncubacao.Text
                         tempoIncucao = "T1"
-                    Case 15
+                    Case FormGeral.frmchild3.ComboBox2aIncubacao.Text
                         tempoIncucao = "T2"
-                    Case 30
+                    Case FormGeral.frmchild3.ComboBox3aIncubacao.Text
                         tempoIncucao = "T3"
-                    Case 60
-                        tempoIncucao = "T4"
                 End Select
             End If
             If valorApresentado <> valorInicial Then
