@@ -21,12 +21,12 @@ Public Class FormAlteraConc
     End Sub
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSalvar.Click
 
-        Dim valor As String = TextBoxResultado.Text
+        Dim valor As String = TextBoxResultado.Text.Replace(".", ",")
         Dim ensaioAmostraBLL = New CamadaBLL.EnsaioAmostraBLL
         Dim ensaioBLL As New CamadaBLL.EnsaioBLL
 
-        ' The text is saved as typed; the key filter lets both '.' and ',' through as decimal
-        ' separators.
+        ' The key filter lets both '.' and ',' through as decimal separators; a '.' is saved as the
+        ' ',' the sample panel saves, so the results read 12.5 as 12,5 and not as 125.
         ensaioAmostraBLL.SalvaAtributoEnsaioAmostra(numeroEnsaio, numeroAmostra, "concentracao", valor)
         ' The sample view is refreshed before the recalculation, and the dialog closes only after
         ' both.
