@@ -17,6 +17,9 @@ Partial Public Class FormResultados
         ' Rows tall enough for the 12-point italic that marks an edited reading (Mono draws no text
         ' in a cell too low for its font).
         DataGridView1.RowTemplate.Height = 26
+        DataGridViewREF01.RowTemplate.Height = 26
+        DataGridViewREF02.RowTemplate.Height = 26
+        DataGridViewREF03.RowTemplate.Height = 26
         PegaAmostraSelecionada()
         ' Cells start editing as soon as they get focus, with no extra click.
         DataGridView1.EditMode = Windows.Forms.DataGridViewEditMode.EditOnEnter
