@@ -42,12 +42,7 @@ Public Class PaineisTests
     <Fact>
     Public Sub Paineis05_09_10RespondemComoOsIrmaos()
         NaTela(Sub()
-                   Dim login As FormLogin = CamadaWin.My.MyProject.Forms.FormLogin
-                   login.Show()
-                   login.TextBoxUsuario.Text = "admin"
-                   login.TextBoxSenha.Text = "admin"
-                   login.ButtonEntrar.PerformClick()
-                   Dim geral As FormGeral = CamadaWin.My.MyProject.Forms.FormGeral
+                   Dim geral As FormGeral = Entra()
                    geral.ToolStripButton3.PerformClick()
                    geral.frmchild3.TextBoxNomeEnsaio.Text = "Painéis"
                    geral.frmchild3.ComboBoxNumeroAmostra.SelectedIndex = 9

@@ -40,6 +40,18 @@ Public Module Tela
     End Sub
 
     ''' <summary>
+    ''' Logs in as admin through FormLogin, as a user does; returns FormGeral.
+    ''' </summary>
+    Public Function Entra() As CamadaWin.FormGeral
+        Dim login As CamadaWin.FormLogin = CamadaWin.My.MyProject.Forms.FormLogin
+        login.Show()
+        login.TextBoxUsuario.Text = "admin"
+        login.TextBoxSenha.Text = "admin"
+        login.ButtonEntrar.PerformClick()
+        Return CamadaWin.My.MyProject.Forms.FormGeral
+    End Function
+
+    ''' <summary>
     ''' Disposes every form the test opened and the program's default instances.
     ''' </summary>
     Private Sub FechaTudo()

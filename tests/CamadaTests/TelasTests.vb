@@ -14,12 +14,7 @@ Public Class TelasTests
     <Fact>
     Public Sub BotoesDeFormGeralMostramSuasTelas()
         NaTela(Sub()
-                   Dim login As FormLogin = CamadaWin.My.MyProject.Forms.FormLogin
-                   login.Show()
-                   login.TextBoxUsuario.Text = "admin"
-                   login.TextBoxSenha.Text = "admin"
-                   login.ButtonEntrar.PerformClick()
-                   Dim geral As FormGeral = CamadaWin.My.MyProject.Forms.FormGeral
+                   Dim geral As FormGeral = Entra()
 
                    geral.Abrir.PerformClick()
                    Assert.True(geral.frmchildAbrir.Visible)
