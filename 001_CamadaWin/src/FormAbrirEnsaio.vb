@@ -96,6 +96,9 @@ Public Class FormAbrirEnsaio
 
         Dim _ensaioBLL As New EnsaioBLL()
         _ensaio = _ensaioBLL.GetEnsaioPorCodigo(numeroEnsaioSelecionado)
+        ' As Novo does: the sample panels are hidden while their assay is current, and no sample is selected.
+        FormGeral.frmchild4.EscondeAmostras()
+        FormGeral.AmostraSelecionada = ""
         ' Set before the fields are filled so FormGeral knows which assay frmchild3 is editing.
         FormGeral.numeroEnsaio = numeroEnsaioSelecionado
         ' Shown before the fields are filled: its first Load puts today in the date.

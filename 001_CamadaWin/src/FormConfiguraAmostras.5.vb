@@ -64,6 +64,10 @@ Partial Public Class FormConfiguraAmostras
             amostraAnterior = amostra
 
             Select Case amostra
+                ' Novo and an opened assay select no sample: there is none to save, so the list moves.
+                Case ""
+                    salva = True
+
                 Case "Amostra 01"
                     salva = frmchildAmostra01.SalvaAmostra()
 

@@ -180,6 +180,8 @@ Public Class FormGeral
         ' Starts a new assay by putting the shared settings back to their field defaults.
         ' Afterwards one sample, one block, no standards, an interval of 10 and at most 7
         ' dilutions are set. Unlike the initializer, AmostraSelecionada becomes empty here.
+        ' The sample panels on screen are hidden first: hiding reloads their sample of the assay left.
+        frmchild4.EscondeAmostras()
         numeroAmostrasEnsaio = 1
         numeroEnsaio = 0
         numeroEnsaio = 0
@@ -249,7 +251,6 @@ Public Class FormGeral
         frmchild4.Parent = Me.ToolStripContainer1.ContentPanel
         ' Every hosted screen is hidden before frmchild3 is shown, so only the assay screen stays
         ' visible.
-        FormConfiguraAmostras.EscondeAmostras()
         frmchild.Hide()
         frmchild2.Hide()
         frmchild3.Hide()

@@ -66,6 +66,36 @@ Public Class AbrirEnsaioTests
     End Sub
 
     <Fact>
+    Public Sub EnsaioAbertoAposAmostra02DeOutroGuardaSuaAmostra2()
+        Dim numero As Integer = Salva("Lagoa", Date.Today, {1, 1}, {1, 1})
+        Salva("Um", Date.Today, {1}, {1})
+        NaTela(Sub()
+                   Dim geral As FormGeral = Entra()
+                   ' Novo: an assay of 2 samples, its sample 01 filled, then its sample 02 shown.
+                   geral.ToolStripButton3.PerformClick()
+                   geral.frmchild3.TextBoxNomeEnsaio.Text = "Delta"
+                   geral.frmchild3.ComboBoxNumeroAmostra.Text = "2"
+                   geral.frmchild3.ButtonSalvaContinua.PerformClick()
+                   Dim preenche = Sub(painel As Form, identificacao As String)
+                                      For Each campo In {("TextBoxConcentracao", "20"), ("TextBoxIdentificacaoAmostra", identificacao), ("ComboBoxUnidade", "%")}
+                                          painel.Controls.Find(campo.Item1, True)(0).Text = campo.Item2
+                                      Next
+                                  End Sub
+                   preenche(geral.frmchild4.frmchildAmostra01, "Delta 1")
+                   geral.frmchild4.ListBox1.SelectedIndex = 1
+                   preenche(geral.frmchild4.frmchildAmostra02, "Delta 2")
+                   Clica(Procura(), "Abrir", "Lagoa", DialogResult.OK)
+                   geral.frmchild3.ButtonSalvaContinua.PerformClick()
+                   Assert.Equal("Am1", _amostras.GetEnsaioAmostrasPorCodigo(numero, 2).identificacaoAmostra)
+                   ' Its sample 02 shown, then an assay of one sample opened.
+                   geral.frmchild4.ListBox1.SelectedIndex = 1
+                   Clica(Procura(), "Abrir", "Um", DialogResult.OK)
+                   geral.frmchild3.ButtonSalvaContinua.PerformClick()
+                   Assert.True(geral.frmchild4.frmchildAmostra01.Visible)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub EnsaioExcluidoComSim()
         Dim fica As Integer = Salva("Lodo Sul", Date.Today, {1}, {2})
         Dim sai As Integer = Salva("Efluente Norte", Date.Today, {1, 2}, {3, 4})

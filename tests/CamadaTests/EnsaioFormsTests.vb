@@ -69,15 +69,15 @@ Public Class EnsaioFormsTests
     <Fact>
     Public Sub NovoEnsaioGuardaAmostrasEResultadosEAbreAsAmostras()
         NaTela(Sub()
-                   For Each nome As String In {"Efluente A", "Efluente B"}
-                       Dim numero As Integer = NovoEnsaio(nome, 2, 1)
-                       Assert.Equal(nome, New EnsaioBLL().GetEnsaioPorCodigo(numero).nome)
-                       Assert.Equal({1, 2}, CType(_amostras.GetEnsaioAmostrasPorEnsaio(numero), List(Of EnsaioAmostra)).Select(Function(a) a.numeroEnsaioAmostra))
+                   ' The second assay, of one sample, is made while the first's sample 02 panel is showing.
+                   For Each amostras As Integer In {2, 1}
+                       Dim numero As Integer = NovoEnsaio("Efluente " & amostras, amostras, 1)
+                       Assert.Equal("Efluente " & amostras, New EnsaioBLL().GetEnsaioPorCodigo(numero).nome)
+                       Assert.Equal(Enumerable.Range(1, amostras), CType(_amostras.GetEnsaioAmostrasPorEnsaio(numero), List(Of EnsaioAmostra)).Select(Function(a) a.numeroEnsaioAmostra))
                        Assert.Equal("T4", New EnsaioAmostraResultadoBLL().GetEnsaioAmostrasPorEnsaioIncubacao(numero, "T4").numeroIncubacao)
-                       Assert.True(Geral.frmchild4.Visible And Geral.frmchild4.frmchildAmostra01.Visible)
-                       ' The second assay is made while sample 02's panel is showing.
+                       Assert.True(Geral.frmchild4.Visible And Geral.frmchild4.frmchildAmostra01.Visible And Not Geral.frmchild4.frmchildAmostra02.Visible)
                        Preenche(Geral.frmchild4.frmchildAmostra01, "Rio", "Geométrica multiplo de 2", "1", 1, 1)
-                       Geral.frmchild4.ListBox1.SelectedIndex = 1
+                       If amostras = 2 Then Geral.frmchild4.ListBox1.SelectedIndex = 1
                    Next
                    Assert.Equal(2, New EnsaioBLL().GetTodosEnsaios().Count)
                End Sub)
