@@ -15,6 +15,8 @@ Public Class FormObservcao
 
         ' The whole text of the box is stored as the "observacoes" attribute.
         bllEnsaioAmostra.SalvaAtributoEnsaioAmostra(numeroEnsaio, numeroEnsaioAmostra, "observacoes", Me.TextBox1.Text)
+        ' The results are reloaded, as after the other dialogs, so the note reopens as saved.
+        CamadaWin.FormResultados.recalcula()
 
         Me.Close()
     End Sub

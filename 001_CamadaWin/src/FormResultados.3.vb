@@ -23,6 +23,14 @@ Partial Public Class FormResultados
         _ensaio = ensaioDAO.GetEnsaioPorCodigo(FormGeral.numeroEnsaio)
         _ensaioAmostra = ensaioAmostraDAO.GetEnsaioAmostrasPorCodigo(numeroEnsaio, numeroAmostra)
         _ensaioAmostras = ensaioAmostraDAO.GetEnsaioAmostraPorEnsaioAmostra(numeroEnsaio, numeroAmostra)
+        ' The sample's fields as stored.
+        TextBoxIdentificacaoAmostra.Text = _ensaioAmostra.identificacaoAmostra
+        TextBoxCodigoAmostra.Text = _ensaioAmostra.Codigo
+        ComboBoxSerieDiluicoes.Text = _ensaioAmostra.serieDiluicoes
+        ComboBoxPreDiluicao.Text = _ensaioAmostra.preDiluicao
+        ComboBoxNumeroDiluicaoBloco.Text = _ensaioAmostra.numeroDiluicoesBloco
+        TextBoxConcentracao.Text = _ensaioAmostra.concentracao
+        ComboBoxUnidade.Text = _ensaioAmostra.unidade
 
         ' _ensaioAmostras must hold at least one entry, and only the first is used for the
         ' location, notes and id.
@@ -1033,6 +1041,7 @@ Partial Public Class FormResultados
 
                 FormRelatorio.DataGridResultadoref01BindingSource.DataSource = ds.Tables(5)
                 FormRelatorio2.DataGridResultadoref01BindingSource.DataSource = ds.Tables(5)
+                FormGraficos.DataGridResultadoref01BindingSource.DataSource = ds.Tables(5)
 
 
             Case 2
@@ -1124,6 +1133,7 @@ Partial Public Class FormResultados
                 Next
                 FormRelatorio.DataGridResultadoref01BindingSource.DataSource = ds.Tables(5)
                 FormRelatorio2.DataGridResultadoref01BindingSource.DataSource = ds.Tables(5)
+                FormGraficos.DataGridResultadoref01BindingSource.DataSource = ds.Tables(5)
 
                 '*********************Ref2
                 Dim mediRefCIA02 As New ArrayList
@@ -1295,6 +1305,7 @@ Partial Public Class FormResultados
 
                 FormRelatorio.DataGridResultadoref01BindingSource.DataSource = ds.Tables(5)
                 FormRelatorio2.DataGridResultadoref01BindingSource.DataSource = ds.Tables(5)
+                FormGraficos.DataGridResultadoref01BindingSource.DataSource = ds.Tables(5)
 
                 '*********************Ref2
                 Dim mediRefCIA02 As New ArrayList

@@ -107,6 +107,7 @@ Public Class ResultadosTests
                    Dim r As FormResultados = Resultados(Pocos, T0, T1)
                    Assert.True(r.Visible)
                    Assert.Equal("0,95 0,946 0,948 19,48 50,42 Válido 8", Sumario(r))
+                   Assert.Equal("Rio 100 %", r.TextBoxIdentificacaoAmostra.Text & " " & r.TextBoxConcentracao.Text & " " & r.ComboBoxUnidade.Text)
                    ' Concentration, FD, well, T0, T1, ICT, inhibition, mean, deviation, gamma.
                    Assert.Equal("11,2613 8 B2 990 845 938,52 10,0 9,85 0,1153 0,109", Linha(r.DataGridView1, 2, 0, 9))
                    Assert.Equal("90,0901 1 A5 990 280 938,52 70,2 70,05 0,1145 2,339", Linha(r.DataGridView1, 8, 0, 9))
@@ -133,6 +134,9 @@ Public Class ResultadosTests
                    obs.TextBox1.Text = "turva, filtrada"
                    obs.Button1.PerformClick()
                    Assert.Equal("turva, filtrada", amostras.GetEnsaioAmostrasPorCodigo(Geral.numeroEnsaio, 1).observacoes)
+                   r.Button1.PerformClick()
+                   Assert.Equal("turva, filtrada", CamadaWin.My.MyProject.Forms.FormObservcao.TextBox1.Text)
+                   CamadaWin.My.MyProject.Forms.FormObservcao.Close()
 
                    ' A decimal concentration, typed with a point as the dialog lets through.
                    r.Button4.PerformClick()
@@ -228,6 +232,8 @@ Public Class ResultadosTests
                    ' Reference, concentration, well, T0, T1, ICT with the sample's factor, inhibition, mean.
                    Assert.Equal("Sulfato de zinco 2,2 2D5 1000 400 801 50,1 49,44", Linha(r.DataGridViewREF01, 0, 0, 7))
                    Assert.Equal(2, Geral.dadoRelatorio.Tables(5).Rows.Count)
+                   r.ButtonGraficos.PerformClick()
+                   Assert.Equal("2D5 50,1", Fonte(CamadaWin.My.MyProject.Forms.FormGraficos.ReportViewer1.LocalReport.DataSources, "DataSet_REFERENCIA01", 0, "posicoes", "inibicao"))
                    Corrige(r.DataGridViewREF01, 0, 4, "420")
                    Assert.Equal(420.0, New EnsaioAmostraResultadoBLL().GetEnsaioAmostrasPorEnsaioIncubacao(Geral.numeroEnsaio, "T1").b2D5)
                    r.Button8.PerformClick()
