@@ -75,7 +75,6 @@ Public Class FormAbrirEnsaio
 
             .Columns("tipoEnsaio").HeaderText = "Tipo Ensaio"
             .Columns("Acao").Visible = False
-            .AutoResizeColumns()
 
         End With
 

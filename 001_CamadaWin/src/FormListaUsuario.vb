@@ -37,7 +37,6 @@ Public Class FormListaUsuario
             ' The password column stays bound but is never shown.
             .Columns("senha").Visible = False
             .Columns("Acao").Visible = False
-            .AutoResizeColumns()
 
         End With
     End Sub

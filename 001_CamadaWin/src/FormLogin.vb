@@ -5,11 +5,6 @@
 Public Class FormLogin
 
     Private Sub ButtonEntrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonEntrar.Click
-        If TextBoxUsuario.Text = "" Or TextBoxSenha.Text = "" Then
-            MsgBox("Informe o usuário e a senha.")
-            Exit Sub
-        End If
-
         Dim metodosUsuario As New CamadaBLL.UsuarioBLL
         Dim _usuario As CamadaDTO.Usuario = metodosUsuario.GetUsuarioPorUsuario(TextBoxUsuario.Text)
         If _usuario Is Nothing OrElse _usuario.senha <> TextBoxSenha.Text Then

@@ -21,95 +21,6 @@ Partial Public Class melriZo
     
     Partial Public Class configuracaoDataTable
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            If (Not (Me.configuracaoRowDeletedEvent) Is Nothing) Then
-                RaiseEvent configuracaoRowDeleted(Me, New configuracaoRowChangeEvent(CType(e.Row,configuracaoRow), e.Action))
-            End If
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            If (Not (Me.configuracaoRowDeletingEvent) Is Nothing) Then
-                RaiseEvent configuracaoRowDeleting(Me, New configuracaoRowChangeEvent(CType(e.Row,configuracaoRow), e.Action))
-            End If
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub RemoveconfiguracaoRow(ByVal row As configuracaoRow)
-            Me.Rows.Remove(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
-            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
-            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
-            Dim ds As melriZo = New melriZo()
-            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
-            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
-            any1.MinOccurs = New Decimal(0)
-            any1.MaxOccurs = Decimal.MaxValue
-            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
-            sequence.Items.Add(any1)
-            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
-            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
-            any2.MinOccurs = New Decimal(1)
-            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
-            sequence.Items.Add(any2)
-            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
-            attribute1.Name = "namespace"
-            attribute1.FixedValue = ds.Namespace
-            type.Attributes.Add(attribute1)
-            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
-            attribute2.Name = "tableTypeName"
-            attribute2.FixedValue = "configuracaoDataTable"
-            type.Attributes.Add(attribute2)
-            type.Particle = sequence
-            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
-            If xs.Contains(dsSchema.TargetNamespace) Then
-                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
-                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
-                Try 
-                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
-                    dsSchema.Write(s1)
-                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
-                    Do While schemas.MoveNext
-                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
-                        s2.SetLength(0)
-                        schema.Write(s2)
-                        If (s1.Length = s2.Length) Then
-                            s1.Position = 0
-                            s2.Position = 0
-                            
-                            Do While ((s1.Position <> s1.Length)  _
-                                        AndAlso (s1.ReadByte = s2.ReadByte))
-                                
-                                
-                            Loop
-                            If (s1.Position = s1.Length) Then
-                                Return type
-                            End If
-                        End If
-                        
-                    Loop
-                Finally
-                    If (Not (s1) Is Nothing) Then
-                        s1.Close
-                    End If
-                    If (Not (s2) Is Nothing) Then
-                        s2.Close
-                    End If
-                End Try
-            End If
-            xs.Add(dsSchema)
-            Return type
-        End Function
     End Class
     
     '''<summary>
@@ -146,13 +57,6 @@ Partial Public Class melriZo
             End If
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -580,23 +484,6 @@ Partial Public Class melriZo
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
-         Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Default ReadOnly Property Item(ByVal index As Integer) As ensaioRow
-            Get
-                Return CType(Me.Rows(index),ensaioRow)
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overloads Sub AddensaioRow(ByVal row As ensaioRow)
             Me.Rows.Add(row)
@@ -744,13 +631,6 @@ Partial Public Class melriZo
             End If
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -1177,23 +1057,6 @@ Partial Public Class melriZo
             End Get
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
-         Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Default ReadOnly Property Item(ByVal index As Integer) As ensaio_amostraRow
-            Get
-                Return CType(Me.Rows(index),ensaio_amostraRow)
-            End Get
-        End Property
-        
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event ensaio_amostraRowChanging As ensaio_amostraRowChangeEventHandler
         
@@ -1205,22 +1068,6 @@ Partial Public Class melriZo
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event ensaio_amostraRowDeleted As ensaio_amostraRowChangeEventHandler
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Sub Addensaio_amostraRow(ByVal row As ensaio_amostraRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function Addensaio_amostraRow(ByVal numeroEnsaioAmostra As Long, ByVal numeroEnsaio As Long, ByVal codigo As String, ByVal identificacaoAmostra As String, ByVal dataColeta As Date, ByVal armazenamento As String, ByVal caracteristicas As String, ByVal valorPH As String, ByVal valorSalinidade As Double, ByVal localizacaoAmostras As String, ByVal ajustePH As Double, ByVal ajusteSalinidade As Double, ByVal observacoesPreTratamento As String, ByVal serieDiluicoes As String, ByVal preDiluicao As Integer, ByVal numeroDiluicoesBloco As Integer, ByVal concentracao As String, ByVal unidade As String, ByVal observacoes As String, ByVal livreB1 As Integer, ByVal livreC1 As Integer, ByVal livreD1 As Integer, ByVal livreA4 As Integer, ByVal livreB4 As Integer, ByVal livreC4 As Integer, ByVal livreD4 As Integer, ByVal numeroBloco As Integer, ByVal livre2B1 As Integer, ByVal livre2C1 As Integer, ByVal livre2D1 As Integer, ByVal livre2A4 As Integer, ByVal livre2B4 As Integer, ByVal livre2C4 As Integer, ByVal livre2D4 As Integer, ByVal posicoesLeitura As String, ByVal dataEnsaio As Date, ByVal responsavelColeta As String, ByVal obsevacaoPre As String, ByVal bacteriaNome As String, ByVal bacteriaFonte As String, ByVal bacteriaNumeroLote As String, ByVal dataLote As Date, ByVal dataValidade As Date, ByVal bacteriaCondicoesArmazenamento As String, ByVal solucaoZinco As String, ByVal concentracaoZinco As String, ByVal dataPreparaZinco As Date, ByVal solucaoFenol As String, ByVal concentracaoFenol As String, ByVal dataPreparaFenol As Date, ByVal solucaoCromo As String, ByVal concentracaoCromo As String, ByVal dataPreparaCromo As Date) As ensaio_amostraRow
-            Dim rowensaio_amostraRow As ensaio_amostraRow = CType(Me.NewRow,ensaio_amostraRow)
-            Dim columnValuesArray() As Object = New Object() {numeroEnsaioAmostra, numeroEnsaio, codigo, identificacaoAmostra, dataColeta, armazenamento, caracteristicas, valorPH, valorSalinidade, localizacaoAmostras, ajustePH, ajusteSalinidade, observacoesPreTratamento, serieDiluicoes, preDiluicao, numeroDiluicoesBloco, concentracao, unidade, observacoes, livreB1, livreC1, livreD1, livreA4, livreB4, livreC4, livreD4, numeroBloco, livre2B1, livre2C1, livre2D1, livre2A4, livre2B4, livre2C4, livre2D4, posicoesLeitura, dataEnsaio, responsavelColeta, obsevacaoPre, bacteriaNome, bacteriaFonte, bacteriaNumeroLote, dataLote, dataValidade, bacteriaCondicoesArmazenamento, solucaoZinco, concentracaoZinco, dataPreparaZinco, solucaoFenol, concentracaoFenol, dataPreparaFenol, solucaoCromo, concentracaoCromo, dataPreparaCromo}
-            rowensaio_amostraRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowensaio_amostraRow)
-            Return rowensaio_amostraRow
-        End Function
         
     End Class
     
@@ -1265,17 +1112,6 @@ Partial Public Class melriZo
             End Set
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsnomeNull() As Boolean
-            Return Me.IsNull(Me.tableusuario.nomeColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetnomeNull()
-            Me(Me.tableusuario.nomeColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
     
     Partial Public Class ensaio_resultadoRow

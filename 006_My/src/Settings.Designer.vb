@@ -55,7 +55,7 @@ Namespace My
         
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("c:\42-Desenvolvimento\Dev-migracao\Umwelt_EasyData\CamadaWin\bin\x64\Release\jalrerex.sqlite")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("jalrerex.sqlite")>  _
         Public ReadOnly Property caminhoBanco() As String
             Get
                 Return CType(Me("caminhoBanco"),String)

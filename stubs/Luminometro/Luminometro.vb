@@ -3,10 +3,8 @@
 ' SerialPortNames lists) and puts in it the readings of the file given, in order, one at a time: each
 ' reading waits in the port as one line of 109 TAB-separated fields (the value in field 108) until the
 ' program, opening the port, has read it; then comes the next. It stops when the readings run out.
-' Mono opens the port only with ptyshim.so preloaded (see ptyshim.c). An optional third argument is
-' the operator's measuring time: each reading after the first reaches the port that many seconds
-' after the one before was read.
-' Usage: mono Luminometro.exe leituras.txt /dev/ttyUSB9 [segundos]
+' Mono opens the port only with ptyshim.so preloaded (see ptyshim.c).
+' Usage: mono Luminometro.exe leituras.txt /dev/ttyUSB9
 Imports System.IO
 Imports System.Text
 Imports System.Threading
@@ -31,7 +29,6 @@ Module Luminometro
     Sub Main(args As String())
         Dim leituras As String() = File.ReadAllLines(args(0))
         Dim porta As String = args(1)
-        Dim medicao As Integer = If(args.Length > 2, CInt(args(2)), 0)
         Dim mestre As Integer = posix_openpt(O_RDWR Or O_NOCTTY)
         grantpt(mestre)
         unlockpt(mestre)
@@ -61,7 +58,6 @@ Module Luminometro
                 ioctl(fd, New IntPtr(FIONREAD), pendentes)
             Loop While pendentes > 0
             Console.WriteLine("lida: " & leitura)
-            Thread.Sleep(medicao * 1000)
         Next
 
         unlink(porta)

@@ -8,7 +8,6 @@ Imports System.Text.RegularExpressions
 Namespace System.Data.SqlServerCe
 
     Public Class SqlCeConnection
-        Implements IDisposable
 
         Friend Inner As SQLiteConnection
         Public Property ConnectionString As String
@@ -53,10 +52,6 @@ Namespace System.Data.SqlServerCe
         Public Function BeginTransaction() As SqlCeTransaction
             Return New SqlCeTransaction(Inner.BeginTransaction())
         End Function
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            If Inner IsNot Nothing Then Inner.Dispose()
-        End Sub
     End Class
 
     Public Class SqlCeTransaction
@@ -76,7 +71,6 @@ Namespace System.Data.SqlServerCe
     End Class
 
     Public Class SqlCeCommand
-        Implements IDisposable
 
         Public Property Connection As SqlCeConnection
         Public Property CommandText As String
@@ -116,9 +110,6 @@ Namespace System.Data.SqlServerCe
         Public Function ExecuteReader() As SqlCeDataReader
             Return New SqlCeDataReader(Sqlite().ExecuteReader())
         End Function
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-        End Sub
     End Class
 
     Public Class SqlCeParameterCollection
@@ -130,7 +121,6 @@ Namespace System.Data.SqlServerCe
     End Class
 
     Public Class SqlCeDataReader
-        Implements IDisposable
 
         Private ReadOnly _inner As SQLiteDataReader
 
@@ -150,10 +140,6 @@ Namespace System.Data.SqlServerCe
 
         Public Sub Close()
             _inner.Close()
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            _inner.Dispose()
         End Sub
     End Class
 

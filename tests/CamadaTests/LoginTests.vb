@@ -34,7 +34,7 @@ Public Class LoginTests
     Public Sub LoginErradoOuVazioRecusado()
         NaTela(Sub()
                    Assert.Equal({"Usuário ou senha inválidos."}, Entra("admin", "errada"))
-                   Assert.Equal({"Informe o usuário e a senha."}, Entra("", "admin"))
+                   Assert.Equal({"Usuário ou senha inválidos."}, Entra("", "admin"))
                    Assert.False(CamadaWin.My.MyProject.Forms.FormGeral.Visible)
                End Sub)
     End Sub

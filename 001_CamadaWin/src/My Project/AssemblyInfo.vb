@@ -3,8 +3,6 @@ Imports System.Reflection
 ' What My.Application.Info gives the about box.
 
 <Assembly: AssemblyTitle("CamadaWin")>
-<Assembly: AssemblyDescription("Ensaio de toxicidade com bactérias luminescentes.")>
-<Assembly: AssemblyCopyright("Copyright ©  2013")>
 
 <Assembly: AssemblyVersion("1.0.0.0")>
 
