@@ -72,13 +72,10 @@ Public Class AbrirEnsaioTests
         NaTela(Sub()
                    Dim geral As FormGeral = Entra()
                    ' Novo: an assay of 2 samples, its sample 01 filled, then its sample 02 shown.
-                   geral.ToolStripButton3.PerformClick()
-                   geral.frmchild3.TextBoxNomeEnsaio.Text = "Delta"
-                   geral.frmchild3.ComboBoxNumeroAmostra.Text = "2"
-                   geral.frmchild3.ButtonSalvaContinua.PerformClick()
+                   NovoEnsaio("Delta", 2, 1)
                    Dim preenche = Sub(painel As Form, identificacao As String)
-                                      For Each campo In {("TextBoxConcentracao", "20"), ("TextBoxIdentificacaoAmostra", identificacao), ("ComboBoxUnidade", "%")}
-                                          painel.Controls.Find(campo.Item1, True)(0).Text = campo.Item2
+                                      For Each c In {("TextBoxConcentracao", "20"), ("TextBoxIdentificacaoAmostra", identificacao), ("ComboBoxUnidade", "%")}
+                                          Campo(painel, c.Item1).Text = c.Item2
                                       Next
                                   End Sub
                    preenche(geral.frmchild4.frmchildAmostra01, "Delta 1")

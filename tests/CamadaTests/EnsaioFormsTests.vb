@@ -16,30 +16,6 @@ Public Class EnsaioFormsTests
         _banco.Dispose()
     End Sub
 
-    Private Shared ReadOnly Property Geral As FormGeral
-        Get
-            Return CamadaWin.My.MyProject.Forms.FormGeral
-        End Get
-    End Property
-
-    ''' <summary>Logs in as FormLogin does, then "Novo" and "Salvar e continuar" on FormEnsaio.</summary>
-    Private Shared Function NovoEnsaio(nome As String, amostras As Integer, blocos As Integer) As Integer
-        Geral.tecnicoLogado = "Administrador"
-        Geral.Show()
-        Geral.ToolStripButton3.PerformClick()
-        Dim ensaio As FormEnsaio = Geral.frmchild3
-        ensaio.TextBoxNomeEnsaio.Text = nome
-        ensaio.ComboBoxNumeroAmostra.Text = amostras.ToString()
-        ensaio.ComboBoxNumeroBlocos.Text = blocos.ToString()
-        ensaio.ButtonSalvaContinua.PerformClick()
-        Return Geral.numeroEnsaio
-    End Function
-
-    ''' <summary>A control of a sample panel by its name (the panels are distinct classes).</summary>
-    Private Shared Function Campo(painel As Form, nome As String) As Control
-        Return painel.Controls.Find(nome, True)(0)
-    End Function
-
     ''' <summary>Fills a sample panel in the order a user does: block, series, pre-dilution, dilutions, the rest.</summary>
     Private Shared Sub Preenche(painel As Form, identificacao As String, serie As String, pre As String, bloco As Integer, diluicoes As Integer, Optional livres() As String = Nothing)
         Dim nomes = {"ComboBoxNumeroDoBloco", "ComboBoxSerieDiluicoes", "ComboBoxPreDiluicao", "ComboBoxNumeroDiluicaoBloco", "TextBoxIdentificacaoAmostra", "TextBoxConcentracao", "ComboBoxUnidade"}

@@ -32,11 +32,8 @@ Public Class ExecucaoTests
         Dim c As Config = config.GetConfig()
         c.portaCom = _porta
         config.Salvar(c)
+        NovoEnsaio("Efluente", 1, 1)
         Dim geral As FormGeral = CamadaWin.My.MyProject.Forms.FormGeral
-        geral.Show()
-        geral.ToolStripButton3.PerformClick()
-        geral.frmchild3.TextBoxNomeEnsaio.Text = "Efluente"
-        geral.frmchild3.ButtonSalvaContinua.PerformClick()
         ' The shortest interval FormEnsaio offers is 10 s; the run reads the same field.
         geral.IntervaloEntreMedicoes = 1
         Dim amostra As FormAmostra01 = geral.frmchild4.frmchildAmostra01

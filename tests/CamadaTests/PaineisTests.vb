@@ -43,11 +43,7 @@ Public Class PaineisTests
     Public Sub Paineis05_09_10RespondemComoOsIrmaos()
         NaTela(Sub()
                    Dim geral As FormGeral = Entra()
-                   geral.ToolStripButton3.PerformClick()
-                   geral.frmchild3.TextBoxNomeEnsaio.Text = "Painéis"
-                   geral.frmchild3.ComboBoxNumeroAmostra.SelectedIndex = 9
-                   geral.frmchild3.ComboBoxNumeroBlocos.SelectedIndex = 1
-                   geral.frmchild3.ButtonSalvaContinua.PerformClick()
+                   NovoEnsaio("Painéis", 10, 2)
                    Dim amostras As FormConfiguraAmostras = geral.frmchild4
                    Preenche(amostras.frmchildAmostra01, "A01")
 

@@ -23,16 +23,6 @@ Public Class ResultadosTests
         _banco.Dispose()
     End Sub
 
-    Private Shared ReadOnly Property Geral As FormGeral
-        Get
-            Return CamadaWin.My.MyProject.Forms.FormGeral
-        End Get
-    End Property
-
-    Private Shared Function Campo(painel As Form, nome As String) As Control
-        Return painel.Controls.Find(nome, True)(0)
-    End Function
-
     ''' <summary>
     ''' "Novo" and FormEnsaio (the incubation times given), the sample panels filled up to the one wanted,
     ''' "Ensaio Manual", the readings stored as FormManual stores them, then "Resultados" on the panel.

@@ -51,6 +51,30 @@ Public Module Tela
         Return CamadaWin.My.MyProject.Forms.FormGeral
     End Function
 
+    Public ReadOnly Property Geral As CamadaWin.FormGeral
+        Get
+            Return CamadaWin.My.MyProject.Forms.FormGeral
+        End Get
+    End Property
+
+    ''' <summary>"Novo", the assay's name and counts in FormEnsaio, then "Salvar e continuar"; returns its number.</summary>
+    Public Function NovoEnsaio(nome As String, amostras As Integer, blocos As Integer) As Integer
+        Geral.tecnicoLogado = "Administrador"
+        Geral.Show()
+        Geral.ToolStripButton3.PerformClick()
+        Dim ensaio As CamadaWin.FormEnsaio = Geral.frmchild3
+        ensaio.TextBoxNomeEnsaio.Text = nome
+        ensaio.ComboBoxNumeroAmostra.Text = amostras.ToString()
+        ensaio.ComboBoxNumeroBlocos.Text = blocos.ToString()
+        ensaio.ButtonSalvaContinua.PerformClick()
+        Return Geral.numeroEnsaio
+    End Function
+
+    ''' <summary>A control of a sample panel by its name (the panels are distinct classes).</summary>
+    Public Function Campo(painel As Form, nome As String) As Control
+        Return painel.Controls.Find(nome, True)(0)
+    End Function
+
     ''' <summary>
     ''' Disposes every form the test opened and the program's default instances.
     ''' </summary>
