@@ -19,6 +19,10 @@ Public Class FormAlteraDil
 
         ' In a DropDownList this is the text of the selected item, for example "64".
         Dim valor As String = Me.ComboBoxPreDiluicao.Text
+        If Not IsNumeric(valor) Then
+            Me.Close()
+            Exit Sub
+        End If
         Dim ensaioAmostraBLL = New CamadaBLL.EnsaioAmostraBLL
         Dim ensaioBLL As New CamadaBLL.EnsaioBLL
 
@@ -86,7 +90,7 @@ Public Class FormAlteraDil
             Case "Geométrica multiplo de 1,5"
                 ComboBoxPreDiluicao.Items.Clear()
 
-                ComboBoxPreDiluicao.Items.AddRange({1, 2, 3, 4, 6, 8, 12, 16, 24, 32, 48, 64, 96, 128, 192, 256, 512, 1024, 2048, 4096, 8192, 16384})
+                ComboBoxPreDiluicao.Items.AddRange({1, 2, 3, 4, 6, 8, 12, 16, 24, 32, 48, 64, 96, 128, 192, 256, 384, 512, 768, 1024, 1536, 2048, 3072, 4096, 6144, 8192, 12288, 16384})
         End Select
         ' In a DropDownList the text takes only when it equals an item. For example, a stored "16"
         ' selects item 16.

@@ -88,7 +88,7 @@ Partial Public Class FormAmostra01
             ComboBoxPreDiluicao.Items.Clear()
             ' Powers of 2 are interleaved with three times a power of 2 up to 192. From 256 upward
             ' only powers of 2 follow.
-            ComboBoxPreDiluicao.Items.AddRange(New Object() {1, 2, 3, 4, 6, 8, 12, 16, 24, 32, 48, 64, 96, 128, 192, 256, 512, 1024, 2048, 4096, 8192, 16384})
+            ComboBoxPreDiluicao.Items.AddRange(New Object() {1, 2, 3, 4, 6, 8, 12, 16, 24, 32, 48, 64, 96, 128, 192, 256, 384, 512, 768, 1024, 1536, 2048, 3072, 4096, 6144, 8192, 12288, 16384})
             GroupBoxLivre.Hide()
             GroupBoxLivre2.Hide()
 

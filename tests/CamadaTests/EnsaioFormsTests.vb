@@ -160,7 +160,7 @@ Public Class EnsaioFormsTests
                                    painel.ComboBoxSerieDiluicoes.Text = serie
                                    Return String.Join(" ", painel.ComboBoxPreDiluicao.Items.Cast(Of Object)) & " = " & painel.ComboBoxPreDiluicao.Text
                                End Function
-                   Assert.Equal("1 2 3 4 6 8 12 16 24 32 48 64 96 128 192 256 512 1024 2048 4096 8192 16384 = 1", lista("Geométrica multiplo de 1,5"))
+                   Assert.Equal("1 2 3 4 6 8 12 16 24 32 48 64 96 128 192 256 384 512 768 1024 1536 2048 3072 4096 6144 8192 12288 16384 = 1", lista("Geométrica multiplo de 1,5"))
                    Assert.Equal("1 2 4 8 16 32 64 128 256 512 1024 2048 4096 8192 16384 = 1", lista("Geométrica multiplo de 2"))
                    Assert.Equal("Livre = Livre", lista("Livre"))
                    Assert.True(painel.GroupBoxLivre.Visible)
