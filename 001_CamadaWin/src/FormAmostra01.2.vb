@@ -181,7 +181,7 @@ Partial Public Class FormAmostra01
                     ComboBoxNumeroDiluicaoBloco.Items.AddRange(New Object() {1})
                     ' Only one dilution fits, so any saved value becomes 1.
                     tmp = 1
-                ElseIf total > 7 Then
+                ElseIf total >= 7 Then
                     ComboBoxNumeroDiluicaoBloco.Items.Clear()
                     ComboBoxNumeroDiluicaoBloco.Items.AddRange(New Object() {0})
                     tmp = 0
@@ -242,32 +242,32 @@ Partial Public Class FormAmostra01
                 If total = "0" Then
                     ComboBoxNumeroDiluicaoBloco.Items.Clear()
                     ComboBoxNumeroDiluicaoBloco.Items.AddRange(New Object() {1, 2, 3, 4, 5, 6, 7})
-                    If tmp > 7 Then tmp = 7
+                    If tmp <> "" AndAlso tmp > 7 Then tmp = 7
                 ElseIf total = "1" Then
                     ComboBoxNumeroDiluicaoBloco.Items.Clear()
                     ComboBoxNumeroDiluicaoBloco.Items.AddRange(New Object() {1, 2, 3, 4, 5, 6})
-                    If tmp > 6 Then tmp = 6
+                    If tmp <> "" AndAlso tmp > 6 Then tmp = 6
                 ElseIf total = "2" Then
                     ComboBoxNumeroDiluicaoBloco.Items.Clear()
                     ComboBoxNumeroDiluicaoBloco.Items.AddRange(New Object() {1, 2, 3, 4, 5})
-                    If tmp > 5 Then tmp = 5
+                    If tmp <> "" AndAlso tmp > 5 Then tmp = 5
                 ElseIf total = "3" Then
                     ComboBoxNumeroDiluicaoBloco.Items.Clear()
                     ComboBoxNumeroDiluicaoBloco.Items.AddRange(New Object() {1, 2, 3, 4})
-                    If tmp > 4 Then tmp = 4
+                    If tmp <> "" AndAlso tmp > 4 Then tmp = 4
                 ElseIf total = "4" Then
                     ComboBoxNumeroDiluicaoBloco.Items.Clear()
                     ComboBoxNumeroDiluicaoBloco.Items.AddRange(New Object() {1, 2, 3})
-                    If tmp > 3 Then tmp = 3
+                    If tmp <> "" AndAlso tmp > 3 Then tmp = 3
                 ElseIf total = "5" Then
                     ComboBoxNumeroDiluicaoBloco.Items.Clear()
                     ComboBoxNumeroDiluicaoBloco.Items.AddRange(New Object() {1, 2})
-                    If tmp > 2 Then tmp = 2
+                    If tmp <> "" AndAlso tmp > 2 Then tmp = 2
                 ElseIf total = "6" Then
                     ComboBoxNumeroDiluicaoBloco.Items.Clear()
                     ComboBoxNumeroDiluicaoBloco.Items.AddRange(New Object() {1})
                     tmp = 1
-                ElseIf total > 7 Then
+                ElseIf total >= 7 Then
                     ComboBoxNumeroDiluicaoBloco.Items.Clear()
                     ComboBoxNumeroDiluicaoBloco.Items.AddRange(New Object() {0})
                     tmp = 0
