@@ -43,27 +43,27 @@ Partial Public Class FormAmostra01
             If number_ = "1" Then
                 ComboBoxNumeroDiluicaoBloco.Items.Clear()
                 ComboBoxNumeroDiluicaoBloco.Items.AddRange(New Object() {1, 2, 3, 4, 5, 6, 7})
-                If numero > 7 Then numero = 7
+                If numero <> "" AndAlso numero > 7 Then numero = 7
             ElseIf number_ = "2" Then
                 ComboBoxNumeroDiluicaoBloco.Items.Clear()
                 ComboBoxNumeroDiluicaoBloco.Items.AddRange(New Object() {1, 2, 3, 4, 5, 6})
-                If numero > 6 Then numero = 6
+                If numero <> "" AndAlso numero > 6 Then numero = 6
             ElseIf number_ = "3" Then
                 ComboBoxNumeroDiluicaoBloco.Items.Clear()
                 ComboBoxNumeroDiluicaoBloco.Items.AddRange(New Object() {1, 2, 3, 4, 5})
-                If numero > 5 Then numero = 5
+                If numero <> "" AndAlso numero > 5 Then numero = 5
             ElseIf number_ = "4" Then
                 ComboBoxNumeroDiluicaoBloco.Items.Clear()
                 ComboBoxNumeroDiluicaoBloco.Items.AddRange(New Object() {1, 2, 3, 4})
-                If numero > 4 Then numero = 4
+                If numero <> "" AndAlso numero > 4 Then numero = 4
             ElseIf number_ = "5" Then
                 ComboBoxNumeroDiluicaoBloco.Items.Clear()
                 ComboBoxNumeroDiluicaoBloco.Items.AddRange(New Object() {1, 2, 3})
-                If numero > 3 Then numero = 3
+                If numero <> "" AndAlso numero > 3 Then numero = 3
             ElseIf number_ = "6" Then
                 ComboBoxNumeroDiluicaoBloco.Items.Clear()
                 ComboBoxNumeroDiluicaoBloco.Items.AddRange(New Object() {1, 2})
-                If numero > 2 Then numero = 2
+                If numero <> "" AndAlso numero > 2 Then numero = 2
             ElseIf number_ >= 7 Then
                 ComboBoxNumeroDiluicaoBloco.Items.Clear()
                 ComboBoxNumeroDiluicaoBloco.Items.AddRange(New Object() {0})
