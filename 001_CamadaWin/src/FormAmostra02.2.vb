@@ -129,13 +129,10 @@ Partial Public Class FormAmostra02
     End Sub
 
     Private Sub ComboBoxNumeroDoBloco_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxNumeroDoBloco.SelectedIndexChanged
-        ' calculaEspacoNoBlocoPorAmostra runs before numeroDoBlocoA_02 takes the new selection, so
-        ' it gets the block that was selected before this change, not the one just picked.
-        selecaoIncial = FormGeral.frmchild4.calculaEspacoNoBlocoPorAmostra(NumeroDestaAmostra, FormGeral.numeroDoBlocoA_02)
-
         FormGeral.numeroDoBlocoA_02 = ComboBoxNumeroDoBloco.SelectedItem
         ' SelectedItem is Nothing when no dilution count is selected.
         FormGeral.numeroDiluicoesPorBlocoA_02 = ComboBoxNumeroDiluicaoBloco.SelectedItem
+        selecaoIncial = FormGeral.frmchild4.calculaEspacoNoBlocoPorAmostra(NumeroDestaAmostra, FormGeral.numeroDoBlocoA_02)
         PreSelecionaAmostra()
     End Sub
 

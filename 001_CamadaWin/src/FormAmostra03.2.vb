@@ -144,11 +144,11 @@ Partial Public Class FormAmostra03
 
     Private Sub ComboBoxNumeroDoBloco_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxNumeroDoBloco.SelectedIndexChanged
 
-        selecaoIncial = FormGeral.frmchild4.calculaEspacoNoBlocoPorAmostra(Me.NumeroDestaAmostra, FormGeral.numeroDoBlocoA_03)
         ' PreSelecionaAmostra selects on FormGeral.numeroDoBlocoA_03, so the globals are written
         ' before it is called.
         FormGeral.numeroDoBlocoA_03 = Me.ComboBoxNumeroDoBloco.SelectedItem
         FormGeral.numeroDiluicoesPorBlocoA_03 = Me.ComboBoxNumeroDiluicaoBloco.SelectedItem
+        selecaoIncial = FormGeral.frmchild4.calculaEspacoNoBlocoPorAmostra(Me.NumeroDestaAmostra, FormGeral.numeroDoBlocoA_03)
         PreSelecionaAmostra()
 
     End Sub

@@ -392,15 +392,12 @@ Partial Public Class FormAmostra04
 
     Private Sub ComboBoxNumeroDoBloco_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxNumeroDoBloco.SelectedIndexChanged
 
-        ' This uses the block number that was stored before the new selection is written on the
-        ' next line.
-        selecaoIncial = FormGeral.frmchild4.calculaEspacoNoBlocoPorAmostra(Me.NumeroDestaAmostra, FormGeral.numeroDoBlocoA_04)
-
         ' PreSelecionaAmostra reads the shared block number, so it has to be stored before the
         ' call.
         FormGeral.numeroDoBlocoA_04 = ComboBoxNumeroDoBloco.SelectedItem
         ' The count is stored as selected, before PreSelecionaAmostra clamps it.
         FormGeral.numeroDiluicoesPorBlocoA_04 = ComboBoxNumeroDiluicaoBloco.SelectedItem
+        selecaoIncial = FormGeral.frmchild4.calculaEspacoNoBlocoPorAmostra(Me.NumeroDestaAmostra, FormGeral.numeroDoBlocoA_04)
 
         PreSelecionaAmostra()
 

@@ -352,11 +352,9 @@ Partial Public Class FormAmostra06
     End Sub
 
     Private Sub ComboBoxNumeroDoBloco_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBoxNumeroDoBloco.SelectedIndexChanged
-        ' The space is computed with the block number stored before this change. The global is
-        ' updated only on the next line.
-        selecaoIncial = FormGeral.frmchild4.calculaEspacoNoBlocoPorAmostra(NumeroDestaAmostra, FormGeral.numeroDoBlocoA_06)
         FormGeral.numeroDoBlocoA_06 = ComboBoxNumeroDoBloco.SelectedItem
         FormGeral.numeroDiluicoesPorBlocoA_06 = ComboBoxNumeroDiluicaoBloco.SelectedItem
+        selecaoIncial = FormGeral.frmchild4.calculaEspacoNoBlocoPorAmostra(NumeroDestaAmostra, FormGeral.numeroDoBlocoA_06)
         PreSelecionaAmostra()
 
 

@@ -117,13 +117,11 @@ Partial Public Class FormAmostra08
     End Sub
 
     Private Sub ComboBoxNumeroDoBloco_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxNumeroDoBloco.SelectedIndexChanged
-        ' This uses the block number still held in FormGeral; the new selection replaces it only
-        ' on the next line.
-        selecaoIncial = FormGeral.frmchild4.calculaEspacoNoBlocoPorAmostra(NumeroDestaAmostra, FormGeral.numeroDoBlocoA_08)
         FormGeral.numeroDoBlocoA_08 = ComboBoxNumeroDoBloco.SelectedItem
         ' The current dilution count goes into the shared FormGeral value that OrganizaCombos
         ' shows.
         FormGeral.numeroDiluicoesPorBlocoA_08 = ComboBoxNumeroDiluicaoBloco.SelectedItem
+        selecaoIncial = FormGeral.frmchild4.calculaEspacoNoBlocoPorAmostra(NumeroDestaAmostra, FormGeral.numeroDoBlocoA_08)
         PreSelecionaAmostra()
     End Sub
 

@@ -119,11 +119,9 @@ Partial Public Class FormAmostra13
     End Sub
 
     Private Sub ComboBoxNumeroDoBloco_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxNumeroDoBloco.SelectedIndexChanged
-        ' The space is computed with the stored block number, which is replaced by the new
-        ' selection only on the next line.
-        Me.selecaoIncial = FormGeral.frmchild4.calculaEspacoNoBlocoPorAmostra(NumeroDestaAmostra, FormGeral.numeroDoBlocoA_13)
         FormGeral.numeroDoBlocoA_13 = ComboBoxNumeroDoBloco.SelectedItem
         FormGeral.numeroDiluicoesPorBlocoA_13 = ComboBoxNumeroDiluicaoBloco.SelectedItem
+        Me.selecaoIncial = FormGeral.frmchild4.calculaEspacoNoBlocoPorAmostra(NumeroDestaAmostra, FormGeral.numeroDoBlocoA_13)
         PreSelecionaAmostra()
     End Sub
 

@@ -124,11 +124,9 @@ Partial Public Class FormAmostra15
 
 
     Private Sub ComboBoxNumeroDoBloco_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBoxNumeroDoBloco.SelectedIndexChanged
-        ' The space is read with the block number stored before this change. The new block is
-        ' stored on the next line.
-        selecaoIncial = FormGeral.frmchild4.calculaEspacoNoBlocoPorAmostra(NumeroDestaAmostra, FormGeral.numeroDoBlocoA_15)
         FormGeral.numeroDoBlocoA_15 = ComboBoxNumeroDoBloco.SelectedItem
         FormGeral.numeroDiluicoesPorBlocoA_15 = ComboBoxNumeroDiluicaoBloco.SelectedItem
+        selecaoIncial = FormGeral.frmchild4.calculaEspacoNoBlocoPorAmostra(NumeroDestaAmostra, FormGeral.numeroDoBlocoA_15)
         PreSelecionaAmostra()
     End Sub
 
