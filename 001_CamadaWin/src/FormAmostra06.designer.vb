@@ -1532,7 +1532,7 @@ Partial Class FormAmostra06
         Me.Controls.Add(Me.GroupBoxAmostras)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Location = New System.Drawing.Point(105, 35)
-        Me.Name = "FormAmostra02"
+        Me.Name = "FormAmostra06"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "Form7"
         Me.GroupBoxAmostras.ResumeLayout(False)

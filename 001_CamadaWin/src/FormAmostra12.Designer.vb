@@ -1521,7 +1521,7 @@ Partial Class FormAmostra12
         Me.Button5.Text = "Resultados da Amostra Selecionda"
         Me.Button5.UseVisualStyleBackColor = False
         '
-        'FormAmostra02
+        'FormAmostra12
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
@@ -1532,7 +1532,7 @@ Partial Class FormAmostra12
         Me.Controls.Add(Me.GroupBoxAmostras)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Location = New System.Drawing.Point(105, 35)
-        Me.Name = "FormAmostra02"
+        Me.Name = "FormAmostra12"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "Form7"
         Me.GroupBoxAmostras.ResumeLayout(False)
