@@ -126,10 +126,10 @@ Partial Public Class FormAmostra05
     End Sub
     Private Sub ComboBoxNumeroDoBloco_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxNumeroDoBloco.SelectedIndexChanged
 
-        ' This still uses the block number held in FormGeral, because the new selection is copied
-        ' there on the next line.
-        selecaoIncial = FormGeral.frmchild4.calculaEspacoNoBlocoPorAmostra(Me.NumeroDestaAmostra, FormGeral.numeroDoBlocoA_05)
+        ' The new selection is copied to FormGeral first, so the room is computed for the chosen
+        ' block.
         FormGeral.numeroDoBlocoA_05 = CType(Me.ComboBoxNumeroDoBloco.SelectedItem, Integer)
+        selecaoIncial = FormGeral.frmchild4.calculaEspacoNoBlocoPorAmostra(Me.NumeroDestaAmostra, FormGeral.numeroDoBlocoA_05)
         ' With nothing selected, CType of Nothing gives 0.
         FormGeral.numeroDiluicoesPorBlocoA_05 = CType(Me.ComboBoxNumeroDiluicaoBloco.SelectedItem, Integer)
         PreSelecionaAmostra()
