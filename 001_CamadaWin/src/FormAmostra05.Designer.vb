@@ -189,7 +189,7 @@ Partial Class FormAmostra05
         Me.GroupBoxAmostras.Size = New System.Drawing.Size(640, 379)
         Me.GroupBoxAmostras.TabIndex = 6
         Me.GroupBoxAmostras.TabStop = False
-        Me.GroupBoxAmostras.Text = "AMOSTRA 02"
+        Me.GroupBoxAmostras.Text = "AMOSTRA 05"
         '
         'Button1
         '
@@ -1522,7 +1522,7 @@ Partial Class FormAmostra05
         Me.Button5.Text = "Resultados da Amostra Selecionda"
         Me.Button5.UseVisualStyleBackColor = False
         '
-        'FormAmostra02
+        'FormAmostra05
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
@@ -1533,7 +1533,7 @@ Partial Class FormAmostra05
         Me.Controls.Add(Me.GroupBoxAmostras)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Location = New System.Drawing.Point(105, 35)
-        Me.Name = "FormAmostra02"
+        Me.Name = "FormAmostra05"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "Form7"
         Me.GroupBoxAmostras.ResumeLayout(False)
