@@ -139,12 +139,11 @@ Partial Public Class FormAmostra07
     End Sub
     Private Sub ComboBoxNumeroDoBloco_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxNumeroDoBloco.SelectedIndexChanged
 
-        selecaoIncial = FormGeral.frmchild4.calculaEspacoNoBlocoPorAmostra(NumeroDestaAmostra, FormGeral.numeroDoBlocoA_07)
-
         ' PreSelecionaAmostra reads the block from FormGeral, so the new block must be stored
         ' before that call.
         FormGeral.numeroDoBlocoA_07 = ComboBoxNumeroDoBloco.SelectedItem
         FormGeral.numeroDiluicoesPorBlocoA_07 = ComboBoxNumeroDiluicaoBloco.SelectedItem
+        selecaoIncial = FormGeral.frmchild4.calculaEspacoNoBlocoPorAmostra(NumeroDestaAmostra, FormGeral.numeroDoBlocoA_07)
         Call PreSelecionaAmostra()
     End Sub
 
