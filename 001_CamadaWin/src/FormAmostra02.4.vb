@@ -141,9 +141,9 @@ Partial Public Class FormAmostra02
 
 
     Private Sub TextBoxLivre1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBoxLivre13.KeyPress, TextBoxLivre12.KeyPress, TextBoxLivre11.KeyPress, TextBoxLivre14.KeyPress, TextBoxLivre10.KeyPress, TextBoxLivre9.KeyPress, TextBoxLivre8.KeyPress, TextBoxLivre7.KeyPress, TextBoxLivre6.KeyPress, TextBoxLivre5.KeyPress, TextBoxLivre4.KeyPress, TextBoxLivre3.KeyPress, TextBoxLivre2.KeyPress, TextBoxLivre1.KeyPress, TextBoxConcentracao.KeyPress
-        ' Accepts digits, comma (44), Ctrl+C (3), Backspace (8) and Ctrl+X (24); any other key is
+        ' Accepts digits, comma (44), Ctrl+C (3), Backspace (8), Ctrl+X (24) and Ctrl+V (22); any other key is
         ' dropped.
-        If Char.IsNumber(e.KeyChar) Or Asc(e.KeyChar) = 44 Or Asc(e.KeyChar) = 3 Or Asc(e.KeyChar) = 8 Or Asc(e.KeyChar) = 24 Or Asc(e.KeyChar) = 44 Then
+        If Char.IsNumber(e.KeyChar) Or Asc(e.KeyChar) = 44 Or Asc(e.KeyChar) = 3 Or Asc(e.KeyChar) = 8 Or Asc(e.KeyChar) = 24 Or Asc(e.KeyChar) = 22 Then
 
         Else
 

@@ -124,10 +124,10 @@ Partial Public Class FormAmostra03
     ''' every one of them.
     ''' </summary>
     Private Sub TextBoxLivre1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBoxConcentracao.KeyPress, TextBoxLivre6.KeyPress, TextBoxLivre5.KeyPress, TextBoxLivre4.KeyPress, TextBoxLivre7.KeyPress, TextBoxLivre3.KeyPress, TextBoxLivre2.KeyPress, TextBoxLivre1.KeyPress, TextBoxLivre13.KeyPress, TextBoxLivre12.KeyPress, TextBoxLivre11.KeyPress, TextBoxLivre14.KeyPress, TextBoxLivre10.KeyPress, TextBoxLivre9.KeyPress, TextBoxLivre8.KeyPress
-        ' Lets through digits, the comma (44), Ctrl+C (3), Backspace (8) and Ctrl+X (24); any
+        ' Lets through digits, the comma (44), Ctrl+C (3), Backspace (8), Ctrl+X (24) and Ctrl+V (22); any
         ' other key is swallowed by setting Handled. Char.IsNumber also accepts non-ASCII numeric
         ' characters.
-        If Char.IsNumber(e.KeyChar) = False And Asc(e.KeyChar) <> 44 And Asc(e.KeyChar) <> 3 And Asc(e.KeyChar) <> 8 And Asc(e.KeyChar) <> 24 And Asc(e.KeyChar) <> 44 Then
+        If Char.IsNumber(e.KeyChar) = False And Asc(e.KeyChar) <> 44 And Asc(e.KeyChar) <> 3 And Asc(e.KeyChar) <> 8 And Asc(e.KeyChar) <> 24 And Asc(e.KeyChar) <> 22 Then
             e.Handled = True
         End If
     End Sub

@@ -90,11 +90,11 @@ Partial Public Class FormAmostra04
      , TextBoxLivre8.KeyPress, TextBoxLivre9.KeyPress, TextBoxLivre10.KeyPress, TextBoxLivre11.KeyPress, TextBoxLivre12.KeyPress, TextBoxLivre13.KeyPress, TextBoxLivre14.KeyPress _
      , TextBoxConcentracao.KeyPress
 
-        ' Lets through digits, the comma used as decimal separator, Ctrl+C (3), Backspace (8) and
-        ' Ctrl+X (24), and swallows every other key. Char.IsNumber also accepts non-ASCII numeric
+        ' Lets through digits, the comma used as decimal separator, Ctrl+C (3), Backspace (8), Ctrl+X (24)
+        ' and Ctrl+V (22), and swallows every other key. Char.IsNumber also accepts non-ASCII numeric
         ' characters.
         If Char.IsNumber(e.KeyChar) = False And Asc(e.KeyChar) <> 44 And Asc(e.KeyChar) <> 3 And Asc(e.KeyChar) <> 8 And Asc(e.KeyChar) <> 24 _
-            And Asc(e.KeyChar) <> 44 Then
+            And Asc(e.KeyChar) <> 22 Then
             e.Handled = True
 
         End If

@@ -92,10 +92,10 @@ Partial Public Class FormAmostra05
     ''' </summary>
     Private Sub TextBoxLivre1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBoxConcentracao.KeyPress, TextBoxLivre6.KeyPress, TextBoxLivre5.KeyPress, TextBoxLivre4.KeyPress, TextBoxLivre7.KeyPress, TextBoxLivre3.KeyPress, TextBoxLivre2.KeyPress, TextBoxLivre1.KeyPress, TextBoxLivre13.KeyPress, TextBoxLivre12.KeyPress, TextBoxLivre11.KeyPress, TextBoxLivre14.KeyPress, TextBoxLivre10.KeyPress, TextBoxLivre9.KeyPress, TextBoxLivre8.KeyPress
 
-        ' Keys are filtered here: digits, comma (44), Ctrl+C (3), Backspace (8) and Ctrl+X (24)
+        ' Keys are filtered here: digits, comma (44), Ctrl+C (3), Backspace (8), Ctrl+X (24) and Ctrl+V (22)
         ' pass. Any other key gets Handled = True and never reaches the box. Char.IsNumber also
         ' accepts non-ASCII numeric characters.
-        If Char.IsNumber(e.KeyChar) OrElse Asc(e.KeyChar) = 44 OrElse Asc(e.KeyChar) = 3 OrElse Asc(e.KeyChar) = 8 OrElse Asc(e.KeyChar) = 24 OrElse Asc(e.KeyChar) = 44 Then
+        If Char.IsNumber(e.KeyChar) OrElse Asc(e.KeyChar) = 44 OrElse Asc(e.KeyChar) = 3 OrElse Asc(e.KeyChar) = 8 OrElse Asc(e.KeyChar) = 24 OrElse Asc(e.KeyChar) = 22 Then
         Else
             e.Handled = True
         End If

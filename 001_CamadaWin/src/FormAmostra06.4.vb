@@ -103,9 +103,9 @@ Partial Public Class FormAmostra06
     ''' </summary>
     Private Sub TextBoxLivre1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBoxLivre1.KeyPress, TextBoxLivre2.KeyPress, TextBoxLivre3.KeyPress, TextBoxLivre4.KeyPress, TextBoxLivre5.KeyPress, TextBoxLivre6.KeyPress, TextBoxLivre7.KeyPress, TextBoxConcentracao.KeyPress, TextBoxLivre8.KeyPress, TextBoxLivre9.KeyPress, TextBoxLivre10.KeyPress, TextBoxLivre11.KeyPress, TextBoxLivre12.KeyPress, TextBoxLivre13.KeyPress, TextBoxLivre14.KeyPress
 
-        ' Accepts digits, the comma (44) used as decimal separator, Ctrl+C (3), Backspace (8) and
-        ' Ctrl+X (24). Any other key is swallowed by setting Handled.
-        If Not Char.IsNumber(e.KeyChar) AndAlso Asc(e.KeyChar) <> 44 AndAlso Asc(e.KeyChar) <> 3 AndAlso Asc(e.KeyChar) <> 8 AndAlso Asc(e.KeyChar) <> 24 AndAlso Asc(e.KeyChar) <> 44 Then
+        ' Accepts digits, the comma (44) used as decimal separator, Ctrl+C (3), Backspace (8), Ctrl+X (24)
+        ' and Ctrl+V (22). Any other key is swallowed by setting Handled.
+        If Not Char.IsNumber(e.KeyChar) AndAlso Asc(e.KeyChar) <> 44 AndAlso Asc(e.KeyChar) <> 3 AndAlso Asc(e.KeyChar) <> 8 AndAlso Asc(e.KeyChar) <> 24 AndAlso Asc(e.KeyChar) <> 22 Then
             e.Handled = True
         End If
 

@@ -125,10 +125,10 @@ Partial Public Class FormAmostra08
         TextBoxLivre4.KeyPress, TextBoxLivre5.KeyPress, TextBoxLivre6.KeyPress, TextBoxLivre7.KeyPress, _
         TextBoxLivre8.KeyPress, TextBoxLivre9.KeyPress, TextBoxLivre10.KeyPress, TextBoxLivre11.KeyPress, _
         TextBoxLivre12.KeyPress, TextBoxLivre13.KeyPress, TextBoxLivre14.KeyPress
-        ' Accepts digits, the comma (ASCII 44) as decimal separator, backspace (8), Ctrl+C (3) and
-        ' Ctrl+X (24); any other key is swallowed by setting Handled.
+        ' Accepts digits, the comma (ASCII 44) as decimal separator, backspace (8), Ctrl+C (3),
+        ' Ctrl+X (24) and Ctrl+V (22); any other key is swallowed by setting Handled.
         If Char.IsNumber(e.KeyChar) OrElse Asc(e.KeyChar) = 44 OrElse Asc(e.KeyChar) = 3 _
-            OrElse Asc(e.KeyChar) = 8 OrElse Asc(e.KeyChar) = 24 OrElse Asc(e.KeyChar) = 44 Then
+            OrElse Asc(e.KeyChar) = 8 OrElse Asc(e.KeyChar) = 24 OrElse Asc(e.KeyChar) = 22 Then
         Else
             e.Handled = True
         End If

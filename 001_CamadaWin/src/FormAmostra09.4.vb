@@ -62,8 +62,8 @@ Partial Public Class FormAmostra09
     End Sub
 
     Private Sub TextBoxLivre1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBoxLivre1.KeyPress, TextBoxLivre2.KeyPress, TextBoxLivre3.KeyPress, TextBoxLivre4.KeyPress, TextBoxLivre5.KeyPress, TextBoxLivre6.KeyPress, TextBoxLivre7.KeyPress, TextBoxLivre8.KeyPress, TextBoxLivre9.KeyPress, TextBoxLivre10.KeyPress, TextBoxLivre11.KeyPress, TextBoxLivre12.KeyPress, TextBoxLivre13.KeyPress, TextBoxLivre14.KeyPress, TextBoxConcentracao.KeyPress
-        ' Only digits, the comma (44), Ctrl+C (3), Backspace (8) and Ctrl+X (24) reach the box.
-        If Not (Char.IsNumber(e.KeyChar) Or Asc(e.KeyChar) = 44 Or Asc(e.KeyChar) = 3 Or Asc(e.KeyChar) = 8 Or Asc(e.KeyChar) = 24) Then
+        ' Only digits, the comma (44), Ctrl+C (3), Backspace (8), Ctrl+X (24) and Ctrl+V (22) reach the box.
+        If Not (Char.IsNumber(e.KeyChar) Or Asc(e.KeyChar) = 44 Or Asc(e.KeyChar) = 3 Or Asc(e.KeyChar) = 8 Or Asc(e.KeyChar) = 24 Or Asc(e.KeyChar) = 22) Then
             e.Handled = True
         End If
     End Sub

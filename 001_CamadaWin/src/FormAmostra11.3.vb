@@ -112,9 +112,9 @@ Partial Public Class FormAmostra11
     Private Sub TextBoxLivre1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBoxLivre1.KeyPress, TextBoxLivre2.KeyPress, TextBoxLivre3.KeyPress, TextBoxLivre4.KeyPress, TextBoxLivre5.KeyPress, TextBoxLivre6.KeyPress, TextBoxLivre7.KeyPress, TextBoxLivre8.KeyPress, TextBoxLivre9.KeyPress, TextBoxLivre10.KeyPress, TextBoxLivre11.KeyPress, TextBoxLivre12.KeyPress, TextBoxLivre13.KeyPress, TextBoxLivre14.KeyPress, TextBoxConcentracao.KeyPress
         ' Setting Handled drops the key before it reaches the box. Allowed are digits
         ' (Char.IsNumber also accepts other Unicode numerals), 44 for the comma decimal separator,
-        ' and the control codes 3 (Ctrl+C), 8 (Backspace) and 24 (Ctrl+X). TextBoxConcentracao
+        ' and the control codes 3 (Ctrl+C), 8 (Backspace), 24 (Ctrl+X) and 22 (Ctrl+V). TextBoxConcentracao
         ' shares this filter.
-        If Not (Char.IsNumber(e.KeyChar) Or Asc(e.KeyChar) = 44 Or Asc(e.KeyChar) = 3 Or Asc(e.KeyChar) = 8 Or Asc(e.KeyChar) = 24 Or Asc(e.KeyChar) = 44) Then
+        If Not (Char.IsNumber(e.KeyChar) Or Asc(e.KeyChar) = 44 Or Asc(e.KeyChar) = 3 Or Asc(e.KeyChar) = 8 Or Asc(e.KeyChar) = 24 Or Asc(e.KeyChar) = 22) Then
             e.Handled = True
         End If
     End Sub

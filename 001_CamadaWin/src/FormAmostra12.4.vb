@@ -111,9 +111,9 @@ Partial Public Class FormAmostra12
     ''' </summary>
     Private Sub TextBoxLivre1_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles TextBoxConcentracao.KeyPress, TextBoxLivre6.KeyPress, TextBoxLivre5.KeyPress, TextBoxLivre4.KeyPress, TextBoxLivre7.KeyPress, TextBoxLivre3.KeyPress, TextBoxLivre2.KeyPress, TextBoxLivre1.KeyPress, TextBoxLivre13.KeyPress, TextBoxLivre12.KeyPress, TextBoxLivre11.KeyPress, TextBoxLivre14.KeyPress, TextBoxLivre10.KeyPress, TextBoxLivre9.KeyPress, TextBoxLivre8.KeyPress
         Select Case True
-            ' Accepts digits, comma (44), Ctrl+C (3), backspace (8) and Ctrl+X (24). A period or
+            ' Accepts digits, comma (44), Ctrl+C (3), backspace (8), Ctrl+X (24) and Ctrl+V (22). A period or
             ' any other key is swallowed, so the comma is the only separator that can be typed.
-            Case Char.IsNumber(e.KeyChar), Asc(e.KeyChar) = 44, Asc(e.KeyChar) = 3, Asc(e.KeyChar) = 8, Asc(e.KeyChar) = 24, Asc(e.KeyChar) = 44
+            Case Char.IsNumber(e.KeyChar), Asc(e.KeyChar) = 44, Asc(e.KeyChar) = 3, Asc(e.KeyChar) = 8, Asc(e.KeyChar) = 24, Asc(e.KeyChar) = 22
 
             Case Else
                 e.Handled = True

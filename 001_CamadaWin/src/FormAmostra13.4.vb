@@ -96,9 +96,9 @@ Partial Public Class FormAmostra13
 
     Private Sub TextBoxLivre1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBoxConcentracao.KeyPress, TextBoxLivre6.KeyPress, TextBoxLivre5.KeyPress, TextBoxLivre4.KeyPress, TextBoxLivre7.KeyPress, TextBoxLivre3.KeyPress, TextBoxLivre2.KeyPress, TextBoxLivre1.KeyPress, TextBoxLivre13.KeyPress, TextBoxLivre12.KeyPress, TextBoxLivre11.KeyPress, TextBoxLivre14.KeyPress, TextBoxLivre10.KeyPress, TextBoxLivre9.KeyPress, TextBoxLivre8.KeyPress
         ' Char.IsNumber accepts any Unicode numeric character, not only 0-9. Besides digits, only
-        ' comma (44), Ctrl+C (3), Backspace (8) and Ctrl+X (24) get through, so a period is
-        ' rejected and Ctrl+V is blocked.
-        If Not Char.IsNumber(e.KeyChar) AndAlso Asc(e.KeyChar) <> 44 AndAlso Asc(e.KeyChar) <> 3 AndAlso Asc(e.KeyChar) <> 8 AndAlso Asc(e.KeyChar) <> 24 AndAlso Asc(e.KeyChar) <> 44 Then
+        ' comma (44), Ctrl+C (3), Backspace (8), Ctrl+X (24) and Ctrl+V (22) get through, so a period is
+        ' rejected.
+        If Not Char.IsNumber(e.KeyChar) AndAlso Asc(e.KeyChar) <> 44 AndAlso Asc(e.KeyChar) <> 3 AndAlso Asc(e.KeyChar) <> 8 AndAlso Asc(e.KeyChar) <> 24 AndAlso Asc(e.KeyChar) <> 22 Then
             e.Handled = True
         End If
     End Sub

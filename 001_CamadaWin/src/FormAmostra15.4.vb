@@ -97,9 +97,9 @@ Partial Public Class FormAmostra15
 
     Private Sub TextBoxLivre1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBoxLivre1.KeyPress, TextBoxLivre2.KeyPress, TextBoxLivre3.KeyPress, TextBoxLivre4.KeyPress, TextBoxLivre5.KeyPress, TextBoxLivre6.KeyPress, TextBoxLivre7.KeyPress, TextBoxLivre8.KeyPress, TextBoxLivre9.KeyPress, TextBoxLivre10.KeyPress, TextBoxLivre11.KeyPress, TextBoxLivre12.KeyPress, TextBoxLivre13.KeyPress, TextBoxLivre14.KeyPress, TextBoxConcentracao.KeyPress
 
-        ' Accepts digits, comma (44), Ctrl+C (3), Backspace (8) and Ctrl+X (24); every other key
+        ' Accepts digits, comma (44), Ctrl+C (3), Backspace (8), Ctrl+X (24) and Ctrl+V (22); every other key
         ' is swallowed. Char.IsNumber also accepts non-ASCII numeric characters, not only 0-9.
-        If Not Char.IsNumber(e.KeyChar) AndAlso Not Asc(e.KeyChar) = 44 AndAlso Not Asc(e.KeyChar) = 3 AndAlso Not Asc(e.KeyChar) = 8 AndAlso Not Asc(e.KeyChar) = 24 AndAlso Not Asc(e.KeyChar) = 44 Then
+        If Not Char.IsNumber(e.KeyChar) AndAlso Not Asc(e.KeyChar) = 44 AndAlso Not Asc(e.KeyChar) = 3 AndAlso Not Asc(e.KeyChar) = 8 AndAlso Not Asc(e.KeyChar) = 24 AndAlso Not Asc(e.KeyChar) = 22 Then
             e.Handled = True
         End If
 

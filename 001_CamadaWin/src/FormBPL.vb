@@ -273,9 +273,9 @@ TextBoxSoluCromo.Text, TextBoxConceCromo.Text, dataPreparoCromoBPL)
 TextBoxPh.KeyPress, TextBoxAjusteSalinidade.KeyPress, TextBoxSalinidade.KeyPress, TextBoxConcZinco.KeyPress, _
 TextBoxConcFenol.KeyPress, TextBoxConceCromo.KeyPress
 
-        ' Allows digits, comma (44), Ctrl+C (3), backspace (8) and Ctrl+X (24); every other key is
+        ' Allows digits, comma (44), Ctrl+C (3), backspace (8), Ctrl+X (24) and Ctrl+V (22); every other key is
         ' swallowed. Char.IsNumber also accepts non-ASCII numeric characters.
-        If Not (Char.IsNumber(e.KeyChar) OrElse Asc(e.KeyChar) = 44 OrElse Asc(e.KeyChar) = 3 OrElse Asc(e.KeyChar) = 8 OrElse Asc(e.KeyChar) = 24 OrElse Asc(e.KeyChar) = 44) Then
+        If Not (Char.IsNumber(e.KeyChar) OrElse Asc(e.KeyChar) = 44 OrElse Asc(e.KeyChar) = 3 OrElse Asc(e.KeyChar) = 8 OrElse Asc(e.KeyChar) = 24 OrElse Asc(e.KeyChar) = 22) Then
             e.Handled = True
         End If
 

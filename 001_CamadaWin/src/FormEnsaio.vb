@@ -10,7 +10,7 @@ Public Class FormEnsaio
     ''' </summary>
     Private Sub TextBoxConcentracao01_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBoxConcentracao03.KeyPress, TextBoxConcentracao02.KeyPress, TextBoxConcentracao01.KeyPress
         ' Permitir Apenas números e vígula(,) no textBox
-        If Char.IsNumber(e.KeyChar) = False AndAlso Not Asc(e.KeyChar) = 44 AndAlso Not Asc(e.KeyChar) = 3 AndAlso Not Asc(e.KeyChar) = 8 AndAlso Not Asc(e.KeyChar) = 24 AndAlso Not Asc(e.KeyChar) = 44 Then
+        If Char.IsNumber(e.KeyChar) = False AndAlso Not Asc(e.KeyChar) = 44 AndAlso Not Asc(e.KeyChar) = 3 AndAlso Not Asc(e.KeyChar) = 8 AndAlso Not Asc(e.KeyChar) = 24 AndAlso Not Asc(e.KeyChar) = 22 Then
             e.Handled = True
         End If
     End Sub
