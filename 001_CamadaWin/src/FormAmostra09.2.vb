@@ -170,9 +170,9 @@ Partial Public Class FormAmostra09
 
     Private Sub ComboBoxNumeroDoBloco_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxNumeroDoBloco.SelectedIndexChanged
 
-        ' The space is computed from the block number stored before the next lines replace it with
-        ' the new selection.
-        selecaoIncial = FormGeral.frmChild4.calculaEspacoNoBlocoPorAmostra(NumeroDestaAmostra, FormGeral.numeroDoBlocoA_09)
+        ' The space is computed from the block number just selected in the combo, which the next
+        ' lines also store.
+        selecaoIncial = FormGeral.frmChild4.calculaEspacoNoBlocoPorAmostra(NumeroDestaAmostra, ComboBoxNumeroDoBloco.SelectedItem)
         ' The FormGeral fields ending in A_09 carry this sample's block and dilution count.
         ' PreSelecionaAmostra reads the block from here, not from the combo.
         FormGeral.numeroDoBlocoA_09 = ComboBoxNumeroDoBloco.SelectedItem
