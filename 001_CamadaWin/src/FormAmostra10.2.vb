@@ -165,13 +165,13 @@ Partial Public Class FormAmostra10
         ' REMOVE TODAS AS MARCAÇÕES 
         'REMARCA TODOS OS PONTOS SELECIONADOS NO CASO DE TER ASLGUAMOSTRA SALVA NO BLOCO
 
-        selecaoIncial = FormGeral.frmchild4.calculaEspacoNoBlocoPorAmostra(NumeroDestaAmostra, FormGeral.numeroDoBlocoA_10)
-
         ' The block must be stored in FormGeral before PreSelecionaAmostra runs, because that
         ' method picks its branch from FormGeral.numeroDoBlocoA_10 and not from this combo.
         ' SelectedItem is Nothing when no item is selected.
         FormGeral.numeroDoBlocoA_10 = ComboBoxNumeroDoBloco.SelectedItem
         FormGeral.numeroDiluicoesPorBlocoA_10 = ComboBoxNumeroDiluicaoBloco.SelectedItem
+
+        selecaoIncial = FormGeral.frmchild4.calculaEspacoNoBlocoPorAmostra(NumeroDestaAmostra, FormGeral.numeroDoBlocoA_10)
 
         PreSelecionaAmostra()
 
