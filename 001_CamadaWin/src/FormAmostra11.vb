@@ -129,11 +129,11 @@ Partial Public Class FormAmostra11
     End Sub
 
     Private Sub ComboBoxNumeroDoBloco_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxNumeroDoBloco.SelectedIndexChanged
-        'PREENCHE ESCOLHA INDICAÇÃO DE POSIÇÃO NO FORM GERAL
-        selecaoIncial = FormGeral.frmchild4.calculaEspacoNoBlocoPorAmostra(NumeroDestaAmostra, FormGeral.numeroDoBlocoA_11)
-
         FormGeral.numeroDoBlocoA_11 = ComboBoxNumeroDoBloco.SelectedItem
         FormGeral.numeroDiluicoesPorBlocoA_11 = ComboBoxNumeroDiluicaoBloco.SelectedItem
+
+        'PREENCHE ESCOLHA INDICAÇÃO DE POSIÇÃO NO FORM GERAL
+        selecaoIncial = FormGeral.frmchild4.calculaEspacoNoBlocoPorAmostra(NumeroDestaAmostra, FormGeral.numeroDoBlocoA_11)
 
         ' This runs after the globals are updated, so the selected block decides which group is
         ' highlighted and which limits apply.
