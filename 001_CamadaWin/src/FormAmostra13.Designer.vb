@@ -188,7 +188,7 @@ Partial Class FormAmostra13
         Me.GroupBoxAmostras.Size = New System.Drawing.Size(640, 379)
         Me.GroupBoxAmostras.TabIndex = 6
         Me.GroupBoxAmostras.TabStop = False
-        Me.GroupBoxAmostras.Text = "AMOSTRA 02"
+        Me.GroupBoxAmostras.Text = "AMOSTRA 13"
         '
         'Button1
         '
