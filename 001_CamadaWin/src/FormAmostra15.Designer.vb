@@ -188,7 +188,7 @@ Partial Class FormAmostra15
         Me.GroupBoxAmostras.Size = New System.Drawing.Size(640, 379)
         Me.GroupBoxAmostras.TabIndex = 6
         Me.GroupBoxAmostras.TabStop = False
-        Me.GroupBoxAmostras.Text = "AMOSTRA 02"
+        Me.GroupBoxAmostras.Text = "AMOSTRA 15"
         '
         'Button1
         '
@@ -1532,7 +1532,7 @@ Partial Class FormAmostra15
         Me.Controls.Add(Me.GroupBoxAmostras)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Location = New System.Drawing.Point(105, 35)
-        Me.Name = "FormAmostra02"
+        Me.Name = "FormAmostra15"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "Form7"
         Me.GroupBoxAmostras.ResumeLayout(False)
