@@ -196,7 +196,7 @@ Partial Public Class FormConfiguraAmostras
                 ' Block 2 uses the same sample-number conversion and 1 to 15 range as block 1.
                 Select Case numerodaAmostra
 
-                    Case 1 : If FormGeral.numeroDoBlocoA_01 = 2 Then somadoEspacoOcupadoPorAmostraNoBlocoParaSabeSeCabeNoBloco = somadoEspacoOcupadoPorAmostraNoBlocoParaSabeSeCabeNoBloco
+                    Case 1 : If FormGeral.numeroDoBlocoA_01 = 2 Then somadoEspacoOcupadoPorAmostraNoBlocoParaSabeSeCabeNoBloco = somadoEspacoOcupadoPorAmostraNoBlocoParaSabeSeCabeNoBloco + FormGeral.numeroDiluicoesPorBlocoA_01
 
                     ' From sample 2 on, block 2 repeats the block 1 layout with the test value 2.
                     ' Each numeroDoBlocoA_k field holds one value, so a slot is counted in block 1
