@@ -3,6 +3,7 @@ Imports CamadaDTO
 Imports System.IO.Ports
 Partial Public Class FormExecucaoServico
     Inherits System.Windows.Forms.Form
+    Private esperandoDadoCom As Boolean
 
     ' inicio a contagem da cubeta 1 e ao lado do bloco, disparo o fotometro para começar a ler 
     'qnd tempo=0 cubeta 2 e dispara novamente
@@ -73,7 +74,8 @@ Partial Public Class FormExecucaoServico
             Beep()
         End If
 
-        If LabelTimer1.Text = "0:00" And aguardaIncubacao = False Then
+        If LabelTimer1.Text = "0:00" And aguardaIncubacao = False And esperandoDadoCom = False Then
+            esperandoDadoCom = True
             esperaCom = True
             ' Loops on the UI thread until one instrument line is consumed. entrouLoop is the only
             ' exit, and it is reset below so the next zero starts a new wait.
@@ -265,6 +267,8 @@ Partial Public Class FormExecucaoServico
                             End If
 
                         End If
+                    ElseIf dadosRecebidos(numeroDadoTratado) = "" Then
+                        numeroDadoTratado += 1
                     End If
                 End If
 
@@ -276,6 +280,7 @@ Partial Public Class FormExecucaoServico
                 End If
             Loop
 
+            esperandoDadoCom = False
             entrouLoop = False
             returnStr = ""
             esperaCom = False
@@ -441,6 +446,9 @@ Partial Public Class FormExecucaoServico
             com1.DataBits = _config.dataBits
             conectou = True
         Catch
+            If com1 IsNot Nothing Then
+                com1.Close()
+            End If
 
             MsgBox("Verifique as configurações da conexão com o equipamento!")
 
@@ -475,8 +483,9 @@ Partial Public Class FormExecucaoServico
         Catch err As TimeoutException
             Exit Sub
         Finally
-            ' The port is closed after every attempt and reopened on the next call.
-            If com1 IsNot Nothing Then
+            ' The port stays open between attempts and is closed when the form closes. It is
+            ' closed here only when the connection was not configured.
+            If com1 IsNot Nothing And conectou = False Then
                 com1.Close()
             End If
         End Try
@@ -511,14 +520,14 @@ Partial Public Class FormExecucaoServico
         Dim numeroPadroesCalibragem As Integer = FormGeral.numeroPadroesPorBloco
 
         ' Each dilution uses two cuvettes, plus two more. For example, 3 dilutions give 8, and 7
-        ' or more are capped at the 16 positions of a block.
+        ' or more are capped at the 16 positions of a block less the reference cuvettes.
         TotalCubetasBloco01 = ((totaldeDiluiçoesBloco01) * 2) + 2
         TotalCubetasBloco02 = ((totaldeDiluiçoesBloco02) * 2) + 2
-        If TotalCubetasBloco01 > 16 Then
-            TotalCubetasBloco01 = 16
+        If TotalCubetasBloco01 > 16 - numeroReferenciaisCubeta Then
+            TotalCubetasBloco01 = 16 - numeroReferenciaisCubeta
         End If
-        If TotalCubetasBloco02 > 16 Then
-            TotalCubetasBloco02 = 16
+        If TotalCubetasBloco02 > 16 - numeroReferenciaisCubeta Then
+            TotalCubetasBloco02 = 16 - numeroReferenciaisCubeta
         End If
     End Sub
 
