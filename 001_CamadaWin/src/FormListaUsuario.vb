@@ -13,6 +13,7 @@ Public Class FormListaUsuario
     ''' </summary>
     Public Sub carregaGrid()
 
+        numeroUsuarioSelecionado = 0
         With dataGridiUsuario
             .AutoResizeColumns()
             ' Binding creates the columns from the property names, so the Columns(...) calls below
