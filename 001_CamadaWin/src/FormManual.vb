@@ -198,15 +198,16 @@ Public Class FormManual
     End Sub
     Private Sub FormManual_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         VerificaQuantidadedeDiluicoes()
-        ' Each dilution takes two wells plus two more, capped at the 16 wells a block can show.
-        ' For example, 3 dilutions give 8 wells, and 8 dilutions give 18, capped to 16.
+        ' Each dilution takes two wells plus two more, capped at the 16 wells a block can show
+        ' less the reference wells. For example, 3 dilutions give 8 wells, and 8 dilutions give
+        ' 18, capped to 16 less the reference wells.
         TotalCubetasBloco01 = (totaldeDiluiçoesBloco01 * 2) + 2
         TotalCubetasBloco02 = (totaldeDiluiçoesBloco02 * 2) + 2
-        If TotalCubetasBloco01 > 16 Then
-            TotalCubetasBloco01 = 16
+        If TotalCubetasBloco01 > 16 - numeroReferenciaisCubeta Then
+            TotalCubetasBloco01 = 16 - numeroReferenciaisCubeta
         End If
-        If TotalCubetasBloco02 > 16 Then
-            TotalCubetasBloco02 = 16
+        If TotalCubetasBloco02 > 16 - numeroReferenciaisCubeta Then
+            TotalCubetasBloco02 = 16 - numeroReferenciaisCubeta
         End If
         Dim serv As New CamadaBLL.EnsaioBLL
         _ensaio = serv.GetEnsaioPorCodigo(numeroEnsaio)
@@ -230,6 +231,19 @@ Public Class FormManual
         CubetaAtual = 0
         Cubetas()
     End Sub
+    Private Function TempoDaIncubacao(ByVal ordem As Integer) As String
+        Dim tempos() As String = {tempoIncubacao01, tempoIncubacao02, tempoIncubacao03}
+        Dim contador As Integer = 0
+        For Each tempo As String In tempos
+            If tempo > 0 Then
+                contador = contador + 1
+                If contador = ordem Then
+                    Return tempo
+                End If
+            End If
+        Next
+        Return ""
+    End Function
     Private Sub VerificaQuantidadedeDiluicoes()
         totaldeDiluiçoesBloco01 = FormGeral.frmchild4.calculaEspacoNoBlocoPorAmostraExecuta(numeroAmostra, 1)
         totaldeDiluiçoesBloco02 = FormGeral.frmchild4.calculaEspacoNoBlocoPorAmostraExecuta(numeroAmostra, 2)
@@ -311,22 +325,22 @@ Public Class FormManual
                     numerodeIncubacoesExecutadas = numerodeIncubacoesExecutadas + 1
                     Select Case numerodeIncubacoesExecutadas
                         Case 1
-                            incubacaoTempo = "Incubação " & _ensaio.tempoIncubacao01 & " min"
+                            incubacaoTempo = "Incubação " & TempoDaIncubacao(1) & " min"
                         Case 2
-                            incubacaoTempo = "Incubação " & _ensaio.tempoIncubacao02 & " min"
+                            incubacaoTempo = "Incubação " & TempoDaIncubacao(2) & " min"
                         Case 3
-                            incubacaoTempo = "Incubação " & _ensaio.tempoIncubacao03 & " min"
+                            incubacaoTempo = "Incubação " & TempoDaIncubacao(3) & " min"
                     End Select
                     ' The counts are recomputed because the passes above overwrote
                     ' TotalCubetasBloco01.
                     VerificaQuantidadedeDiluicoes()
                     TotalCubetasBloco01 = (totaldeDiluiçoesBloco01 * 2) + 2
                     TotalCubetasBloco02 = (totaldeDiluiçoesBloco02 * 2) + 2
-                    If TotalCubetasBloco01 > 16 Then
-                        TotalCubetasBloco01 = 16
+                    If TotalCubetasBloco01 > 16 - numeroReferenciaisCubeta Then
+                        TotalCubetasBloco01 = 16 - numeroReferenciaisCubeta
                     End If
-                    If TotalCubetasBloco02 > 16 Then
-                        TotalCubetasBloco02 = 16
+                    If TotalCubetasBloco02 > 16 - numeroReferenciaisCubeta Then
+                        TotalCubetasBloco02 = 16 - numeroReferenciaisCubeta
                     End If
                     numeroReferenciaisUsados = 0
                     TotalCubetasUsadas = 0
