@@ -39,9 +39,8 @@ Partial Public Class FormResultados
             Dim gravaEnsaio As EnsaioAmostraResultadoBLL = New EnsaioAmostraResultadoBLL
             Dim tempoIncucao As String = ComboBoxTempoIncubacao.Text
             Dim linhaCorrente As String = DataGridView1.CurrentRow.Index.ToString
-            ' Value.ToString here expects the cell to already hold a value. An empty cell would
-            ' throw at this point.
-            Dim valorInicial As String = DataGridView1.Rows(linhaCorrente).Cells(e.ColumnIndex).Value.ToString
+            ' Convert.ToString gives an empty string when the cell holds no value yet.
+            Dim valorInicial As String = Convert.ToString(DataGridView1.Rows(linhaCorrente).Cells(e.ColumnIndex).Value)
             Dim valorApresentado As String = DataGridView1.Rows(linhaCorrente).Cells(e.ColumnIndex).EditedFormattedValue.ToString
 
 
@@ -136,7 +135,7 @@ Partial Public Class FormResultados
             Dim gravaEnsaio As EnsaioAmostraResultadoBLL = New EnsaioAmostraResultadoBLL
             Dim tempoIncucao As String = ComboBoxTempoIncubacao.Text
             Dim linhaCorrente As String = DataGridViewREF01.CurrentRow.Index.ToString
-            Dim valorInicial As String = DataGridViewREF01.Rows(linhaCorrente).Cells(e.ColumnIndex).Value.ToString
+            Dim valorInicial As String = Convert.ToString(DataGridViewREF01.Rows(linhaCorrente).Cells(e.ColumnIndex).Value)
             Dim valorApresentado As String = DataGridViewREF01.Rows(linhaCorrente).Cells(e.ColumnIndex).EditedFormattedValue.ToString
 
 
@@ -182,7 +181,7 @@ Partial Public Class FormResultados
             Dim gravaEnsaio As EnsaioAmostraResultadoBLL = New EnsaioAmostraResultadoBLL
             Dim tempoIncucao As String = ComboBoxTempoIncubacao.Text
             Dim linhaCorrente As String = DataGridViewREF02.CurrentRow.Index.ToString
-            Dim valorInicial As String = DataGridViewREF02.Rows(linhaCorrente).Cells(e.ColumnIndex).Value.ToString
+            Dim valorInicial As String = Convert.ToString(DataGridViewREF02.Rows(linhaCorrente).Cells(e.ColumnIndex).Value)
             Dim valorApresentado As String = DataGridViewREF02.Rows(linhaCorrente).Cells(e.ColumnIndex).EditedFormattedValue.ToString
 
 
@@ -229,7 +228,7 @@ Partial Public Class FormResultados
             Dim gravaEnsaio As EnsaioAmostraResultadoBLL = New EnsaioAmostraResultadoBLL
             Dim tempoIncucao As String = ComboBoxTempoIncubacao.Text
             Dim linhaCorrente As String = DataGridViewREF03.CurrentRow.Index.ToString
-            Dim valorInicial As String = DataGridViewREF03.Rows(linhaCorrente).Cells(e.ColumnIndex).Value.ToString
+            Dim valorInicial As String = Convert.ToString(DataGridViewREF03.Rows(linhaCorrente).Cells(e.ColumnIndex).Value)
             Dim valorApresentado As String = DataGridViewREF03.Rows(linhaCorrente).Cells(e.ColumnIndex).EditedFormattedValue.ToString
 
 
