@@ -1136,7 +1136,7 @@ Partial Public Class FormResultados2
             ' index-aligned with Concentracao for the Table(4) loop.
             If x Mod 2 = 0 And x < Concentracao.Count - 1 And x > 1 Then
 
-                jjj = (m * Concentracao(x)) + b
+                jjj = (m * LogConcetracao(x)) + b
 
                 SerieGammaTeorica.Add(jjj)
 
