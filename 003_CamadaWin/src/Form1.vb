@@ -103,7 +103,7 @@ Public Class Form1
         If cboClasses.SelectedIndex = -1 Then Exit Sub
 
         Dim classeBLL As New ClasseBLL
-        Dim classe As Classe = classeBLL.GetClassePorCodigo(cboClasses.SelectedIndex + 1)
+        Dim classe As Classe = classeBLL.GetClassePorCodigo(CType(cboClasses.SelectedItem, Classe).ClasseId)
 
         If Not IsNothing(classe) Then
             carregaGrid(classe.ClasseId)
@@ -132,6 +132,11 @@ Public Class Form1
             txtNovaClasse.Focus()
         ElseIf btnNovaClasse.Text = "Cancelar" Then
             grpNovaClasse.BackColor = Color.Pink
+            If cboClasses.Items.Count > 0 Then
+                cboClasses.SelectedIndex = 0
+            Else
+                btnSalvarClasse.Enabled = False
+            End If
             grpAlunos.Visible = True
             grpAlunos.Enabled = True
             btnNovaClasse.Text = "Nova Classe"
@@ -145,8 +150,8 @@ Public Class Form1
         Dim objClasseDTO As New Classe
         Dim returnQuery As Boolean
 
-        ' Length is measured before Trim, so surrounding spaces count toward the five characters.
-        If txtNovaClasse.Text = String.Empty Or txtNovaClasse.Text.Length < 5 Then
+        ' Length is measured after Trim, so surrounding spaces do not count toward the five characters.
+        If txtNovaClasse.Text.Trim() = String.Empty Or txtNovaClasse.Text.Trim().Length < 5 Then
             MsgBox("Informe o nome da nova classe (minímo 5 caracteres).")
             txtNovaClasse.Focus()
         Else
@@ -174,6 +179,8 @@ Public Class Form1
                 If cboClasses.SelectedIndex = -1 Then
                     carregaCombo()
                     cboClasses.SelectedIndex = 0
+                Else
+                    _classes = objClasseBLL.GetTodasClasses()
                 End If
 
                 'Atualizar o Grid
@@ -223,7 +230,7 @@ Public Class Form1
         ' Any exception from the lookup or the save is shown as a message and not rethrown.
         Try
             'Obter o codigo da classe a partir do ID
-            classeDTO = classeBLL.GetClassePorCodigo(cboClasses.SelectedIndex + 1)
+            classeDTO = classeBLL.GetClassePorCodigo(CType(cboClasses.SelectedItem, Classe).ClasseId)
 
             'Popular o objeto que será enviado para atualizar a tabela 
             alunoDTO.ClasseId = classeDTO.ClasseId
@@ -232,6 +239,7 @@ Public Class Form1
             alunoDTO.Acao = 1
             'Atualizar a tabela através da camada BLL 
             alunoBLL.SalvaAluno(alunoDTO)
+            carregaGrid(alunoDTO.ClasseId)
             MessageBox.Show("Dados do aluno atualizado com sucesso !!")
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -251,8 +259,8 @@ Public Class Form1
         lbl = DateTime.Parse("00:" & Label4.Text)
         Label4.Text = lbl.AddSeconds(-1).ToString("mm:ss")
         If Label4.Text = "00:00" Then
-            MsgBox("Fim")
             Timer1.Enabled = False
+            MsgBox("Fim")
         End If
     End Sub
 
@@ -272,6 +280,7 @@ Public Class Form1
 
     Private Sub EquipamentoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EquipamentoToolStripMenuItem.Click
         Panel1.Hide()
+        EscondeForms()
         frmchild.Show()
 
 
@@ -283,12 +292,12 @@ Public Class Form1
            "JPeg Image|*.jpg|Bitmap Image|*.bmp|Gif Image|*.gif"
 
         SaveFileDialog1.Title = "Save an Image File"
-        SaveFileDialog1.ShowDialog()
+        Dim resultado As DialogResult = SaveFileDialog1.ShowDialog()
 
         Dim fs As System.IO.FileStream
         Dim intOpcaoSalvar As Integer
 
-        If SaveFileDialog1.FileName <> "" Then
+        If resultado = DialogResult.OK AndAlso SaveFileDialog1.FileName <> "" Then
             fs = SaveFileDialog1.OpenFile()
             ' Saves the Image in the appropriate ImageFormat based upon the
             ' File type selected in the dialog box.
@@ -297,16 +306,19 @@ Public Class Form1
 
             ' The cases follow the order of the Filter string, so reordering the filter means
             ' reordering these cases.
-            Select Case intOpcaoSalvar
-                Case 1
-                    SairToolStripMenuItem.Image.Save(fs, System.Drawing.Imaging.ImageFormat.Jpeg)
-                Case 2
-                    SairToolStripMenuItem.Image.Save(fs, System.Drawing.Imaging.ImageFormat.Bmp)
-                Case 3
-                    SairToolStripMenuItem.Image.Save(fs, System.Drawing.Imaging.ImageFormat.Gif)
-            End Select
+            Try
+                Select Case intOpcaoSalvar
+                    Case 1
+                        SairToolStripMenuItem.Image.Save(fs, System.Drawing.Imaging.ImageFormat.Jpeg)
+                    Case 2
+                        SairToolStripMenuItem.Image.Save(fs, System.Drawing.Imaging.ImageFormat.Bmp)
+                    Case 3
+                        SairToolStripMenuItem.Image.Save(fs, System.Drawing.Imaging.ImageFormat.Gif)
+                End Select
 
-            fs.Close()
+            Finally
+                fs.Close()
+            End Try
         End If
     End Sub
     ''' <summary>
