@@ -34,6 +34,7 @@ Public Class AcessoDados
         ' Open throws out of this function if the database file cannot be opened, before any
         ' configuration is read.
         conn.Open()
+        conn.Dispose()
 
         If Not String.IsNullOrEmpty(strConnection) Then
             Try
@@ -57,7 +58,7 @@ Public Class AcessoDados
             If cnn <> String.Empty Then
                 Connect = True
                 conn = New SqlCeConnection(cnn)
-            Else : Connect = False
+            Else : Return False
             End If
         End If
         If conn.State = ConnectionState.Closed Then

@@ -8,6 +8,7 @@ Imports System.Text.RegularExpressions
 Namespace System.Data.SqlServerCe
 
     Public Class SqlCeConnection
+        Implements IDisposable
 
         Friend Inner As SQLiteConnection
         Public Property ConnectionString As String
@@ -47,6 +48,10 @@ Namespace System.Data.SqlServerCe
 
         Public Sub Close()
             If Inner IsNot Nothing Then Inner.Close()
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            Close()
         End Sub
 
         Public Function BeginTransaction() As SqlCeTransaction
