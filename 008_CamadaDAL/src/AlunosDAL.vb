@@ -27,15 +27,19 @@ Public Class AlunosDAL
         dr = acesso.ExecuteAndGetReader(sql)
         Dim listOfAlunos As New List(Of Aluno)
         Dim objAluno As Aluno
-        Do While dr.Read
-            objAluno = New Aluno
-            ' A NULL column becomes 0 for ids and an empty string for the name.
-            objAluno.ClasseId = IIf(IsDBNull(dr("classeid")), 0, dr("classeid"))
-            objAluno.AlunoId = IIf(IsDBNull(dr("id")), 0, dr("id"))
-            objAluno.NomeAluno = IIf(IsDBNull(dr("nome")), "", dr("nome"))
-            listOfAlunos.Add(objAluno)
-        Loop
-        dr.Close()
+        Try
+            Do While dr.Read
+                objAluno = New Aluno
+                ' A NULL column becomes 0 for ids and an empty string for the name.
+                objAluno.ClasseId = IIf(IsDBNull(dr("classeid")), 0, dr("classeid"))
+                objAluno.AlunoId = IIf(IsDBNull(dr("id")), 0, dr("id"))
+                objAluno.NomeAluno = IIf(IsDBNull(dr("nome")), "", dr("nome"))
+                listOfAlunos.Add(objAluno)
+            Loop
+        Finally
+            dr.Close()
+            acesso.CloseConn()
+        End Try
 
         Return listOfAlunos
     End Function
@@ -50,13 +54,17 @@ Public Class AlunosDAL
         dr = acesso.ExecuteAndGetReader(sql)
 
         ' If no row matches, Nothing is returned. If several match, the last row read wins.
-        Do While dr.Read
-            objAluno = New Aluno
-            objAluno.ClasseId = IIf(IsDBNull(dr("classeid")), 0, dr("classeid"))
-            objAluno.AlunoId = IIf(IsDBNull(dr("id")), 0, dr("id"))
-            objAluno.NomeAluno = IIf(IsDBNull(dr("nome")), "", dr("nome"))
-        Loop
-        dr.Close()
+        Try
+            Do While dr.Read
+                objAluno = New Aluno
+                objAluno.ClasseId = IIf(IsDBNull(dr("classeid")), 0, dr("classeid"))
+                objAluno.AlunoId = IIf(IsDBNull(dr("id")), 0, dr("id"))
+                objAluno.NomeAluno = IIf(IsDBNull(dr("nome")), "", dr("nome"))
+            Loop
+        Finally
+            dr.Close()
+            acesso.CloseConn()
+        End Try
 
         Return objAluno
     End Function
@@ -71,14 +79,18 @@ Public Class AlunosDAL
         dr = acesso.ExecuteAndGetReader(sql)
         Dim listOfAlunos As New List(Of Aluno)
         Dim objAluno As Aluno = Nothing
-        Do While dr.Read
-            objAluno = New Aluno
-            objAluno.ClasseId = IIf(IsDBNull(dr("classeid")), 0, dr("classeid"))
-            objAluno.AlunoId = IIf(IsDBNull(dr("id")), 0, dr("id"))
-            objAluno.NomeAluno = IIf(IsDBNull(dr("nome")), "", dr("nome"))
-            listOfAlunos.Add(objAluno)
-        Loop
-        dr.Close()
+        Try
+            Do While dr.Read
+                objAluno = New Aluno
+                objAluno.ClasseId = IIf(IsDBNull(dr("classeid")), 0, dr("classeid"))
+                objAluno.AlunoId = IIf(IsDBNull(dr("id")), 0, dr("id"))
+                objAluno.NomeAluno = IIf(IsDBNull(dr("nome")), "", dr("nome"))
+                listOfAlunos.Add(objAluno)
+            Loop
+        Finally
+            dr.Close()
+            acesso.CloseConn()
+        End Try
 
         Return listOfAlunos
     End Function

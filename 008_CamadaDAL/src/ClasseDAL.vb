@@ -34,13 +34,17 @@ Public Class ClasseDAL
         Dim sql As String = "Select * from Classe"
         dr = acesso.ExecuteAndGetReader(sql)
         Dim objClasse As Classe
-        Do While dr.Read()
-            objClasse = New Classe()
-            objClasse.ClasseId = IIf(IsDBNull(dr("id")), 0, dr("id"))
-            objClasse.NomeClasse = IIf(IsDBNull(dr("nome")), "", dr("nome"))
-            listofClasse.Add(objClasse)
-        Loop
-        dr.Close()
+        Try
+            Do While dr.Read()
+                objClasse = New Classe()
+                objClasse.ClasseId = IIf(IsDBNull(dr("id")), 0, dr("id"))
+                objClasse.NomeClasse = IIf(IsDBNull(dr("nome")), "", dr("nome"))
+                listofClasse.Add(objClasse)
+            Loop
+        Finally
+            dr.Close()
+            acesso.CloseConn()
+        End Try
 
         Return listofClasse
     End Function
@@ -53,12 +57,16 @@ Public Class ClasseDAL
         dr = acesso.ExecuteAndGetReader(sql)
         Dim listaClasse As New ArrayList
         ' Returns Nothing when the id is not found. If several rows match, the last one wins.
-        Do While dr.Read()
-            cls = New Classe()
-            cls.ClasseId = IIf(IsDBNull(dr("id")), 0, dr("id"))
-            cls.NomeClasse = IIf(IsDBNull(dr("nome")), "", dr("nome"))
-        Loop
-        dr.Close()
+        Try
+            Do While dr.Read()
+                cls = New Classe()
+                cls.ClasseId = IIf(IsDBNull(dr("id")), 0, dr("id"))
+                cls.NomeClasse = IIf(IsDBNull(dr("nome")), "", dr("nome"))
+            Loop
+        Finally
+            dr.Close()
+            acesso.CloseConn()
+        End Try
         Return cls
     End Function
 
