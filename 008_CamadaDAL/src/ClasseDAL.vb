@@ -21,7 +21,7 @@ Public Class ClasseDAL
             acesso.ExecuteQuery(sql)
 
         Catch ex As Exception
-            Throw New Exception()
+            Throw
         End Try
         Return True
     End Function
@@ -84,7 +84,7 @@ Public Class ClasseDAL
         Try
             acesso.ExecuteQuery(sql)
         Catch ex As Exception
-            Throw New Exception()
+            Throw
         End Try
 
         Return True

@@ -45,8 +45,7 @@ Public Class ConfigDAL
         Try
             acc.ExecuteQuery(strsql)
         Catch ex As Exception
-            ' The caller receives a generic exception without the original message.
-            Throw New Exception
+            Throw
         End Try
 
         ' Returns True whether or not a row was updated, since the ExecuteQuery result is not
