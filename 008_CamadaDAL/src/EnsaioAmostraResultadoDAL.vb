@@ -166,14 +166,17 @@ Public Class EnsaioAmostraResultadoDAL
         dr = Ac.ExecuteAndGetReader(query)
         Dim list As New List(Of EnsaioAmostraResultado)
         Dim EnsaioAmostra As EnsaioAmostraResultado = Nothing
-        Do While dr.Read()
-            EnsaioAmostra = New EnsaioAmostraResultado
-            EnsaioAmostra.numeroEnsaio = IIf(IsDBNull(dr("numeroEnsaio")), 0, dr("numeroEnsaio"))
-            EnsaioAmostra.numeroIncubacao = IIf(IsDBNull(dr("numeroIncubacao")), 0, dr("numeroIncubacao"))
-            EnsaioAmostra.A2 = IIf(IsDBNull(dr("codigo")), "", dr("codigo"))
-            list.Add(EnsaioAmostra)
-        Loop
-        dr.Close()
+        Try
+            Do While dr.Read()
+                EnsaioAmostra = New EnsaioAmostraResultado
+                EnsaioAmostra.numeroEnsaio = IIf(IsDBNull(dr("numeroEnsaio")), 0, dr("numeroEnsaio"))
+                EnsaioAmostra.numeroIncubacao = IIf(IsDBNull(dr("numeroIncubacao")), 0, dr("numeroIncubacao"))
+                EnsaioAmostra.A2 = IIf(IsDBNull(dr("codigo")), "", dr("codigo"))
+                list.Add(EnsaioAmostra)
+            Loop
+        Finally
+            dr.Close()
+        End Try
 
         Return list
     End Function
