@@ -19,7 +19,7 @@ Public Class EnsaioDAL
             _Query = "Delete from ensaio where numeroEnsaio= " & EnsaioID
             _AD.ExecuteQuery(_Query)
         Catch ex As Exception
-            Throw New Exception
+            Throw
         End Try
 
 
@@ -228,7 +228,7 @@ Public Class EnsaioDAL
         Try
             _AD.ExecuteQuery(_Query)
         Catch ex As Exception
-            Throw New Exception
+            Throw
         End Try
 
 
