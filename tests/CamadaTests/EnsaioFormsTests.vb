@@ -76,6 +76,10 @@ Public Class EnsaioFormsTests
                    Assert.Equal({"Rio|Geométrica multiplo de 2|2|1|3||B1|C1|D1|", "Poço|Geométrica multiplo de 1,5|3|1|2||A4|B4|", "Lago|Livre|1|2|3||2B1|2C1|2D1|"},
                                 a.Select(Function(x) String.Join("|", x.identificacaoAmostra, x.serieDiluicoes, x.preDiluicao, x.numeroBloco, x.numeroDiluicoesBloco, x.localizacaoAmostra)))
                    Assert.Equal({2, 4, 8}, {a(2).livre2B1, a(2).livre2C1, a(2).livre2D1})
+                   ' Block 1 chosen from the keyboard (the list never closes): only the 2 wells left there are offered.
+                   conf.ListBox1.SelectedIndex = 2
+                   CType(Campo(conf.frmchildAmostra03, "ComboBoxNumeroDoBloco"), ComboBox).SelectedItem = 1
+                   Assert.Equal({1, 2}, CType(Campo(conf.frmchildAmostra03, "ComboBoxNumeroDiluicaoBloco"), ComboBox).Items.Cast(Of Integer))
                End Sub)
     End Sub
 
@@ -148,6 +152,9 @@ Public Class EnsaioFormsTests
                    Amostra(1, 1, 3) : Amostra(2, 2, 2) : Amostra(3, 1, 1) : Amostra(4, 2, 4) : Amostra(5, 1, 2)
                    Assert.Equal({3, 4, 6}, {conf.calculaEspacoNoBlocoPorAmostra(2, 1), conf.calculaEspacoNoBlocoPorAmostra(4, 1), conf.calculaEspacoNoBlocoPorAmostra(6, 1)})
                    Assert.Equal({1, 3, 7}, {conf.calculaEspacoNoBlocoPorAmostra(2, 2), conf.calculaEspacoNoBlocoPorAmostra(3, 2), conf.calculaEspacoNoBlocoPorAmostra(6, 2)})
+                   ' What a run takes as the dilutions of samples 1 to n in a block: sample 1's count in block 2 too.
+                   Amostra(1, 2, 3)
+                   Assert.Equal({3, 5}, {conf.calculaEspacoNoBlocoPorAmostraExecuta(1, 2), conf.calculaEspacoNoBlocoPorAmostraExecuta(2, 2)})
                End Sub)
     End Sub
 

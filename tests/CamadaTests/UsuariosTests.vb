@@ -58,6 +58,13 @@ Public Class UsuariosTests
                    End With
                    Assert.Equal("Coordenadora", New UsuarioBLL().GetUsuarioPorNumero(maria.numeroUsuario).funcao)
 
+                   ' A search that finds no one leaves no user selected for Excluir.
+                   Seleciona(lista, "Maria Souza")
+                   lista.TextBoxNome.Text = "Ninguém"
+                   lista.ButtonProcura.PerformClick()
+                   Mensagens(Sub() lista.Button2.PerformClick())
+                   Assert.NotNull(New UsuarioBLL().GetUsuarioPorUsuario("maria"))
+
                    lista.TextBoxNome.Text = "Mar"
                    lista.ButtonProcura.PerformClick()
                    Assert.Equal(1, lista.dataGridiUsuario.Rows.Count)
