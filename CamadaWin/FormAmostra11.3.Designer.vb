@@ -1,4 +1,0 @@
-Partial Class FormAmostra11
-    Inherits System.Windows.Forms.Form
-
-End Class
