@@ -258,7 +258,7 @@ Public Class FormAbrirEnsaio
 
     End Sub
 
-    Private Sub DataGridView1_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles dataGridiEnsaios.CellContentClick
+    Private Sub dataGridiEnsaios_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles dataGridiEnsaios.CellContentClick
         ' "sender" contém o objeto que rais o evento
         ' "e" contém a célula clicada
         ' Verificamos se o objeto clicado é a coluna Delete.

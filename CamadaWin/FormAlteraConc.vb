@@ -16,10 +16,10 @@ Public Class FormAlteraConc
     Dim _ensaio As CamadaDTO.Ensaio
     Dim _amostra As CamadaDTO.EnsaioAmostra
 
-    Private Sub FormManual_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FormAlteraConc_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         carregaDados()
     End Sub
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSalvar.Click
+    Private Sub ButtonSalvar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSalvar.Click
 
         Dim valor As String = TextBoxResultado.Text.Replace(".", ",")
         Dim ensaioAmostraBLL = New CamadaBLL.EnsaioAmostraBLL
@@ -35,7 +35,7 @@ Public Class FormAlteraConc
 
         Me.Close()
     End Sub
-    Private Sub TextBox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBoxResultado.KeyPress
+    Private Sub TextBoxResultado_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBoxResultado.KeyPress
 
         ' Char.IsNumber accepts any Unicode numeric character, not only 0 to 9.
         If Not Char.IsNumber(e.KeyChar) And e.KeyChar <> vbBack And e.KeyChar <> "." And e.KeyChar <> "," Then

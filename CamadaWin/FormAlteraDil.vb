@@ -12,10 +12,10 @@ Public Class FormAlteraDil
     Dim _ensaio As CamadaDTO.Ensaio
     Dim _amostra As CamadaDTO.EnsaioAmostra
 
-    Private Sub FormManual_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FormAlteraDil_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         carregaDados()
     End Sub
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSalvar.Click
+    Private Sub ButtonSalvar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSalvar.Click
 
         ' In a DropDownList this is the text of the selected item, for example "64".
         Dim valor As String = Me.ComboBoxPreDiluicao.Text

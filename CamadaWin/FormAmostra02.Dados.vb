@@ -80,7 +80,7 @@ Partial Public Class FormAmostra02
             numEnsaio = FormGeral.numeroEnsaio
             ' The well list goes to its own attribute, "localizacaoAmostras", in a separate call
             ' from the other sample data.
-            FormAmostra01_VisibleChanged(Me, EventArgs.Empty)
+            FormAmostra02_VisibleChanged(Me, EventArgs.Empty)
             _EnsaioAmostraBLL.SalvaAtributoEnsaioAmostra(numEnsaio, NumeroDestaAmostra, "localizacaoAmostras", localizacaoAmostras)
 
             Return True
@@ -200,7 +200,7 @@ Partial Public Class FormAmostra02
     Private Sub FormAmostra02_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.MouseLeave
     End Sub
 
-    Private Sub FormAmostra01_VisibleChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+    Private Sub FormAmostra02_VisibleChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
 
         ' This runs when the form is hidden as well as when it is shown. Each time, it reloads the
         ' stored record over anything typed in the fields.

@@ -85,7 +85,7 @@ Partial Public Class FormAmostra03
         Dim amostraBLL As New CamadaBLL.EnsaioAmostraBLL
         Dim numero As Integer = FormGeral.numeroEnsaio
         ' Rebuilt from the wells of the values just saved before it is stored.
-        FormAmostra01_VisibleChanged(Me, EventArgs.Empty)
+        FormAmostra03_VisibleChanged(Me, EventArgs.Empty)
         amostraBLL.SalvaAtributoEnsaioAmostra(numero, Me.NumeroDestaAmostra, "localizacaoAmostras", Me.localizacaoAmostras)
 
         Return True
@@ -219,7 +219,7 @@ Partial Public Class FormAmostra03
     '*******************************************************************************
     'VISIBLE CHANGED(FORMULARIO VISIVEL NOVAMENTE)
     '*******************************************************************************
-    Private Sub FormAmostra01_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+    Private Sub FormAmostra03_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
         ' Runs on both show and hide, and reloads the stored record over the fields each time.
         carregaDados()
         ' The wells string is rebuilt from scratch on each visibility change.

@@ -79,7 +79,7 @@ Partial Public Class FormAmostra04
 
 
             ' Rebuilt from the wells of the values just saved before it is stored.
-            FormAmostra01_VisibleChanged(Me, EventArgs.Empty)
+            FormAmostra04_VisibleChanged(Me, EventArgs.Empty)
             Call ensaioAmostraBLL.SalvaAtributoEnsaioAmostra(idEnsaio, (Me.NumeroDestaAmostra), "localizacaoAmostras",
                                                              localizacaoAmostras)
 
@@ -141,7 +141,7 @@ Partial Public Class FormAmostra04
     ''' The saved values are loaded first; OrganizaCombos then replaces the block and dilution count
     ''' with the values held in FormGeral.
     ''' </summary>
-    Private Sub FormAmostra02_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FormAmostra04_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.carregaDados()
         Me.OrganizaCombos()
     End Sub
@@ -158,7 +158,7 @@ Partial Public Class FormAmostra04
     ''' the red wells of the current block. For example, block 1 with B1 and C1 red gives "|B1|C1|",
     ''' and no red wells gives "|". A block number other than 1 or 2 leaves the list empty.
     ''' </summary>
-    Private Sub FormAmostra01_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+    Private Sub FormAmostra04_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
 
         Me.carregaDados()
         ' The list is cleared here so that wells from an earlier pass are not appended twice.

@@ -80,7 +80,7 @@ Partial Public Class FormAmostra05
         ensaioAmostraBLL = New CamadaBLL.EnsaioAmostraBLL
         numeroE = FormGeral.numeroEnsaio
         ' Rebuilt from the wells of the values just saved before it is stored.
-        FormAmostra01_VisibleChanged(Me, EventArgs.Empty)
+        FormAmostra05_VisibleChanged(Me, EventArgs.Empty)
         ensaioAmostraBLL.SalvaAtributoEnsaioAmostra(numeroE, Me.NumeroDestaAmostra, "localizacaoAmostras", Me.localizacaoAmostras)
 
         Return True
@@ -192,7 +192,7 @@ Partial Public Class FormAmostra05
 #End Region
 
 
-    Private Sub FormAmostra02_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub FormAmostra05_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Call carregaDados()
         Call OrganizaCombos()
 
@@ -203,7 +203,7 @@ Partial Public Class FormAmostra05
 
     End Sub
 
-    Private Sub FormAmostra01_VisibleChanged(sender As System.Object, e As System.EventArgs) Handles Me.VisibleChanged
+    Private Sub FormAmostra05_VisibleChanged(sender As System.Object, e As System.EventArgs) Handles Me.VisibleChanged
         ' VisibleChanged fires on hide as well as on show, so the reload and rebuild run both
         ' times.
         Call carregaDados()

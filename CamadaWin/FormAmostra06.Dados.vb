@@ -75,7 +75,7 @@ Partial Public Class FormAmostra06
             FormGeral.frmchild4.SalvaDadosAmostra(NumeroDestaAmostra, TextBoxIdentificacaoAmostra.Text, TextBoxCodigoAmostra.Text, ComboBoxSerieDiluicoes.Text, ComboBoxPreDiluicao.Text, ComboBoxNumeroDoBloco.Text, ComboBoxNumeroDiluicaoBloco.Text, TextBoxConcentracao.Text, ComboBoxUnidade.Text, TextBoxObservacao.Text, TextBoxLivre1.Text, TextBoxLivre2.Text, TextBoxLivre3.Text, TextBoxLivre4.Text, TextBoxLivre5.Text, TextBoxLivre6.Text, TextBoxLivre7.Text, TextBoxLivre8.Text, TextBoxLivre9.Text, TextBoxLivre10.Text, TextBoxLivre11.Text, TextBoxLivre12.Text, TextBoxLivre13.Text, TextBoxLivre14.Text)
             Dim ensaioAmostraBLL As New EnsaioAmostraBLL()
             ' Rebuilt from the wells of the values just saved before it is stored.
-            FormAmostra01_VisibleChanged(Me, EventArgs.Empty)
+            FormAmostra06_VisibleChanged(Me, EventArgs.Empty)
             ensaioAmostraBLL.SalvaAtributoEnsaioAmostra(FormGeral.numeroEnsaio, NumeroDestaAmostra, "localizacaoAmostras", localizacaoAmostras)
             Return True
         End If
@@ -115,7 +115,7 @@ Partial Public Class FormAmostra06
     ''' The record values are set first, so OrganizaCombos then trims the dilution count to the
     ''' space available.
     ''' </summary>
-    Private Sub FormAmostra02_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub FormAmostra06_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         carregaDados()
         OrganizaCombos()
 
@@ -127,7 +127,7 @@ Partial Public Class FormAmostra06
     ''' Runs on both show and hide. It reloads the record and rebuilds the location string each
     ''' time.
     ''' </summary>
-    Private Sub FormAmostra01_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+    Private Sub FormAmostra06_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
         carregaDados()
         ' Reset before rebuilding so wells from an earlier pass are not repeated.
         localizacaoAmostras = ""

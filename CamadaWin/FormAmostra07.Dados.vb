@@ -95,7 +95,7 @@ Partial Public Class FormAmostra07
         Dim numeroEnsaio As Integer = FormGeral.numeroEnsaio
 
         ' Rebuilt from the wells of the values just saved before it is stored.
-        FormAmostra01_VisibleChanged(Me, EventArgs.Empty)
+        FormAmostra07_VisibleChanged(Me, EventArgs.Empty)
         ensaio.SalvaAtributoEnsaioAmostra(numeroEnsaio, Me.NumeroDestaAmostra, "localizacaoAmostras", Me.localizacaoAmostras)
 
         Return True
@@ -181,7 +181,7 @@ Partial Public Class FormAmostra07
         ComboBoxPreDiluicao.SelectedIndex = 0
     End Sub
 
-    Private Sub FormAmostra02_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FormAmostra07_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Data is loaded before the combos are arranged, so OrganizaCombos only fills the boxes
         ' that are still empty.
         Call carregaDados()
@@ -191,7 +191,7 @@ Partial Public Class FormAmostra07
     Private Sub FormAmostra02_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.MouseLeave
     End Sub
 
-    Private Sub FormAmostra01_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.VisibleChanged
+    Private Sub FormAmostra07_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.VisibleChanged
         Call carregaDados()
         ' Cleared on every visibility change so positions do not pile up from earlier passes.
         Me.localizacaoAmostras = ""

@@ -76,7 +76,7 @@ Partial Public Class FormAmostra08
         Dim controleAmostra As New EnsaioAmostraBLL
         Dim n As Integer = FormGeral.numeroEnsaio
         ' Rebuilt from the wells of the values just saved before it is stored.
-        FormAmostra01_VisibleChanged(Me, EventArgs.Empty)
+        FormAmostra08_VisibleChanged(Me, EventArgs.Empty)
         controleAmostra.SalvaAtributoEnsaioAmostra(n, NumeroDestaAmostra, "localizacaoAmostras", localizacaoAmostras)
 
         Return True
@@ -168,7 +168,7 @@ Partial Public Class FormAmostra08
         InitializeComponent()
     End Sub
 
-    Private Sub FormAmostra02_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub FormAmostra08_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' Data is loaded first because OrganizaCombos only picks a first item where a combo still
         ' has no selection.
         carregaDados()
@@ -179,7 +179,7 @@ Partial Public Class FormAmostra08
     Private Sub FormAmostra02_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.MouseLeave
     End Sub
 
-    Private Sub FormAmostra01_VisibleChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+    Private Sub FormAmostra08_VisibleChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
         carregaDados()
         ' Cleared so positions from an earlier display are not kept; SalvaAmostra saves whatever
         ' this handler last built, and it also runs when the form is hidden.

@@ -126,7 +126,7 @@ Partial Public Class FormAmostra09
         Dim numeroEnsaio As Integer = FormGeral.numeroEnsaio
         'atualiza
 
-        FormAmostra01_VisibleChanged(Me, EventArgs.Empty)
+        FormAmostra09_VisibleChanged(Me, EventArgs.Empty)
         bll.SalvaAtributoEnsaioAmostra(numeroEnsaio, NumeroDestaAmostra, "localizacaoAmostras", localizacaoAmostras)
 
         Return True
@@ -249,7 +249,7 @@ Partial Public Class FormAmostra09
 #End Region
 
 
-    Private Sub FormAmostra02_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub FormAmostra09_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
         ' carregaDados must run before OrganizaCombos, which only defaults the combos left
         ' unselected and then overrides the block and count.
@@ -264,7 +264,7 @@ Partial Public Class FormAmostra09
 
     End Sub
 
-    Private Sub FormAmostra01_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+    Private Sub FormAmostra09_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
 
 
         ' VisibleChanged fires both when the form is shown and when it is hidden, so data and

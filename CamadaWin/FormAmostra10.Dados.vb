@@ -107,7 +107,7 @@ Partial Public Class FormAmostra10
         Dim ensaioAmostraBLL As New EnsaioAmostraBLL
         Dim numeroEnsaio As Integer = FormGeral.numeroEnsaio
         ' Rebuilt from the wells of the values just saved before it is stored.
-        FormAmostra01_VisibleChanged(Me, EventArgs.Empty)
+        FormAmostra10_VisibleChanged(Me, EventArgs.Empty)
         ensaioAmostraBLL.SalvaAtributoEnsaioAmostra(numeroEnsaio, NumeroDestaAmostra, "localizacaoAmostras", localizacaoAmostras)
         '-------------
 
@@ -239,7 +239,7 @@ Partial Public Class FormAmostra10
 #End Region
 
 #Region " EVENTOS DO FORMULÁRIO"
-    Private Sub FormAmostra02_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FormAmostra10_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' On the first show, Load and VisibleChanged both reload the data and the combos.
         carregaDados()
         OrganizaCombos()
@@ -248,7 +248,7 @@ Partial Public Class FormAmostra10
 
     End Sub
 
-    Private Sub FormAmostra01_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+    Private Sub FormAmostra10_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
         carregaDados()
         ' This is cleared before the combos are rebuilt, so the places never carry over from an
         ' earlier show.

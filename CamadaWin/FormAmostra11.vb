@@ -71,7 +71,7 @@ Partial Public Class FormAmostra11
         Dim bll As New EnsaioAmostraBLL
         Dim key As Integer = FormGeral.numeroEnsaio
         ' Rebuilt from the wells of the values just saved before it is stored.
-        FormAmostra01_VisibleChanged(Me, EventArgs.Empty)
+        FormAmostra11_VisibleChanged(Me, EventArgs.Empty)
         bll.SalvaAtributoEnsaioAmostra(key, NumeroDestaAmostra, "localizacaoAmostras", localizacaoAmostras)
         Return True
     End Function
@@ -194,7 +194,7 @@ Partial Public Class FormAmostra11
         InitializeComponent()
     End Sub
 
-    Private Sub FormAmostra02_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FormAmostra11_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Data is loaded first, so OrganizaCombos only fills combos that are still unselected.
         carregaDados()
         OrganizaCombos()
@@ -204,7 +204,7 @@ Partial Public Class FormAmostra11
 
     End Sub
 
-    Private Sub FormAmostra01_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+    Private Sub FormAmostra11_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
         ' Saved data is reloaded and the position list is cleared on every show or hide, so
         ' markings from an earlier pass are not kept.
         carregaDados()

@@ -76,7 +76,7 @@ Partial Public Class FormAmostra12
                                               TextBoxLivre7.Text, TextBoxLivre8.Text, TextBoxLivre9.Text, TextBoxLivre10.Text, TextBoxLivre11.Text, TextBoxLivre12.Text, TextBoxLivre13.Text, TextBoxLivre14.Text)
         Dim conectaDados As New CamadaBLL.EnsaioAmostraBLL
         ' The well list is stored as a separate attribute of the sample, after the main data.
-        FormAmostra01_VisibleChanged(Me, EventArgs.Empty)
+        FormAmostra12_VisibleChanged(Me, EventArgs.Empty)
         conectaDados.SalvaAtributoEnsaioAmostra(FormGeral.numeroEnsaio, NumeroDestaAmostra, "localizacaoAmostras", localizacaoAmostras)
 
         Return True
@@ -168,7 +168,7 @@ Partial Public Class FormAmostra12
 
     End Sub
 
-    Private Sub FormAmostra02_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub FormAmostra12_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' Data is loaded first, so OrganizaCombos only defaults the combos whose stored text
         ' matched no item.
         carregaDados()
@@ -179,7 +179,7 @@ Partial Public Class FormAmostra12
 
     End Sub
 
-    Private Sub FormAmostra01_VisibleChanged(sender As System.Object, e As System.EventArgs) Handles MyBase.VisibleChanged
+    Private Sub FormAmostra12_VisibleChanged(sender As System.Object, e As System.EventArgs) Handles MyBase.VisibleChanged
         ' This runs both when the form is shown and when it is hidden. Each time the data is
         ' reloaded and localizacaoAmostras is rebuilt from scratch.
         carregaDados()

@@ -72,7 +72,7 @@ Partial Public Class FormAmostra13
         Dim NumeroEnsaio As Integer
         NumeroEnsaio = FormGeral.numeroEnsaio
         ' Rebuilt from the wells of the values just saved before it is stored.
-        FormAmostra01_VisibleChanged(Me, EventArgs.Empty)
+        FormAmostra13_VisibleChanged(Me, EventArgs.Empty)
         NegocioEnsaioAmostra.SalvaAtributoEnsaioAmostra(NumeroEnsaio, NumeroDestaAmostra, "localizacaoAmostras", localizacaoAmostras)
 
         Return True
@@ -178,7 +178,7 @@ Partial Public Class FormAmostra13
     ''' The record is loaded before the combos are arranged, so the loaded values are the ones kept
     ''' or clamped.
     ''' </summary>
-    Private Sub FormAmostra02_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FormAmostra13_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         carregaDados()
         OrganizaCombos()
     End Sub
@@ -186,7 +186,7 @@ Partial Public Class FormAmostra13
     Private Sub FormAmostra02_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.MouseLeave
     End Sub
 
-    Private Sub FormAmostra01_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+    Private Sub FormAmostra13_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
         carregaDados()
         ' The string is emptied first so the wells are rebuilt instead of appended to the previous
         ' list.

@@ -71,7 +71,7 @@ Partial Public Class FormAmostra14
         Dim ensaio As Integer = FormGeral.numeroEnsaio
 
         ' Rebuilt from the wells of the values just saved before it is stored.
-        FormAmostra01_VisibleChanged(Me, EventArgs.Empty)
+        FormAmostra14_VisibleChanged(Me, EventArgs.Empty)
         ensaioAmostraBLL.SalvaAtributoEnsaioAmostra(ensaio, NumeroDestaAmostra, "localizacaoAmostras", localizacaoAmostras)
         Return True
     End Function
@@ -173,7 +173,7 @@ Partial Public Class FormAmostra14
 
     End Sub
 
-    Private Sub FormAmostra02_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FormAmostra14_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         carregaDados()
         OrganizaCombos()
     End Sub
@@ -181,7 +181,7 @@ Partial Public Class FormAmostra14
     Private Sub FormAmostra02_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.MouseLeave
     End Sub
 
-    Private Sub FormAmostra01_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+    Private Sub FormAmostra14_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
 
         ' This fires on hiding as well as showing and reloads from storage each time, so unsaved
         ' edits in the controls are replaced.

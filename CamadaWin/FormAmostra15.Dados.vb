@@ -81,7 +81,7 @@ Partial Public Class FormAmostra15
 
         Dim bll As New CamadaBLL.EnsaioAmostraBLL
         ' Rebuilt from the wells of the values just saved before it is stored.
-        FormAmostra01_VisibleChanged(Me, EventArgs.Empty)
+        FormAmostra15_VisibleChanged(Me, EventArgs.Empty)
         bll.SalvaAtributoEnsaioAmostra(FormGeral.numeroEnsaio, NumeroDestaAmostra, _
         "localizacaoAmostras", localizacaoAmostras)
         Return True
@@ -162,7 +162,7 @@ Partial Public Class FormAmostra15
         ComboBoxPreDiluicao.SelectedIndex = 0
     End Sub
 
-    Private Sub FormAmostra02_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub FormAmostra15_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         carregaDados()
         OrganizaCombos()
     End Sub
@@ -178,7 +178,7 @@ Partial Public Class FormAmostra15
     ''' selected block. For example, B1 and A4 red on block 1 gives "|B1|A4|", and no red oval gives
     ''' "|".
     ''' </summary>
-    Private Sub FormAmostra01_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+    Private Sub FormAmostra15_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
         carregaDados()
         localizacaoAmostras = ""
         OrganizaCombos()

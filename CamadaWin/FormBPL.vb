@@ -13,7 +13,7 @@ Public Class FormBPL
     Private _ensaioAmostra As EnsaioAmostra
     Private numeroAmostra As String
 
-    Private Sub Form4_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FormBPL_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ' The sample number comes from FormGeral and must be set before this form loads. CInt
         ' throws if it is not a whole number.

@@ -126,7 +126,7 @@ Partial Public Class FormConfiguraAmostras
     ''' as parent before the first Show, so the screen opens inside the panel and not as a window of
     ''' its own.
     ''' </summary>
-    Private Sub Form6_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FormConfiguraAmostras_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         AtualizaAmostras()
         ' carregou turns True only after AtualizaAmostras returns, so any code that reads it
         ' during that first refresh still sees False.

@@ -11,7 +11,7 @@ Public Class FormConfiguracao
     Public BaudRate As Integer = 9600
     Public Parity As String = "Parity.None", StopBits As Integer = 1, DataBits As Integer = 8
 
-    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FormConfiguracao_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim bllconf As New ConfigBLL
 
@@ -111,7 +111,7 @@ Public Class FormConfiguracao
     ''' <summary>
     ''' Runs on mouse click and refills only an empty list, so ports are never added twice.
     ''' </summary>
-    Private Sub ComboBoxSelecionaCOM_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles ComboBoxSelecionaCOM.MouseClick
+    Private Sub ComboBoxSelecionaCOM_MouseClick(sender As System.Object, e As System.EventArgs) Handles ComboBoxSelecionaCOM.MouseClick
         If ComboBoxSelecionaCOM.Items.Count = 0 Then
             Me.GetSerialPortNames()
         End If

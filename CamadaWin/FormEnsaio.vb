@@ -19,7 +19,7 @@ Public Class FormEnsaio
     ''' Selecting index 0 raises each SelectedIndexChanged handler, which is what first copies the
     ''' default values into FormGeral.
     ''' </summary>
-    Private Sub Form5_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FormEnsaio_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' ============================= Carrega valores iniciais ====================
         If ComboBoxNumeroAmostra.SelectedIndex = -1 Then
             ComboBoxNumeroAmostra.SelectedIndex = 0
@@ -59,7 +59,7 @@ Public Class FormEnsaio
         FormGeral.numeroAmostrasEnsaio = numeroAmostra
     End Sub
 
-    Private Sub ComboBoxPadataReaderoesPorBloco_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxReferenciasPorBloco.SelectedIndexChanged
+    Private Sub ComboBoxReferenciasPorBloco_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxReferenciasPorBloco.SelectedIndexChanged
         Dim NumeroMedicoesPorBloco As Integer
         NumeroMedicoesPorBloco = CInt(ComboBoxReferenciasPorBloco.Text)
         FormGeral.numeroPadroesPorBloco = NumeroMedicoesPorBloco

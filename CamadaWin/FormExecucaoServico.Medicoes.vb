@@ -345,7 +345,7 @@ Partial Public Class FormExecucaoServico
     ''' <summary>
     ''' Runs on FormClosing. The port is closed only when ConfiguraCom succeeded.
     ''' </summary>
-    Private Sub FormExecucaoServico_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub FormExecucaoServico_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         If conectou = True Then
             com1.Close()

@@ -91,7 +91,7 @@ Public Class FormGeral
     ''' Puts every child screen inside the content panel and then hides them all. The samples are
     ''' hidden at the same time.
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FormGeral_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         numeroAmostrasEnsaio = 1
         'Ajusta o FORM filho ao Form pai
@@ -304,7 +304,7 @@ Public Class FormGeral
     ''' <summary>
     ''' Handles the Ensaios button and shows the list of saved assays on its own.
     ''' </summary>
-    Private Sub ToolStripButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Abrir.Click
+    Private Sub Abrir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Abrir.Click
         EscondeForms()
         frmchildAbrir.Show()
 

@@ -99,7 +99,7 @@ Public Class FormListaUsuario
         End If
     End Sub
 
-    Private Sub FormAbrirEnsaio_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub FormListaUsuario_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Dim metodosUsuario As New CamadaBLL.UsuarioBLL
         _usuarios = metodosUsuario.GetUsuarioPorNome(TextBoxNome.Text.ToString)
         carregaGrid()

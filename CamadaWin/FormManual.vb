@@ -248,7 +248,7 @@ Public Class FormManual
         totaldeDiluiçoesBloco01 = FormGeral.frmchild4.calculaEspacoNoBlocoPorAmostraExecuta(numeroAmostra, 1)
         totaldeDiluiçoesBloco02 = FormGeral.frmchild4.calculaEspacoNoBlocoPorAmostraExecuta(numeroAmostra, 2)
     End Sub
-    Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonSalvar.Click
+    Private Sub ButtonSalvar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonSalvar.Click
 
         ' An empty value does not advance, so no well is skipped.
         If TextBoxResultado.Text = "" Then
@@ -359,7 +359,7 @@ Public Class FormManual
     ''' Only digits, backspace, dot and comma are accepted. Char.IsNumber also lets through other
     ''' Unicode numeric characters.
     ''' </summary>
-    Private Sub TextBox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBoxResultado.KeyPress
+    Private Sub TextBoxResultado_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBoxResultado.KeyPress
         If Not Char.IsNumber(e.KeyChar) _
            And Not e.KeyChar = vbBack _
            And Not e.KeyChar = "." _

@@ -32,7 +32,7 @@ Partial Public Class FormResultados
     ''' Saves edits from the main grid. Only columns 3 and 4 hold readings: column 3 is always
     ''' stored as T0, and column 4 under the slot matched from the incubation combo's text.
     ''' </summary>
-    Private Sub DataGridView1_CellLeave(sender As System.Object, e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles DataGridView1.CellValidating
+    Private Sub DataGridView1_CellValidating(sender As System.Object, e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles DataGridView1.CellValidating
         'evento salva   
         If e.ColumnIndex = 3 Or e.ColumnIndex = 4 Then
             Dim numero As Integer = FormGeral.numeroEnsaio
@@ -128,7 +128,7 @@ Partial Public Class FormResultados
     ''' <summary>
     ''' Same save logic as the main grid, but for the first reference grid.
     ''' </summary>
-    Private Sub DataGridView1REF01_CellLeave(sender As System.Object, e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles DataGridViewREF01.CellValidating
+    Private Sub DataGridViewREF01_CellValidating(sender As System.Object, e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles DataGridViewREF01.CellValidating
         'evento salva   
         If e.ColumnIndex = 3 Or e.ColumnIndex = 4 Then
             Dim numero As Integer = FormGeral.numeroEnsaio
@@ -174,7 +174,7 @@ Partial Public Class FormResultados
         DataGridViewREF01.Refresh()
     End Sub
 
-    Private Sub DataGridView1REF02_CellLeave(sender As System.Object, e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles DataGridViewREF02.CellValidating
+    Private Sub DataGridViewREF02_CellValidating(sender As System.Object, e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles DataGridViewREF02.CellValidating
         'evento salva   
         If e.ColumnIndex = 3 Or e.ColumnIndex = 4 Then
             Dim numero As Integer = FormGeral.numeroEnsaio
@@ -221,7 +221,7 @@ Partial Public Class FormResultados
     End Sub
 
 
-    Private Sub DataGridView1REF03_CellLeave(sender As System.Object, e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles DataGridViewREF03.CellValidating
+    Private Sub DataGridViewREF03_CellValidating(sender As System.Object, e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles DataGridViewREF03.CellValidating
         'evento salva   
         If e.ColumnIndex = 3 Or e.ColumnIndex = 4 Then
             Dim numero As Integer = FormGeral.numeroEnsaio

@@ -22,7 +22,7 @@ Partial Public Class FormResultadosGrafico
     ''' Fills the incubation-time choices and loads the selected sample. It reads frmchild3 and
     ''' frmchild4 through FormGeral, so both must exist before this form loads.
     ''' </summary>
-    Private Sub FormResultados_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FormResultadosGrafico_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The list is rebuilt only while the combo text is empty. A later Load on the same
         ' instance keeps whatever time is already shown and does not pick up changed settings.
         If ComboBoxTempoIncubacao.Text = "" Then
