@@ -47,6 +47,7 @@ Partial Public Class FormExecucaoServico
     Dim Incubacao03 As String = False
     Dim conectou As Boolean = False
     Dim esperaCom As Boolean = False
+    Dim esperandoDadoCom As Boolean = False
     Dim entrouLoop As Boolean = False
 
     ''' <summary>

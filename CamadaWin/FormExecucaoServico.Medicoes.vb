@@ -3,7 +3,6 @@ Imports CamadaDTO
 Imports System.IO.Ports
 Partial Public Class FormExecucaoServico
     Inherits System.Windows.Forms.Form
-    Private esperandoDadoCom As Boolean
 
     ' inicio a contagem da cubeta 1 e ao lado do bloco, disparo o fotometro para começar a ler 
     'qnd tempo=0 cubeta 2 e dispara novamente
