@@ -349,7 +349,7 @@ Public Class EnsaioAmostraDAL
         Dim query As String = ""
         Dim _acessoDados As New AcessoDados()
         ' Acao picks the statement. 1 inserts the key pair and codigo only; 2 updates codigo and
-        ' identificacao for that key pair.
+        ' identificacaoAmostra for that key pair.
         If (_EnsaioAmostra.Acao = 1) Then
             ' Codigo goes through EscapaTexto. The two keys are Integers and need no escaping.
             query = "Insert into ensaio_amostra (numeroEnsaio, numeroEnsaioAmostra, codigo) " & _
@@ -357,7 +357,7 @@ Public Class EnsaioAmostraDAL
         ElseIf (_EnsaioAmostra.Acao = 2) Then
             query = "Update ensaio_amostra set " & _
                 "codigo='" & EscapaTexto(_EnsaioAmostra.Codigo) & "'" & _
-                ", identificacao='" & EscapaTexto(_EnsaioAmostra.identificacaoAmostra) & "'" & _
+                ", identificacaoAmostra='" & EscapaTexto(_EnsaioAmostra.identificacaoAmostra) & "'" & _
                 "  where numeroEnsaio=" & _EnsaioAmostra.numeroEnsaio & " and numeroEnsaioAmostra=" & _EnsaioAmostra.numeroEnsaioAmostra
         End If
         ' The statement built for the chosen Acao runs here. Success is reported as True once

@@ -28,4 +28,14 @@ Public Class EnsaioTests
         Assert.Equal({a, b}, lista.Select(Function(e) e.numeroEnsaio))
         Assert.Equal(b, _ensaios.GetEnsaiosPorData(New Date(2024, 1, 1), New Date(2024, 12, 31), "F-1").Single().numeroEnsaio)
     End Sub
+
+    <Fact>
+    Public Sub AmostraAlteradaGuardaCodigoEIdentificacao()
+        Dim numero As Integer = Salva(0, "A", New Date(2024, 3, 5))
+        Dim amostras As New EnsaioAmostraBLL
+        amostras.SalvaEnsaioAmostraNova(numero, 1)
+        amostras.SalvaEnsaioAmostra(New EnsaioAmostra With {.Acao = 2, .numeroEnsaio = numero, .numeroEnsaioAmostra = 1, .Codigo = "R-2", .identificacaoAmostra = "Rio"})
+        Dim lida As EnsaioAmostra = amostras.GetEnsaioAmostrasPorCodigo(numero, 1)
+        Assert.Equal("R-2 Rio", lida.Codigo & " " & lida.identificacaoAmostra)
+    End Sub
 End Class
