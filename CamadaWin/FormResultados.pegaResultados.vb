@@ -1633,10 +1633,12 @@ Partial Public Class FormResultados
         Dim Ctd02 As Double = 0
         ' The i > 1 test leaves out the C pair. Every other row gets "", so ctd and ctDouted stay
         ' aligned with the other per-row lists. They feed only grid columns 13 and 14 and the
-        ' GamaRegLinear column of table 4.
+        ' GamaRegLinear column of table 4. The line gives log10 gamma at the row's log10
+        ' concentration; ctd is the inhibition of that gamma, 100 / (1 + 1/gamma), and ctDouted
+        ' turns it back into the gamma.
         For i = 0 To Concentracao.Count - 1
             If i Mod 2 = 0 And i < Concentracao.Count - 1 And i > 1 Then
-                Ctd02 = (a * Concentracao(i) + b)
+                Ctd02 = 100 / (1 + 10 ^ -(a * LogConcetracao(i) + b))
                 ctd.Add(Ctd02)
                 ctDouted.Add((Ctd02 / (100 - Ctd02)))
             Else

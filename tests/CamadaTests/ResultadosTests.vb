@@ -102,6 +102,8 @@ Public Class ResultadosTests
                    Assert.Equal("11,2613 8 B2 990 845 938,52 10,0 9,85 0,1153 0,109", Linha(r.DataGridView1, 2, 0, 9))
                    Assert.Equal("90,0901 1 A5 990 280 938,52 70,2 70,05 0,1145 2,339", Linha(r.DataGridView1, 8, 0, 9))
                    Assert.Equal("Sim", r.DataGridView1.Rows(9).Cells(8).Value)
+                   ' The line of log gamma on log concentration gives back, at FD 8, 10,11 % and a gamma of 0,113.
+                   Assert.Equal("10,11 0,113", FormatNumber(r.DataGridView1.Rows(2).Cells(13).Value, 2) & " " & FormatNumber(r.DataGridView1.Rows(2).Cells(14).Value, 3))
 
                    Corrige(r.DataGridView1, 2, 4, "800")
                    Dim lido As CamadaDTO.EnsaioAmostraResultado = New EnsaioAmostraResultadoBLL().GetEnsaioAmostrasPorEnsaioIncubacao(Geral.numeroEnsaio, "T1")
