@@ -1379,8 +1379,8 @@ Partial Public Class FormResultados
                     DataGridViewREF02.Rows(i).Cells(8).Value = validoRef02(i)
 
                     Dim dadosRef02 As DataRow = ds.Tables(6).NewRow
-                    dadosRef02("Concentracao") = FormGeral.frmchild3.TextBoxConcentracao02.Text
-                    dadosRef02("FD") = FormGeral.frmchild3.ComboBoxReferencia02.Text
+                    dadosRef02("Concentracao") = FormGeral.frmchild3.ComboBoxReferencia02.Text
+                    dadosRef02("FD") = FormGeral.frmchild3.TextBoxConcentracao02.Text
                     dadosRef02("posicoes") = posicoesReferencia02(i)
                     dadosRef02("resultados") = resultadosReferencia02(i)
                     dadosRef02("resultadosFinal") = resultadosReferenciaFinal02(i)
@@ -1467,8 +1467,8 @@ Partial Public Class FormResultados
                     DataGridViewREF03.Rows(i).Cells(8).Value = validoRef03(i)
 
                     Dim dadosRef03 As DataRow = ds.Tables(7).NewRow
-                    dadosRef03("Concentracao") = FormGeral.frmchild3.TextBoxConcentracao03.Text
-                    dadosRef03("FD") = FormGeral.frmchild3.ComboBoxReferencia03.Text
+                    dadosRef03("Concentracao") = FormGeral.frmchild3.ComboBoxReferencia03.Text
+                    dadosRef03("FD") = FormGeral.frmchild3.TextBoxConcentracao03.Text
                     dadosRef03("posicoes") = posicoesReferencia03(i)
                     dadosRef03("resultados") = resultadosReferencia03(i)
                     dadosRef03("resultadosFinal") = resultadosReferenciaFinal03(i)

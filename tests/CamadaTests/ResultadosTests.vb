@@ -233,4 +233,23 @@ Public Class ResultadosTests
                    Assert.True(r.DataGridViewREF01.Rows(0).Cells(4).Style.Font.Italic)
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub TresReferenciasVaoAoRelatorioComoNaGrade()
+        NaTela(Sub()
+                   ' Reference 3 in B5/B6, 2 in C5/C6, 1 in D5/D6: the sample keeps A2 to A6.
+                   Dim r As FormResultados = Resultados(Pocos & " B5 B6 C5 C6 D5 D6", T0 & " 1000 1000 1000 1000 1000 1000", T1 & " 500 510 600 610 700 710", referencias:=3)
+                   Dim ensaio As FormEnsaio = Geral.frmchild3
+                   ensaio.ComboBoxReferencia02.SelectedIndex = 1
+                   ensaio.TextBoxConcentracao02.Text = "20"
+                   ensaio.ComboBoxReferencia03.SelectedIndex = 2
+                   ensaio.TextBoxConcentracao03.Text = "4"
+                   r.Button8.PerformClick()
+                   Dim t As DataTableCollection = Geral.dadoRelatorio.Tables
+                   For Each ref In {(r.DataGridViewREF02, t(6), ensaio.ComboBoxReferencia02.Text & " 20 C5"), (r.DataGridViewREF03, t(7), ensaio.ComboBoxReferencia03.Text & " 4 B5")}
+                       Assert.Equal(ref.Item3, Linha(ref.Item1, 0, 0, 2))
+                       Assert.Equal(ref.Item3, String.Join(" ", {"Concentracao", "FD", "posicoes"}.Select(Function(c) ref.Item2.Rows(0)(c))))
+                   Next
+               End Sub)
+    End Sub
 End Class
