@@ -697,8 +697,13 @@ Partial Public Class FormResultados
                             ' here.
                             LogConcetracao.Add(Math.Log10(FormatNumber(conc, 2)))
                             xGrafico01.Add(conc)
-                            iFD -= 1
+                        Else
+                            ' With no concentration the pair keeps its factor and gets no
+                            ' concentration, so every list keeps one entry per row.
+                            Concentracao.Add("")
+                            LogConcetracao.Add("")
                         End If
+                        iFD -= 1
                     Else
                         ' FDC holds the starting iFD, so only the first pass gets "C". That pass
                         ' always lands in this branch, because i = Count fails the i < Count - 1
@@ -796,10 +801,15 @@ Partial Public Class FormResultados
                 For i = tamanho To 0 Step -1
                     If i Mod 2 = 0 And i < resultados.Count - 1 Then
                         FD.Add(fds(iFD))
-                        Dim conc As Double = (1 / fdsValores(iFD)) * _ensaioAmostra.concentracao
-                        Concentracao.Add(FormatNumber(conc, 4))
-                        LogConcetracao.Add(Math.Log10(FormatNumber(conc, 2)))
-                        xGrafico01.Add(conc)
+                        If _ensaioAmostra.concentracao <> "" Then
+                            Dim conc As Double = (1 / fdsValores(iFD)) * _ensaioAmostra.concentracao
+                            Concentracao.Add(FormatNumber(conc, 4))
+                            LogConcetracao.Add(Math.Log10(FormatNumber(conc, 2)))
+                            xGrafico01.Add(conc)
+                        Else
+                            Concentracao.Add("")
+                            LogConcetracao.Add("")
+                        End If
                         iFD -= 1
                     Else
                         If iFD = FDC Then
@@ -834,10 +844,15 @@ Partial Public Class FormResultados
                 For i = tamanho To 0 Step -1
                     If i Mod 2 = 0 And i < resultados.Count - 1 Then
                         FD.Add(livres(iLivre))
-                        Dim conc As Double = (1 / livres(iLivre)) * _ensaioAmostra.concentracao
-                        Concentracao.Add(FormatNumber(conc, 4))
-                        LogConcetracao.Add(Math.Log10(FormatNumber(conc, 2)))
-                        xGrafico01.Add(conc)
+                        If _ensaioAmostra.concentracao <> "" Then
+                            Dim conc As Double = (1 / livres(iLivre)) * _ensaioAmostra.concentracao
+                            Concentracao.Add(FormatNumber(conc, 4))
+                            LogConcetracao.Add(Math.Log10(FormatNumber(conc, 2)))
+                            xGrafico01.Add(conc)
+                        Else
+                            Concentracao.Add("")
+                            LogConcetracao.Add("")
+                        End If
                         iLivre -= 1
                     Else
                         If iLivre = iLivreC Then
@@ -1631,13 +1646,13 @@ Partial Public Class FormResultados
         Dim ctd As New ArrayList
         Dim ctDouted As New ArrayList
         Dim Ctd02 As Double = 0
-        ' The i > 1 test leaves out the C pair. Every other row gets "", so ctd and ctDouted stay
-        ' aligned with the other per-row lists. They feed only grid columns 13 and 14 and the
-        ' GamaRegLinear column of table 4. The line gives log10 gamma at the row's log10
-        ' concentration; ctd is the inhibition of that gamma, 100 / (1 + 1/gamma), and ctDouted
-        ' turns it back into the gamma.
+        ' The i > 1 test leaves out the C pair. Every other row, and a row with no concentration,
+        ' gets "", so ctd and ctDouted stay aligned with the other per-row lists. They feed only
+        ' grid columns 13 and 14 and the GamaRegLinear column of table 4. The line gives log10
+        ' gamma at the row's log10 concentration; ctd is the inhibition of that gamma, 100 / (1 +
+        ' 1/gamma), and ctDouted turns it back into the gamma.
         For i = 0 To Concentracao.Count - 1
-            If i Mod 2 = 0 And i < Concentracao.Count - 1 And i > 1 Then
+            If i Mod 2 = 0 And i < Concentracao.Count - 1 And i > 1 And LogConcetracao(i).ToString <> "" Then
                 Ctd02 = 100 / (1 + 10 ^ -(a * LogConcetracao(i) + b))
                 ctd.Add(Ctd02)
                 ctDouted.Add((Ctd02 / (100 - Ctd02)))

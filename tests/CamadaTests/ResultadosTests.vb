@@ -146,6 +146,16 @@ Public Class ResultadosTests
                    Assert.Equal("2", amostras.GetEnsaioAmostrasPorCodigo(Geral.numeroEnsaio, 1).preDiluicao)
                    Assert.Equal({"16", "8", "4", "2"}, {2, 4, 6, 8}.Select(Function(i) r.DataGridView1.Rows(i).Cells(1).Value.ToString()))
                    Assert.Equal("0,7735", r.DataGridView1.Rows(2).Cells(0).Value)
+
+                   ' The concentration cleared: each pair keeps its own factor, with no concentration, in both series.
+                   r.Button4.PerformClick()
+                   conc = CamadaWin.My.MyProject.Forms.FormAlteraConc
+                   conc.TextBoxResultado.Text = ""
+                   conc.ButtonSalvar.PerformClick()
+                   Assert.Equal({" 16", " 8", " 4", " 2"}, {2, 4, 6, 8}.Select(Function(i) Linha(r.DataGridView1, i, 0, 1)))
+                   amostras.SalvaAtributoEnsaioAmostra(Geral.numeroEnsaio, 1, "serieDiluicoes", "Geométrica multiplo de 1,5")
+                   r.Button8.PerformClick()
+                   Assert.Equal({" 6", " 4", " 3", " 2"}, {2, 4, 6, 8}.Select(Function(i) Linha(r.DataGridView1, i, 0, 1)))
                End Sub)
     End Sub
 
