@@ -420,10 +420,10 @@ Partial Public Class FormResultados2
 
                 Dim ver1 As Integer
                 Dim ver12 As Integer
-                ' preDiluicao - 1 must be a member of the series, or IndexOf returns -1 and every
-                ' later index shifts. Example: preDiluicao 3 finds 2 at index 2; with 4 dilutions
-                ' ver13 starts at 6 (factor 32).
-                ver12 = Array.IndexOf(SerieGeaux, preDiluicaoAmostra - 1)
+                ' The start is the index just below preDiluicao in the series. Example: preDiluicao
+                ' 4 sits at index 3, so the start is 2; with 4 dilutions ver13 starts at 6 (factor
+                ' 32).
+                ver12 = Array.IndexOf(SerieGeaux, preDiluicaoAmostra) - 1
                 ver1 = ver12
                 Dim ver13 As Integer
                 ver13 = ver1 + diluicoesAmostras
@@ -435,7 +435,7 @@ Partial Public Class FormResultados2
                 ' The loop runs resultados.Count + 1 times, so FD, Concentracao and LogConcetracao
                 ' end up one entry longer than resultados; the grid loop below reads only the
                 ' first Count entries. Entries are appended in order even though j counts down.
-                ' Example with 10 wells, preDiluicao 3 and 4 dilutions: the start index is 6, and
+                ' Example with 10 wells, preDiluicao 4 and 4 dilutions: the start index is 6, and
                 ' FD becomes C, "", 32, "", 16, "", 8, "", 4, "", 2. The control pair at index 0
                 ' gets "C", and later pairs get falling factors.
                 For j = (resultados.Count) To 0 Step -1
@@ -492,7 +492,7 @@ Partial Public Class FormResultados2
 
                 Dim ver1 As Integer
                 Dim ver12 As Integer
-                ver12 = Array.IndexOf(SerieGeaux, preDiluicaoAmostra - 1)
+                ver12 = Array.IndexOf(SerieGeaux, preDiluicaoAmostra) - 1
                 ver1 = ver12
                 Dim ver13 As Integer
                 ver13 = ver1 + diluicoesAmostras
